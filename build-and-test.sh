@@ -3,7 +3,7 @@
 # tests under Mono with xunit's console runner inside xvfb-run.
 set -euo pipefail
 cd "$(dirname "$0")"
-dotnet build stubs/PowerPacks/PowerPacks.vbproj -c Release -nologo -v q
+make -C stubs/dongle
 dotnet build tests/Tests.vbproj -c Release -nologo -v q
 out=tests/bin/Release/net48
 MONO_IOMAP=all xvfb-run -a mono "$out/xunit/xunit.console.exe" "$out/Tests.dll" -noshadow -xml "$out/results.xml"

@@ -1,5 +1,12 @@
 Public Class BadgerRegister
 
+    ''' <summary>
+    ''' Same Id as READ_ONLY in RegisterAccessType.
+    ''' </summary>
+    Public Enum RegType
+        Read_Only = 0
+    End Enum
+
     Private _Name As String
     Private _FullAddress As Long
     Private _Type As String

@@ -13,6 +13,16 @@ Public Class BadgerRegisterType
         TRIM = 5
         CONFIG = 6
         CONTROL2 = 7
+        ' Module names for the types above: each module's own registers (CHGR_CFG*, CONV_REQ and
+        ' CHn_ADC_*, SBL_ID and REV_ID_SPARE) are CONFIG; SEC_ACCESS and PERPH_RESET_CTL at
+        ' 0xD0-0xDB are CONTROL2; the ADC's error flag MBG_ERR is a STATUS register.
+        APP_CONFIG = CONFIG
+        ADC = CONFIG
+        REV_ID = CONFIG
+        PROTECTION = CONTROL2
+        FAULT = STATUS
+        ' No register in the module tables carries this type, so reads skip none of them.
+        VIRTUAL = 8
     End Enum
 
     Private _ListBadgerRegisterType As New List(Of clsBadgerGlobals.BadgerRegisterTypeStructure)
@@ -178,3 +188,13 @@ Public Class BadgerRegisterType
     End Property
 
 End Class
+
+''' <summary>
+''' Register types as the charger read and write loops name them.
+''' </summary>
+Public Enum eRegisterType
+    Status = BadgerRegisterType.BadgerRegisterTypes.STATUS
+    Interrupt = BadgerRegisterType.BadgerRegisterTypes.INTERRUPT
+    SummitTrim = BadgerRegisterType.BadgerRegisterTypes.CONFIG
+    I2C = BadgerRegisterType.BadgerRegisterTypes.VIRTUAL
+End Enum

@@ -103,6 +103,14 @@ Public Class clsADCEncoding
         INPUT_VOLTAGE
         CHANNEL_8
         HYSTERESIS
+        VOLT
+        VOLT_IGNORE_OVERFLOW
+        TEMP
+        TEMP_IGNORE_OVERFLOW
+        CURRENT
+        COULOMB
+        UV_OV_UPPER
+        UV_OV_LOWER
     End Enum
 
     ''' <summary>
@@ -195,7 +203,7 @@ Public Class clsADCEncoding
     ''' Builds a new calculator on every read, so a thermistor type may show the "constants not
     ''' set" box from here too.
     ''' </summary>
-    Public ReadOnly Property NumOfBytes(ByVal dt As DataType) As Integer
+    Default Public ReadOnly Property NumOfBytes(ByVal dt As DataType) As Integer
         Get
             Dim obj As clsBadgerIF.IEncodingDataType = CType(ReturnDataTypeObject(dt), clsBadgerIF.IEncodingDataType)
             If obj Is Nothing Then

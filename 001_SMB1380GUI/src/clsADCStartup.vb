@@ -40,7 +40,7 @@ Public Class clsADCStartup
 
             ' Set last: ReadRegToCtrls returns at once until this flag is True, so controls are
             ' not filled while the form is still loading.
-            gblnIsModuleFormLoaded = True
+            clsADCGlobals.gblnIsModuleFormLoaded = True
         End With
 
     End Sub

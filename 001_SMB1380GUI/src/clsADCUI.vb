@@ -44,7 +44,7 @@ Public Class clsADCUI
     ''' in the matching control. It does nothing until the form has finished loading.
     ''' </summary>
     Public Sub ReadRegToCtrls()
-        If Not gblnIsModuleFormLoaded Then Return
+        If Not clsADCGlobals.gblnIsModuleFormLoaded Then Return
 
         Dim objBitManipulation As New clsBitManipulation
         'Sets read flags first

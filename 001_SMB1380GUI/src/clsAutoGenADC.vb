@@ -13,7 +13,7 @@ Public Class clsAutoGenADC
 Public Sub LoadControlsFromGeneratedCode(ByVal frm As frmADC)
         ' The flag is raised before any control property is touched. Nothing in this method clears
         ' it, so it is still True when the method returns.
-        gblnAutoGenStarted = True
+        clsADCGlobals.gblnAutoGenStarted = True
         ' This instance is used only for the SetCaption calls on the direction panels.
         Dim objSecCtrl As New clsSecondaryController
 

@@ -4,16 +4,16 @@ Imports SMB1380GUI.clsBadgerMain
 Public Class clsBadgerControls
 
     ''' <summary>
-    ''' Builds the type prefix, the address and the bit range. For example CONFIG, 0x1A, bit 7 and 3
+    ''' Builds the type prefix, the address and the bit range. For example Configuration, 0x1A, bit 7 and 3
     ''' bits give "Configuration Register 001A[7:5]".
     ''' </summary>
     Public Function RegisterBitDesc(ByVal Type As SummitRegisterType, ByVal lngRegister As Long, ByVal bytStartingBit As Byte, ByVal bytNumOfBits As Byte) As String
 
         Dim strDesc As String = ""
         Select Case Type
-            Case SummitRegisterType.CONFIG
+            Case SummitRegisterType.Configuration
                 strDesc = "Configuration Register "
-            Case SummitRegisterType.CMD
+            Case SummitRegisterType.Command
                 strDesc = "Command Register "
             Case SummitRegisterType.FACTORY
                 strDesc = "Factory Prog Register "
@@ -21,8 +21,8 @@ Public Class clsBadgerControls
                 strDesc = "Status Register "
             Case SummitRegisterType.TRIM
                 strDesc = "Trim Register "
-            ' UNKNOWN shows a message box and leaves the text without a prefix.
-            Case SummitRegisterType.UNKNOWN
+            ' Badger, the unknown type, shows a message box and leaves the text without a prefix.
+            Case SummitRegisterType.Badger
                 MsgBox("BadgerType:")
         End Select
 

@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 Public Class clsChargerGlobals
 
-    Public Shared frmTherm As frmTherm
+    Public Shared frmTherm As Therm
     Public Shared frmChart As frmChart
     Public Shared gblnAutoGenStarted As Boolean = False
     Public Shared gblnIsModuleFormLoaded As Boolean

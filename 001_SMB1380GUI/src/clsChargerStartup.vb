@@ -55,7 +55,7 @@ Public Class clsChargerStartup
 
             ' This is set only after every step above has run, so an earlier exception leaves it
             ' False.
-            gblnIsModuleFormLoaded = True
+            clsChargerGlobals.gblnIsModuleFormLoaded = True
         End With
     End Sub
 

@@ -32,7 +32,7 @@ Public Class clsChargerUI
     Public Sub ReadRegToCtrls()
 
         ' Nothing is touched until the form has loaded its controls.
-        If gblnIsModuleFormLoaded = False Then Exit Sub
+        If clsChargerGlobals.gblnIsModuleFormLoaded = False Then Exit Sub
 
         ' I am changing this to assume that blnUpdateFactorySettings is always 
         ' true when invoked
@@ -71,7 +71,7 @@ Public Class clsChargerUI
             s = oReg.FullAddress
 
             Dim colSettings As List(Of clsBadgerMain.BadgerSettings) = _
-              curBadgerMain.Item(s)
+              curBadgerMain(s)
 
             For Each oSetting As clsBadgerMain.BadgerSettings In colSettings
                 With oSetting
@@ -435,7 +435,7 @@ Public Class clsChargerUI
     Public Sub PlotChart()
         Try
 
-            Dim bcp As BatteryChargerParams = GetBCParamsFromGUI()
+            Dim bcp As clsChargerGlobals.BatteryChargerParams = GetBCParamsFromGUI()
             Dim oChartUI As clsChartUI = clsChartUI.GetChartUI
 
             oChartUI.PlotChart(_frmCharger.Chart1, bcp)
@@ -475,7 +475,7 @@ Public Class clsChargerUI
     ''' Builds the curve parameters from control texts. Val keeps only the leading number, so
     ''' "1000mA" gives 1000. A radio group with nothing checked leaves its value at 0.
     ''' </summary>
-    Private Function GetBCParamsFromGUI() As BatteryChargerParams
+    Private Function GetBCParamsFromGUI() As clsChargerGlobals.BatteryChargerParams
         With _frmCharger
 
             Dim iPreCharge As Double = Val(.cboPreChargeCurrent.Text)
@@ -542,7 +542,7 @@ Public Class clsChargerUI
             Dim ESR As Double = 0.05
 
 
-            Dim bcp As New BatteryChargerParams
+            Dim bcp As New clsChargerGlobals.BatteryChargerParams
             bcp.InputCurrent = iIn
             bcp.FastChargeCurrent = iBattery
             bcp.PreChargeCurrent = iPreCharge
@@ -568,7 +568,7 @@ Public Class clsChargerUI
 
         Try
 
-            Dim bcp As BatteryChargerParams = GetBCParamsFromGUI
+            Dim bcp As clsChargerGlobals.BatteryChargerParams = GetBCParamsFromGUI
 
             With clsChargerGlobals.frmChart
                 .lblIPre.Text = bcp.PreChargeCurrent.ToString + "mA"
@@ -974,7 +974,7 @@ Public Class clsChargerUI
                 ' Same sum as in ReadRegToCtrls, but written with a trailing "V". Since
                 ' ReadRegToCtrls calls this method after setting the label, this text is the one
                 ' left showing.
-                If gblnIsModuleFormLoaded Then .lblDigitalChgInhibitTh.Text = CStr(Val(.cboFVC_RECHARGE_THRESHOLD.Text) + Val(.cboFVC_CHARGE_INHIBIT_THRESHOLD.Text)) + "V"
+                If clsChargerGlobals.gblnIsModuleFormLoaded Then .lblDigitalChgInhibitTh.Text = CStr(Val(.cboFVC_RECHARGE_THRESHOLD.Text) + Val(.cboFVC_CHARGE_INHIBIT_THRESHOLD.Text)) + "V"
 
                 ' The digital charge thresholds are locked while analog charging levels are in
                 ' use.
@@ -1143,7 +1143,7 @@ Public Class clsChargerUI
 
         Dim colBits As List(Of clsBadgerMain.BadgerSettings)
         Dim curBadgerMain As clsBadgerMain = clsBadgerMain.GetBadgerMain(_frmCharger.Name)
-        colBits = curBadgerMain.Item(lngReg)
+        colBits = curBadgerMain(lngReg)
         For Each oBit As clsBadgerMain.BadgerSettings In colBits
             Dim c As Control = curBadgerMain.GetControlFromRegBit(_frmCharger.tabMain, lngReg, oBit.StartingBit, oBit.NumOfBits, oBit.RegType)
             If Not IsNothing(c) Then
@@ -1178,7 +1178,7 @@ Public Class clsChargerUI
             s = oReg.FullAddress
 
             Dim colSettings As List(Of clsBadgerMain.BadgerSettings) = _
-            oBadgerOne.Item(s)
+            oBadgerOne(s)
 
             For Each oSetting As clsBadgerMain.BadgerSettings In colSettings
 
@@ -1308,7 +1308,7 @@ Public Class clsChargerUI
 
         Dim intAddr As Integer
 
-        If gblnIsModuleFormLoaded Then
+        If clsChargerGlobals.gblnIsModuleFormLoaded Then
             With _frmCharger
 
                 If .cboSlaveAddressPart.SelectedIndex = -1 Then Return ""

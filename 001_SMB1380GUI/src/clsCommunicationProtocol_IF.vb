@@ -16,7 +16,7 @@ Public Class clsCommunicationProtocol_IF
         Function ReadByte(ByVal br As BadgerRegister) As Byte()
         Function ReadPage(ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte()
 
-        Sub WriteByte(ByVal br As BadgerRegister)
+        Function WriteByte(ByVal br As BadgerRegister) As BadgerRegister
         Sub WritePage(ByVal lngFullAddress As Long, ByVal intDataArray() As Integer)
 
         Sub Write2Bytes(ByVal br As BadgerRegister, ByVal br1 As BadgerRegister)

@@ -36,8 +36,7 @@ Public Class clsController
 
     ''' <summary>
     ''' GetSetting reads per-user VB settings under the assembly name, with the given default when a
-    ''' value is not stored. The TF1P5 branch reloads only the DIO selection and leaves oI2C as it
-    ''' is.
+    ''' value is not stored. Each branch puts its bus object into oI2C.
     ''' </summary>
     Sub ChangeI2CMaster()
         'This subroutine should activate when the selection changes from FTDI to TF3P0
@@ -48,11 +47,12 @@ Public Class clsController
                 oI2C = clsI2CWrapper_TF_3P0.GetI2CWrapper()
             Case Is = clsProjectGlobals.I2CType.TF1P5
                 gintTFDIOSelect = GetSetting(Controller.GetApplicationProductName, "UserSettings", "TF_DIO_Select", 1)
+                oI2C = clsSPMIWrapper_TF_1P5.GetSPMIWrapper()
             Case Else
                 gblnI2CHW = GetSetting(GetApplicationProductName, "UserSettings", "I2CHW", False)
                 gintI2CSpeed = GetSetting(GetApplicationProductName, "UserSettings", "I2CSpeed", 3)
                 gintI2CSpeedHW = GetSetting(GetApplicationProductName, "UserSettings", "I2CSpeedHW", 25)
-                gintI2CLevel = GetSetting(GetApplicationProductName, "UserSettings", "I2CLevel", clsProjectGlobals.I2CLevel.level_1p8V)
+                gintI2CLevel = GetSetting(GetApplicationProductName, "UserSettings", "I2CLevel", clsProjectGlobals.I2CLevel._1P8)
                 oI2C = clsI2CWrapper.GetI2CWrapper()
         End Select
     End Sub

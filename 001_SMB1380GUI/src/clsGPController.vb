@@ -630,6 +630,9 @@ Public Class clsGPController
 
         intType = SelectedType
         intClockSpeed = CInt(_frm.txtClockMultiplier.Value)
+        ' Sets the dongle up for the chosen bus and clock multiplier.
+        Dim oDongleInit As New clsDongleInit
+        oDongleInit.InitModule(intType, intClockSpeed, gintI2CLevel = I2CLevel._5P0)
 
         ''Setup grids
         ''*******************************************************************************************************
@@ -668,6 +671,46 @@ Public Class clsGPController
             InitGrid(intType)
         End With
     End Sub
+
+    ''' <summary>
+    ''' Indirect OTP access one step at a time, through the clsPBS_GP steps that ReadPBS and
+    ''' BurnPBS run: slave id from txtSlaveId, OTP address from the 16-bit address boxes, the four
+    ''' data bytes (byte 0 first) in grdData rows 0 to 3.
+    ''' </summary>
+    Public Sub OTPSetupWritesIndirect()
+        OTPAccess().SetupPBSWrites(clsPBS_GP.ACCESSMODE.SINGLEMODE)
+    End Sub
+
+    Public Sub OTPSetupWriteAddressIndirect()
+        OTPAccess().SetupIndirectAddress_PBS(CInt(GetRegisterAddress16()))
+    End Sub
+
+    Public Sub OTPWriteDataIndirect()
+        Dim intData(3) As Integer
+        For intRow = 0 To 3
+            intData(intRow) = CInt("&h" & _frm.grdData.Rows(intRow).Cells(1).Value.ToString)
+        Next
+        OTPAccess().Write_Indirect_Single_PBS(intData)
+    End Sub
+
+    Public Sub OTPSetupReadsIndirect()
+        OTPAccess().InitializeIndirectAddressing_Read_PBS(clsPBS_GP.ACCESSMODE.SINGLEMODE, clsPBS_GP.VPPSEL.DVDD Or clsPBS_GP.READMODE.NORMAL)
+    End Sub
+
+    Public Sub OTPSetupReadAddressIndirect()
+        OTPAccess().SetupIndirectAddress_PBS(CInt(GetRegisterAddress16()))
+    End Sub
+
+    Public Sub OTPReadIndirect()
+        Dim intData() As Integer = OTPAccess().ReadIndirectPage_PBS()
+        For intRow = 0 To 3
+            _frm.grdData.Rows(intRow).Cells(1).Value = Hex(intData(intRow)).PadLeft(2, "0"c)
+        Next
+    End Sub
+
+    Private Function OTPAccess() As clsPBS_GP
+        Return New clsPBS_GP(CInt(_frm.txtSlaveId.Value), 0)
+    End Function
 
     Public Sub LoadCSVFile()
         Dim sr As System.IO.StreamReader

@@ -1040,4 +1040,39 @@ end_of_test:
         End With
     End Sub
 
+    ''' <summary>
+    ''' Probes txtSlaveId16 on the fixture I2C bus chosen in the user settings (TF_DIO_Select).
+    ''' </summary>
+    Public Sub CheckForAck(ByVal intType As SPMIDongle.clsGlobals.ProtocolType)
+        If AckReceived(Convert.ToInt32(_frm.txtSlaveId16.Value)) Then
+            MsgBox("Ack")
+        Else
+            MsgBox("No Ack")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Scans the even slave addresses above txtSlaveId16 and shows the first that answers.
+    ''' </summary>
+    Public Sub FindNextAddress(ByVal intType As SPMIDongle.clsGlobals.ProtocolType)
+        For intSlaveId As Integer = (Convert.ToInt32(_frm.txtSlaveId16.Value) + 2) And &HFE To &HFE Step 2
+            If AckReceived(intSlaveId) Then
+                _frm.txtSlaveId.Value = intSlaveId
+                MsgBox("Found " & Hex(intSlaveId).PadLeft(2, "0"))
+                Exit Sub
+            End If
+        Next
+        MsgBox("Not found")
+    End Sub
+
+    ''' <summary>
+    ''' Reads five bytes from register 0 of the slave; an absent slave reads all &amp;HFF.
+    ''' </summary>
+    Private Function AckReceived(ByVal intSlaveId As Integer) As Boolean
+        For Each intData As Integer In PmicViLib.ViLib.ViFpga.I2CExtCtrlReadArray(intSlaveId, 0, 5, gintTFDIOSelect)
+            If intData <> &HFF Then Return True
+        Next
+        Return False
+    End Function
+
 End Class

@@ -1,6 +1,13 @@
 Imports System.Xml
 
 Public Class clsHexFileADC
+    ''' <summary>
+    ''' ReadXML results, as in clsHexFileCharger: 0 when loaded, -1 when no file was chosen.
+    ''' </summary>
+    Enum RetVal
+        SUCCESS = 0
+        FAIL = -1
+    End Enum
     Dim _strCSADC As String
     Dim dblThermParams(5) As Double
 

@@ -81,7 +81,7 @@ Public Class clsI2CWrapper
         End Try
 
     End Sub
-    Public Function ReadByte(ByVal br As BadgerRegister) As Byte() Implements clsCommunicationProtocol_IF.CommunicationProtocol.ReadByte
+    Public Function ReadI2C(ByVal br As BadgerRegister) As Byte() Implements clsCommunicationProtocol_IF.CommunicationProtocol.ReadByte
         ' If the read throws, the caller gets an empty array, not an exception.
         Dim arrData() As Byte = {}
 
@@ -99,7 +99,7 @@ Public Class clsI2CWrapper
 
         Return arrData
     End Function
-    Public Function ReadPage(ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() Implements clsCommunicationProtocol_IF.CommunicationProtocol.ReadPage
+    Public Function ReadI2C(ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() Implements clsCommunicationProtocol_IF.CommunicationProtocol.ReadPage
         Dim arrData() As Byte = {}
 
         Try
@@ -121,7 +121,7 @@ Public Class clsI2CWrapper
     End Function
 
 #Region "Write BYTES"
-    Public Sub WriteByte(ByVal br As BadgerRegister) Implements clsCommunicationProtocol_IF.CommunicationProtocol.WriteByte
+    Public Function WriteI2C(ByVal br As BadgerRegister) As BadgerRegister Implements clsCommunicationProtocol_IF.CommunicationProtocol.WriteByte
         Try
             Dim lngFullAddress As Long
             Dim arrSlaveAddress() As Integer 'Element 0 is SID in Slave Address and element 1 is register address
@@ -141,9 +141,10 @@ Public Class clsI2CWrapper
         Catch ex As Exception
 
         End Try
-    End Sub
+        Return br
+    End Function
 
-    Public Sub WritePage(ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements clsCommunicationProtocol_IF.CommunicationProtocol.WritePage
+    Public Sub WriteI2C(ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements clsCommunicationProtocol_IF.CommunicationProtocol.WritePage
         Dim intCount As Integer = intDataArray.Length
         Dim arrData() As Byte
         ' A page longer than 16 values is dropped without being written or reported. This method
@@ -252,9 +253,8 @@ Public Class clsI2CWrapper
 
         intResult = CType(objI2C.CheckForAck(intSlaveId), Integer)
         For intCount = 0 To intDataBufferSize - 1
-            ' A result of &HFF is taken as no acknowledgement. Any other value counts as an
-            ' acknowledgement.
-            If intResult <> &HFF Then
+            ' The dongle answers 0 for an acknowledgement and 1 for none.
+            If intResult = 0 Then
                 blnGotAck = True
                 Exit For
             End If
@@ -349,7 +349,7 @@ Public Class clsI2CWrapper_TF_3P0
                                   True, True)
     End Sub
 
-    Public Sub WriteI2CSeq(ByVal br As BadgerRegister)
+    Public Function WriteI2CSeq(ByVal br As BadgerRegister) As BadgerRegister
         Dim intRegisterAddress As Integer
         Dim lngFullAddress As Long
         Dim arrSlaveAddress() As Integer 'Element 0 is SID in Slave Address and element 1 is register address
@@ -367,8 +367,8 @@ Public Class clsI2CWrapper_TF_3P0
         End If
         _seq.hi_AppendI2CWriteByte(_SlaveAddress, intRegisterAddress, br.RegisterValue, _eI2CExtBus, _
                                   True)
-
-    End Sub
+        Return br
+    End Function
     ''' <summary>
     ''' Call after SeqDone, so the sequence has finished before its data buffer is read.
     ''' </summary>
@@ -415,7 +415,7 @@ Public Class clsI2CWrapper_TF_3P0
 
         GetSlaveAddressFromFullAddress = arrSlaveAddress
     End Function
-    Public Function ReadByte(ByVal br As BadgerRegister) As Byte() Implements clsCommunicationProtocol_IF.CommunicationProtocol.ReadByte
+    Public Function ReadI2C(ByVal br As BadgerRegister) As Byte() Implements clsCommunicationProtocol_IF.CommunicationProtocol.ReadByte
         ' On failure the single element stays 0, so a failed read looks the same as a register
         ' holding 0.
         Dim arrData(0) As Byte
@@ -440,7 +440,7 @@ Public Class clsI2CWrapper_TF_3P0
 
         Return arrData
     End Function
-    Public Function ReadPage(ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() _
+    Public Function ReadI2C(ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() _
                     Implements clsCommunicationProtocol_IF.CommunicationProtocol.ReadPage
         Dim arrData() As Byte = {}
 
@@ -473,7 +473,7 @@ Public Class clsI2CWrapper_TF_3P0
     End Function
 
 #Region "Write BYTES"
-    Public Sub WriteByte(ByVal br As BadgerRegister) Implements clsCommunicationProtocol_IF.CommunicationProtocol.WriteByte
+    Public Function WriteI2C(ByVal br As BadgerRegister) As BadgerRegister Implements clsCommunicationProtocol_IF.CommunicationProtocol.WriteByte
         Try
             Dim intRegisterAddress As Integer
             Dim lngFullAddress As Long
@@ -493,9 +493,10 @@ Public Class clsI2CWrapper_TF_3P0
         Catch ex As Exception
 
         End Try
-    End Sub
+        Return br
+    End Function
 
-    Public Sub WritePage(ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements clsCommunicationProtocol_IF.CommunicationProtocol.WritePage
+    Public Sub WriteI2C(ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements clsCommunicationProtocol_IF.CommunicationProtocol.WritePage
         Dim intCount As Integer = intDataArray.Length
         ' A page longer than 16 values is dropped without being written or reported. Exceptions
         ' are not caught here.

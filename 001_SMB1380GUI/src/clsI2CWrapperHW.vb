@@ -122,7 +122,7 @@ Public Class clsI2CWrapperHW
         Return bytData
     End Function
 
-    Public Sub WriteByte(ByVal br As BadgerRegister) Implements clsCommunicationProtocol_IF.CommunicationProtocol.WriteByte
+    Public Function WriteByte(ByVal br As BadgerRegister) As BadgerRegister Implements clsCommunicationProtocol_IF.CommunicationProtocol.WriteByte
         Try
             Dim ret_val(0) As Integer
             Dim intSA() As Integer = Me.GetSlaveAddressFromFullAddress(br.FullAddress)
@@ -136,7 +136,8 @@ Public Class clsI2CWrapperHW
         Catch ex As Exception
             'DO NOTHING
         End Try
-    End Sub
+        Return br
+    End Function
 
     ''' <summary>
     ''' There is no Try here, so adapter errors reach the caller. Arrays over 16 entries are dropped

@@ -513,7 +513,7 @@ Public Class clsLoadDataFile
         With grd
             ' Setting one row clears the rows already loaded before the new rows are added.
             .RowCount = 1
-            For Each val In al
+            For Each val As Object In al
                 ReDim arrResult(1)
 
                 If CType(val, Object)(0).ToString.ToUpper.StartsWith("Delay".ToUpper) Then
@@ -551,7 +551,7 @@ Public Class clsLoadDataFile
 
                 .RowCount = 1
 
-                For Each val In al
+                For Each val As Object In al
                     Dim astr(2) As String
                     Dim intBCount As Integer = 1 'Byte count
 

@@ -245,7 +245,7 @@ Public Class clsPBS_GP
 #End Region
 
 #Region "Support Methods"
-    Private Sub Write_Indirect_Single_PBS(ByVal intData() As Integer)
+    Friend Sub Write_Indirect_Single_PBS(ByVal intData() As Integer)
         Dim outRWData(0) As Integer
 
         outRWData(0) = intData(0)
@@ -272,7 +272,7 @@ Public Class clsPBS_GP
     ''' afterwards. MEM_INTF_CTL gets &amp;H80 in burst mode and 0 in single mode. This function
     ''' always returns True.
     ''' </summary>
-    Private Function InitializeIndirectAddressing_Read_PBS(ByVal aMode As ACCESSMODE, ByVal intE2 As Integer) As Boolean
+    Friend Function InitializeIndirectAddressing_Read_PBS(ByVal aMode As ACCESSMODE, ByVal intE2 As Integer) As Boolean
         Dim outRWData(0) As Integer
         Dim ioregister As Integer = &H0
         Dim outregenable As Integer = &H80
@@ -294,7 +294,7 @@ Public Class clsPBS_GP
         Return True
     End Function
 
-    Private Function ReadIndirectPage_PBS() As Integer()
+    Friend Function ReadIndirectPage_PBS() As Integer()
         Dim outPBSData(3) As Integer
         Dim bin() As Byte
 
@@ -313,7 +313,7 @@ Public Class clsPBS_GP
         Return binData
     End Function
 
-    Private Sub SetupIndirectAddress_PBS(ByVal intAddress As Integer)
+    Friend Sub SetupIndirectAddress_PBS(ByVal intAddress As Integer)
         Dim outPBSAddress As Integer
         Dim ladd As Integer 'LSB address byte
         Dim hadd As Integer 'MSB address byte
@@ -347,7 +347,7 @@ Public Class clsPBS_GP
         oSPMI.WriteExtendedLong(_intSlaveId, _PBS_PERIPHERAL_ID, _MEM_INTF_CFG, 1, outRWData) 'SPMI write MEM_INTF_CFG, disable read mode on the memory interface
     End Sub
 
-    Private Sub SetupPBSWrites(ByVal aMode As ACCESSMODE)
+    Friend Sub SetupPBSWrites(ByVal aMode As ACCESSMODE)
 #Region "Allow writes to OTP"
         Dim outRWData(0) As Integer
 

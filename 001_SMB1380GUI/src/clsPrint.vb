@@ -12,6 +12,25 @@ Public Class clsPrint
         Friend RegisterBit As String
     End Structure
     ''' <summary>
+    ''' Writes the settings report: a header with part, customer, CSIR and the CSIR registers
+    ''' (intCSIRNum(0) is 0x9F1, intCSIRNum(1) is 0x9F2), then the charger report and, when the ADC
+    ''' form is open, the fuel gauge report. blnPrintEngg gives the engineering copy.
+    ''' </summary>
+    Public Sub PrintFile(ByVal strFileName As String, ByVal strCustomer As String, ByVal strCSIR As String, _
+                         ByVal intCSIRNum() As Integer, ByVal strPartName As String, ByVal blnPrintEngg As Boolean)
+        Using oWrite As System.IO.StreamWriter = System.IO.File.CreateText(strFileName)
+            oWrite.WriteLine("Part: " & strPartName)
+            oWrite.WriteLine("Customer: " & strCustomer)
+            oWrite.WriteLine("CSIR: " & strCSIR)
+            oWrite.WriteLine("MISC_CSIR_7_0 = 0x" & Hex(intCSIRNum(0)).PadLeft(2, "0") & "    MISC_CSIR_15_8 = 0x" & Hex(intCSIRNum(1)).PadLeft(2, "0"))
+            oWrite.WriteLine()
+            PrintFileHelper(oWrite, PrintTextFile("frmCharger", blnPrintEngg), clsRegisterUpdatesCharger.GetRegUpdates().Registers, "Charger Module", blnPrintEngg)
+            If Not IsNothing(clsProjectGlobals.Controller.GetFormInstance("frmADC", False)) Then
+                PrintFileHelper(oWrite, PrintTextFile("frmADC", blnPrintEngg), clsRegisterUpdatesADC.GetRegUpdates().Registers, "Fuel Gauge Module", blnPrintEngg)
+            End If
+        End Using
+    End Sub
+    ''' <summary>
     ''' Writes one module's report: the detail lines from al, then a register summary. The summary
     ''' covers only registers with FTrim = 1. Registers with No_Doc = 1 appear only when
     ''' blnPrintEngg is set, which is the same filter PrintTextFile uses, so both sections cover the

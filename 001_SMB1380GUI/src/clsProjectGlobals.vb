@@ -32,6 +32,19 @@ Public Class clsProjectGlobals
         DONGLE = 0
         TF1P5 = 1
         TF3P0 = 2
+        ' The bench set-ups whose build folders the CSIR paths name; no bus choice selects them.
+        USB_He = 3
+        USB_Rio = 4
+    End Enum
+    ''' <summary>
+    ''' Results of Controller.ImportXML: it returns 0 both when no file is chosen and when no
+    ''' register matched, -1 for a file without a pmic node and -2 for another part.
+    ''' </summary>
+    Public Enum eXmlDumpFailure
+        REG_NOT_FOUND = 0
+        FILE_NOT_SELECTED = 0
+        INVALID_FILE = -1
+        INVALID_PART_NAME = -2
     End Enum
     Public Shared gI2CType As I2CType
     Public Shared gintTFDIOSelect As Integer

@@ -47,7 +47,7 @@ Public Class clsRegisterUpdatesADC
                                     ByVal bytNumOfBits As Byte, _
                                     ByVal bytIndex As Byte)
 
-        If gblnIsModuleFormLoaded And Not gblnRead Then
+        If clsADCGlobals.gblnIsModuleFormLoaded And Not gblnRead Then
             Dim oReg As BadgerRegister = _lstModuleRegisters.Find(Function(breg As BadgerRegister) breg.FullAddress = intRegister)
 
         End If
@@ -212,7 +212,7 @@ Public Class clsRegisterUpdatesADC
                               ByVal bytNumOfBits As Byte, _
                               ByVal bytIndex As Byte)
 
-        If gblnIsModuleFormLoaded And Not gblnRead Then
+        If clsADCGlobals.gblnIsModuleFormLoaded And Not gblnRead Then
             Dim oReg As BadgerRegister = _lstModuleRegisters.Find(Function(breg As BadgerRegister) breg.FullAddress = lngRegister)
 
             oReg.RegisterValue = objBitMan.UpdateValue(oReg.RegisterValue, bytStartingBit, bytNumOfBits, bytIndex)

@@ -454,7 +454,7 @@ Public Class clsRegisterUpdatesCharger
     ''' </summary>
     Public Sub UpdateRegister(ByVal lngRegister As Long, ByVal bytStartingBit As Byte, ByVal bytNumOfBits As Byte, ByVal bytIndex As Byte)
 
-        If gblnIsModuleFormLoaded Then
+        If clsChargerGlobals.gblnIsModuleFormLoaded Then
 
             If Not gblnRead Then
                 Dim objReg As BadgerRegister

@@ -6,6 +6,19 @@ Public Class clsRevIDStartup
 
     Private _frmREVID As frmREVID
 
+    ''' <summary>
+    ''' Register types the REVID grid lists: status registers are read-only, config registers
+    ''' read/write, and the trim registers hold the programmed ID.
+    ''' </summary>
+    Private Enum BadgerType
+        EEPROM = BadgerRegisterType.BadgerRegisterTypes.TRIM
+        RESERVED = BadgerRegisterType.BadgerRegisterTypes.RESERVED
+        WORD_READONLY = BadgerRegisterType.BadgerRegisterTypes.STATUS
+        WORD_READWRITE = BadgerRegisterType.BadgerRegisterTypes.CONFIG
+        BYTE_READONLY = BadgerRegisterType.BadgerRegisterTypes.STATUS
+        BYTE_READWRITE = BadgerRegisterType.BadgerRegisterTypes.CONFIG
+    End Enum
+
 #End Region
 
 #Region "Construction"

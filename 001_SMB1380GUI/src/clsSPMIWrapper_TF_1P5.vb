@@ -30,6 +30,10 @@ Public Class clsSPMIWrapper_TF_1P5
         Return True
     End Function
     ''' <summary>
+    ''' Holds the I2C slave address its callers set and compare; SPMI transfers do not use it.
+    ''' </summary>
+    Public Property SlaveAddress As Integer
+    ''' <summary>
     ''' Applies SLAVEIDMASK and packs slave and peripheral above an empty register byte. Slave 0
     ''' with peripheral &amp;H1A gives ((2 &lt;&lt; 8) Or &amp;H1A) &lt;&lt; 8 = &amp;H21A00. The
     ''' register address is passed to ViLib separately.
@@ -107,7 +111,7 @@ Public Class clsSPMIWrapper_TF_1P5
     ''' before a Sec_Lock_Access = 1 register is written. Values are sent as "0x" text, so &amp;HA5
     ''' becomes "0xA5" and 5 becomes "0x5". Errors are swallowed.
     ''' </summary>
-    Public Sub WriteI2C(ByVal br As BadgerRegister)
+    Public Function WriteI2C(ByVal br As BadgerRegister) As BadgerRegister
         Try
             Dim intDataArray(0) As Integer
             Dim intSlaveId As Integer
@@ -137,7 +141,8 @@ Public Class clsSPMIWrapper_TF_1P5
             ViLib.ViFpga.SpmiSendWriteCmdExtLong(lngSidPid, intRegisterAddress, strHexString)
         Catch ex As Exception
         End Try
-    End Sub
+        Return br
+    End Function
     ''' <summary>
     ''' More than eight values return without writing. Values are joined as text, so {&amp;H12,
     ''' &amp;H5} becomes "0x12,0x5" once the trailing comma is cut off. An empty array leaves an

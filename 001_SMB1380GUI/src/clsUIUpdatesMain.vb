@@ -123,9 +123,9 @@ Public Class clsUIUpdatesMain
         With lblDongleStatus
             .ForeColor = Color.Green
             Select Case gI2CType
-                Case I2CType.ft232
+                Case I2CType.TF1P5
                     .Text = "TF Phase 1.5"
-                Case I2CType.ft2232
+                Case I2CType.TF3P0
                     .Text = "TF Phase 3.0"
                 Case Else
                     .Text = "Dongle Status: Connected"

@@ -65,7 +65,7 @@ Partial Public Class frmADC
 
         ' This is set only here and is not reset when the form is hidden, so it stays True after
         ' the first display.
-        gblnIsModuleFormLoaded = True
+        clsADCGlobals.gblnIsModuleFormLoaded = True
 
     End Sub
 

@@ -61,7 +61,7 @@ Partial Public Class frmADC
     Private Sub txtBatteryTherm_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBatteryThermBeta.ValueChanged, txtBatteryThermR1.ValueChanged, txtBatteryThermRT.ValueChanged
         ' Skipped while the form is loading or a hex file is being read, so values filled in by
         ' code are not pushed back as edits.
-        If gblnIsModuleFormLoaded And Not gblnReadingFromHexFile Then
+        If clsADCGlobals.gblnIsModuleFormLoaded And Not gblnReadingFromHexFile Then
             With clsADCEncoding.GetADCEncoding()
 
                 ' Every positive field is stored on any change, not just the one that fired, and
@@ -69,17 +69,17 @@ Partial Public Class frmADC
                 ' never stored, so the previous constant stays.
                 If Me.txtBatteryThermR1.Value > 0 Then
                     .Battery_Temp_R1 = txtBatteryThermR1.Value
-                    UpdateValuesFromGrid(Me.Name)
+                    Controller.UpdateValuesFromGrid(Me.Name)
                 End If
 
                 If Me.txtBatteryThermRT.Value > 0 Then
                     .Battery_Temp_RT0 = txtBatteryThermRT.Value
-                    UpdateValuesFromGrid(Me.Name)
+                    Controller.UpdateValuesFromGrid(Me.Name)
                 End If
 
                 If Me.txtBatteryThermBeta.Value > 0 Then
                     .Battery_Temp_Beta = txtBatteryThermBeta.Value
-                    UpdateValuesFromGrid(Me.Name)
+                    Controller.UpdateValuesFromGrid(Me.Name)
                 End If
             End With
         End If
@@ -87,22 +87,22 @@ Partial Public Class frmADC
 
 
     Private Sub txtSkinTherm_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSkinThermBeta.ValueChanged, txtSkinThermR1.ValueChanged, txtSkinThermRT.ValueChanged
-        If gblnIsModuleFormLoaded And Not gblnReadingFromHexFile Then
+        If clsADCGlobals.gblnIsModuleFormLoaded And Not gblnReadingFromHexFile Then
             With clsADCEncoding.GetADCEncoding()
 
                 ' Same rules as the battery thermistor: zero is ignored and each positive field
                 ' triggers its own recalculation.
                 If Me.txtSkinThermR1.Value > 0 Then
                     .Skin_Temp_R1 = txtSkinThermR1.Value
-                    UpdateValuesFromGrid(Me.Name)
+                    Controller.UpdateValuesFromGrid(Me.Name)
                 End If
                 If Me.txtSkinThermRT.Value > 0 Then
                     .Skin_Temp_RT0 = txtSkinThermRT.Value
-                    UpdateValuesFromGrid(Me.Name)
+                    Controller.UpdateValuesFromGrid(Me.Name)
                 End If
                 If Me.txtSkinThermBeta.Value > 0 Then
                     .Skin_Temp_Beta = txtSkinThermBeta.Value
-                    UpdateValuesFromGrid(Me.Name)
+                    Controller.UpdateValuesFromGrid(Me.Name)
                 End If
             End With
         End If

@@ -182,7 +182,7 @@ Partial Public Class frmCharger
     Private Sub cmdTMRoute_Click(sender As Object, e As EventArgs) Handles cmdTMRoute.Click
         ' Combo and button events can fire while the form is still being built. Nothing is routed
         ' until the module form has finished loading.
-        If gblnIsModuleFormLoaded Then
+        If clsChargerGlobals.gblnIsModuleFormLoaded Then
             Dim thisTM As clsTestsModes.TM_Struct = CType(cboTMSignalAnalogInput.SelectedValue, clsTestsModes.TM_Struct)
 
             Dim objReadWriteCharger As New clsReadWriteCharger(Me)
@@ -197,7 +197,7 @@ Partial Public Class frmCharger
 
 
     Private Sub cboTMSignalAnalogInput_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles cboTMSignalAnalogInput.SelectedIndexChanged
-        If gblnIsModuleFormLoaded Then
+        If clsChargerGlobals.gblnIsModuleFormLoaded Then
             Dim thisTM As clsTestsModes.TM_Struct = CType(cboTMSignalAnalogInput.SelectedValue, clsTestsModes.TM_Struct)
             ' The button caption shows which DTEST output the selected signal goes to.
             cmdTMRoute.Text = "Route to DTEST" & thisTM.DTESTNum
@@ -205,7 +205,7 @@ Partial Public Class frmCharger
     End Sub
 
     Private Sub cmdTMReadStatus_Click(sender As Object, e As EventArgs) Handles cmdTMReadStatus.Click
-        If gblnIsModuleFormLoaded Then
+        If clsChargerGlobals.gblnIsModuleFormLoaded Then
             Dim tm As clsTestsModes.TM_Struct = CType(cboTMSignalAnalogInput.SelectedValue, clsTestsModes.TM_Struct)
 
             Dim objReadWriteCharger As New clsReadWriteCharger(Me)
@@ -315,7 +315,7 @@ Partial Public Class frmCharger
 
     Private Sub txtSoCLSB_ValueChanged(sender As Object, e As EventArgs) Handles txtSoCLSB.ValueChanged
 
-        If gblnIsModuleFormLoaded And Not gblnRead Then
+        If clsChargerGlobals.gblnIsModuleFormLoaded And Not gblnRead Then
             ' Capping the LSB at 1 keeps the 256 entries within 0 to 100 percent steps. Assigning
             ' Value raises this handler again, so the list is also rebuilt by that nested call.
             If txtSoCLSB.Value > 1 Then txtSoCLSB.Value = 1
@@ -346,7 +346,7 @@ Partial Public Class frmCharger
     Private Sub cboStepChargingCurrentDelta1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboStepChargingCurrentDelta1.SelectedIndexChanged, cboStepChargingCurrentDelta2.SelectedIndexChanged, cboStepChargingCurrentDelta3.SelectedIndexChanged, cboStepChargingCurrentDelta4.SelectedIndexChanged
         ' The totals depend on all four deltas, so a change to any one of them recomputes the
         ' sums. This is skipped during load and register reads.
-        If gblnIsModuleFormLoaded And Not gblnRead Then
+        If clsChargerGlobals.gblnIsModuleFormLoaded And Not gblnRead Then
             Dim objChargerUI As New clsChargerUI(Me)
             objChargerUI.UpdateChargeCurrentSums(False)
         End If

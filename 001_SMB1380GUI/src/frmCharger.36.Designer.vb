@@ -9,10 +9,10 @@ Partial Class frmCharger
         '
         'ovlDCIN_WIPWR_OV_DG
         '
-        Me.ovlDCIN_WIPWR_OV_DG.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlDCIN_WIPWR_OV_DG.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlDCIN_WIPWR_OV_DG.Size = New System.Drawing.Size(10, 10)
         Me.ovlDCIN_WIPWR_OV_DG.StartingBit = 0
-        Me.ovlDCIN_WIPWR_OV_DG.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlDCIN_WIPWR_OV_DG.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlDCIN_WIPWR_OV_DG.TrueColor = System.Drawing.Color.Empty
         '
         'Label178
@@ -74,10 +74,10 @@ Partial Class frmCharger
         Me.ovlWIPWR_STATUS_5.PartModule = Nothing
         Me.ovlWIPWR_STATUS_5.Register = CType(0, Long)
         Me.ovlWIPWR_STATUS_5.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlWIPWR_STATUS_5.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlWIPWR_STATUS_5.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlWIPWR_STATUS_5.Size = New System.Drawing.Size(10, 10)
         Me.ovlWIPWR_STATUS_5.StartingBit = 0
-        Me.ovlWIPWR_STATUS_5.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlWIPWR_STATUS_5.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlWIPWR_STATUS_5.TrueColor = System.Drawing.Color.Empty
         '
         'Label351
@@ -126,10 +126,10 @@ Partial Class frmCharger
         Me.ovlWIPWR_STATUS_7.PartModule = Nothing
         Me.ovlWIPWR_STATUS_7.Register = CType(0, Long)
         Me.ovlWIPWR_STATUS_7.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlWIPWR_STATUS_7.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlWIPWR_STATUS_7.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlWIPWR_STATUS_7.Size = New System.Drawing.Size(10, 10)
         Me.ovlWIPWR_STATUS_7.StartingBit = 0
-        Me.ovlWIPWR_STATUS_7.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlWIPWR_STATUS_7.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlWIPWR_STATUS_7.TrueColor = System.Drawing.Color.Empty
         '
         'Label352
@@ -178,10 +178,10 @@ Partial Class frmCharger
         Me.ovlWIPWR_STATUS_6.PartModule = Nothing
         Me.ovlWIPWR_STATUS_6.Register = CType(0, Long)
         Me.ovlWIPWR_STATUS_6.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlWIPWR_STATUS_6.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlWIPWR_STATUS_6.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlWIPWR_STATUS_6.Size = New System.Drawing.Size(10, 10)
         Me.ovlWIPWR_STATUS_6.StartingBit = 0
-        Me.ovlWIPWR_STATUS_6.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlWIPWR_STATUS_6.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlWIPWR_STATUS_6.TrueColor = System.Drawing.Color.Empty
         '
         'Panel434
@@ -218,10 +218,10 @@ Partial Class frmCharger
         Me.ovlDCIN_5V.PartModule = Nothing
         Me.ovlDCIN_5V.Register = CType(0, Long)
         Me.ovlDCIN_5V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlDCIN_5V.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlDCIN_5V.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlDCIN_5V.Size = New System.Drawing.Size(10, 10)
         Me.ovlDCIN_5V.StartingBit = 0
-        Me.ovlDCIN_5V.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlDCIN_5V.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlDCIN_5V.TrueColor = System.Drawing.Color.Empty
         '
         'Label353
@@ -271,10 +271,10 @@ Partial Class frmCharger
         Me.ovlDCIN_5V_TO_9V.PartModule = Nothing
         Me.ovlDCIN_5V_TO_9V.Register = CType(0, Long)
         Me.ovlDCIN_5V_TO_9V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlDCIN_5V_TO_9V.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlDCIN_5V_TO_9V.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlDCIN_5V_TO_9V.Size = New System.Drawing.Size(10, 10)
         Me.ovlDCIN_5V_TO_9V.StartingBit = 0
-        Me.ovlDCIN_5V_TO_9V.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlDCIN_5V_TO_9V.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlDCIN_5V_TO_9V.TrueColor = System.Drawing.Color.Empty
         '
         'Label354
@@ -324,10 +324,10 @@ Partial Class frmCharger
         Me.ovlDCIN_5V_TO_12V.PartModule = Nothing
         Me.ovlDCIN_5V_TO_12V.Register = CType(0, Long)
         Me.ovlDCIN_5V_TO_12V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlDCIN_5V_TO_12V.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlDCIN_5V_TO_12V.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlDCIN_5V_TO_12V.Size = New System.Drawing.Size(10, 10)
         Me.ovlDCIN_5V_TO_12V.StartingBit = 0
-        Me.ovlDCIN_5V_TO_12V.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlDCIN_5V_TO_12V.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlDCIN_5V_TO_12V.TrueColor = System.Drawing.Color.Empty
         '
         'Label355
@@ -377,10 +377,10 @@ Partial Class frmCharger
         Me.ovlDCIN_9V.PartModule = Nothing
         Me.ovlDCIN_9V.Register = CType(0, Long)
         Me.ovlDCIN_9V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlDCIN_9V.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlDCIN_9V.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlDCIN_9V.Size = New System.Drawing.Size(10, 10)
         Me.ovlDCIN_9V.StartingBit = 0
-        Me.ovlDCIN_9V.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlDCIN_9V.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlDCIN_9V.TrueColor = System.Drawing.Color.Empty
         '
         'Label356
@@ -429,10 +429,10 @@ Partial Class frmCharger
         Me.ovlDCIN_9V_TO_12V.PartModule = Nothing
         Me.ovlDCIN_9V_TO_12V.Register = CType(0, Long)
         Me.ovlDCIN_9V_TO_12V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlDCIN_9V_TO_12V.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlDCIN_9V_TO_12V.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlDCIN_9V_TO_12V.Size = New System.Drawing.Size(10, 10)
         Me.ovlDCIN_9V_TO_12V.StartingBit = 0
-        Me.ovlDCIN_9V_TO_12V.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlDCIN_9V_TO_12V.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlDCIN_9V_TO_12V.TrueColor = System.Drawing.Color.Empty
         '
         'Label357
@@ -494,10 +494,10 @@ Partial Class frmCharger
         Me.ovlDCIN_12V.PartModule = Nothing
         Me.ovlDCIN_12V.Register = CType(0, Long)
         Me.ovlDCIN_12V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlDCIN_12V.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlDCIN_12V.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlDCIN_12V.Size = New System.Drawing.Size(10, 10)
         Me.ovlDCIN_12V.StartingBit = 0
-        Me.ovlDCIN_12V.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlDCIN_12V.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlDCIN_12V.TrueColor = System.Drawing.Color.Empty
         '
         'Label359
@@ -546,10 +546,10 @@ Partial Class frmCharger
         Me.ovlDCIN_INPUT_STATUS_7.PartModule = Nothing
         Me.ovlDCIN_INPUT_STATUS_7.Register = CType(0, Long)
         Me.ovlDCIN_INPUT_STATUS_7.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlDCIN_INPUT_STATUS_7.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlDCIN_INPUT_STATUS_7.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlDCIN_INPUT_STATUS_7.Size = New System.Drawing.Size(10, 10)
         Me.ovlDCIN_INPUT_STATUS_7.StartingBit = 0
-        Me.ovlDCIN_INPUT_STATUS_7.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlDCIN_INPUT_STATUS_7.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlDCIN_INPUT_STATUS_7.TrueColor = System.Drawing.Color.Empty
         '
         'Label360
@@ -598,10 +598,10 @@ Partial Class frmCharger
         Me.ovlDCIN_INPUT_STATUS_6.PartModule = Nothing
         Me.ovlDCIN_INPUT_STATUS_6.Register = CType(0, Long)
         Me.ovlDCIN_INPUT_STATUS_6.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlDCIN_INPUT_STATUS_6.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlDCIN_INPUT_STATUS_6.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlDCIN_INPUT_STATUS_6.Size = New System.Drawing.Size(10, 10)
         Me.ovlDCIN_INPUT_STATUS_6.StartingBit = 0
-        Me.ovlDCIN_INPUT_STATUS_6.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlDCIN_INPUT_STATUS_6.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlDCIN_INPUT_STATUS_6.TrueColor = System.Drawing.Color.Empty
         '
         'Label261
@@ -650,10 +650,10 @@ Partial Class frmCharger
         Me.ovlBOOST_SOFTSTART_DONE.PartModule = Nothing
         Me.ovlBOOST_SOFTSTART_DONE.Register = CType(0, Long)
         Me.ovlBOOST_SOFTSTART_DONE.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlBOOST_SOFTSTART_DONE.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlBOOST_SOFTSTART_DONE.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlBOOST_SOFTSTART_DONE.Size = New System.Drawing.Size(10, 10)
         Me.ovlBOOST_SOFTSTART_DONE.StartingBit = 0
-        Me.ovlBOOST_SOFTSTART_DONE.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlBOOST_SOFTSTART_DONE.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlBOOST_SOFTSTART_DONE.TrueColor = System.Drawing.Color.Empty
         '
         'Label259
@@ -715,10 +715,10 @@ Partial Class frmCharger
         Me.ovlUFP_DFP_MODE1.PartModule = Nothing
         Me.ovlUFP_DFP_MODE1.Register = CType(0, Long)
         Me.ovlUFP_DFP_MODE1.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlUFP_DFP_MODE1.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlUFP_DFP_MODE1.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlUFP_DFP_MODE1.Size = New System.Drawing.Size(10, 10)
         Me.ovlUFP_DFP_MODE1.StartingBit = 0
-        Me.ovlUFP_DFP_MODE1.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlUFP_DFP_MODE1.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlUFP_DFP_MODE1.TrueColor = System.Drawing.Color.Empty
         '
         'Panel352
@@ -754,10 +754,10 @@ Partial Class frmCharger
         Me.ovlEN_MICRO_USB_MODE.PartModule = Nothing
         Me.ovlEN_MICRO_USB_MODE.Register = CType(0, Long)
         Me.ovlEN_MICRO_USB_MODE.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.ovlEN_MICRO_USB_MODE.SettingType = BadgerCommon.clsBadgerMain.SettingType.Configuration
+        Me.ovlEN_MICRO_USB_MODE.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.ovlEN_MICRO_USB_MODE.Size = New System.Drawing.Size(10, 10)
         Me.ovlEN_MICRO_USB_MODE.StartingBit = 0
-        Me.ovlEN_MICRO_USB_MODE.SummitRegisterType = BadgerCommon.clsBadgerMain.SummitRegisterType.Configuration
+        Me.ovlEN_MICRO_USB_MODE.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.ovlEN_MICRO_USB_MODE.TrueColor = System.Drawing.Color.Empty
         '
         'Label257

@@ -40,7 +40,7 @@ Partial Class frmCharger
         Me.ovlAPSD_STATUS_7.Location = New System.Drawing.Point(10, 2)
         Me.ovlAPSD_STATUS_7.Name = "ovlAPSD_STATUS_7"
         Me.ovlAPSD_STATUS_7.NumOfBits = 0
-        Me.ovlAPSD_STATUS_7.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlAPSD_STATUS_7.PartFamilyList = Nothing
         Me.ovlAPSD_STATUS_7.PartModule = Nothing
         Me.ovlAPSD_STATUS_7.Register = CType(0,Long)
         Me.ovlAPSD_STATUS_7.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -80,7 +80,7 @@ Partial Class frmCharger
         Me.ovlUSBIN_5V.Location = New System.Drawing.Point(10, 2)
         Me.ovlUSBIN_5V.Name = "ovlUSBIN_5V"
         Me.ovlUSBIN_5V.NumOfBits = 0
-        Me.ovlUSBIN_5V.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlUSBIN_5V.PartFamilyList = Nothing
         Me.ovlUSBIN_5V.PartModule = Nothing
         Me.ovlUSBIN_5V.Register = CType(0,Long)
         Me.ovlUSBIN_5V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -133,7 +133,7 @@ Partial Class frmCharger
         Me.ovlUSBIN_5V_TO_9V.Location = New System.Drawing.Point(10, 2)
         Me.ovlUSBIN_5V_TO_9V.Name = "ovlUSBIN_5V_TO_9V"
         Me.ovlUSBIN_5V_TO_9V.NumOfBits = 0
-        Me.ovlUSBIN_5V_TO_9V.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlUSBIN_5V_TO_9V.PartFamilyList = Nothing
         Me.ovlUSBIN_5V_TO_9V.PartModule = Nothing
         Me.ovlUSBIN_5V_TO_9V.Register = CType(0,Long)
         Me.ovlUSBIN_5V_TO_9V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -186,7 +186,7 @@ Partial Class frmCharger
         Me.ovlUSBIN_5V_TO_12V.Location = New System.Drawing.Point(10, 2)
         Me.ovlUSBIN_5V_TO_12V.Name = "ovlUSBIN_5V_TO_12V"
         Me.ovlUSBIN_5V_TO_12V.NumOfBits = 0
-        Me.ovlUSBIN_5V_TO_12V.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlUSBIN_5V_TO_12V.PartFamilyList = Nothing
         Me.ovlUSBIN_5V_TO_12V.PartModule = Nothing
         Me.ovlUSBIN_5V_TO_12V.Register = CType(0,Long)
         Me.ovlUSBIN_5V_TO_12V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -239,7 +239,7 @@ Partial Class frmCharger
         Me.ovlUSBIN_9V.Location = New System.Drawing.Point(10, 2)
         Me.ovlUSBIN_9V.Name = "ovlUSBIN_9V"
         Me.ovlUSBIN_9V.NumOfBits = 0
-        Me.ovlUSBIN_9V.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlUSBIN_9V.PartFamilyList = Nothing
         Me.ovlUSBIN_9V.PartModule = Nothing
         Me.ovlUSBIN_9V.Register = CType(0,Long)
         Me.ovlUSBIN_9V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -291,7 +291,7 @@ Partial Class frmCharger
         Me.ovlUSBIN_9V_TO_12V.Location = New System.Drawing.Point(10, 2)
         Me.ovlUSBIN_9V_TO_12V.Name = "ovlUSBIN_9V_TO_12V"
         Me.ovlUSBIN_9V_TO_12V.NumOfBits = 0
-        Me.ovlUSBIN_9V_TO_12V.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlUSBIN_9V_TO_12V.PartFamilyList = Nothing
         Me.ovlUSBIN_9V_TO_12V.PartModule = Nothing
         Me.ovlUSBIN_9V_TO_12V.Register = CType(0,Long)
         Me.ovlUSBIN_9V_TO_12V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -356,7 +356,7 @@ Partial Class frmCharger
         Me.ovlUSBIN_12V.Location = New System.Drawing.Point(10, 2)
         Me.ovlUSBIN_12V.Name = "ovlUSBIN_12V"
         Me.ovlUSBIN_12V.NumOfBits = 0
-        Me.ovlUSBIN_12V.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlUSBIN_12V.PartFamilyList = Nothing
         Me.ovlUSBIN_12V.PartModule = Nothing
         Me.ovlUSBIN_12V.Register = CType(0,Long)
         Me.ovlUSBIN_12V.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -408,7 +408,7 @@ Partial Class frmCharger
         Me.ovlUSBIN_INPUT_STATUS_7.Location = New System.Drawing.Point(10, 2)
         Me.ovlUSBIN_INPUT_STATUS_7.Name = "ovlUSBIN_INPUT_STATUS_7"
         Me.ovlUSBIN_INPUT_STATUS_7.NumOfBits = 0
-        Me.ovlUSBIN_INPUT_STATUS_7.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlUSBIN_INPUT_STATUS_7.PartFamilyList = Nothing
         Me.ovlUSBIN_INPUT_STATUS_7.PartModule = Nothing
         Me.ovlUSBIN_INPUT_STATUS_7.Register = CType(0,Long)
         Me.ovlUSBIN_INPUT_STATUS_7.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -460,7 +460,7 @@ Partial Class frmCharger
         Me.ovlUSBIN_INPUT_STATUS_6.Location = New System.Drawing.Point(10, 2)
         Me.ovlUSBIN_INPUT_STATUS_6.Name = "ovlUSBIN_INPUT_STATUS_6"
         Me.ovlUSBIN_INPUT_STATUS_6.NumOfBits = 0
-        Me.ovlUSBIN_INPUT_STATUS_6.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlUSBIN_INPUT_STATUS_6.PartFamilyList = Nothing
         Me.ovlUSBIN_INPUT_STATUS_6.PartModule = Nothing
         Me.ovlUSBIN_INPUT_STATUS_6.Register = CType(0,Long)
         Me.ovlUSBIN_INPUT_STATUS_6.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -544,7 +544,7 @@ Partial Class frmCharger
         Me.ovlBuckOC.Location = New System.Drawing.Point(10, 2)
         Me.ovlBuckOC.Name = "ovlBuckOC"
         Me.ovlBuckOC.NumOfBits = 0
-        Me.ovlBuckOC.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlBuckOC.PartFamilyList = Nothing
         Me.ovlBuckOC.PartModule = Nothing
         Me.ovlBuckOC.Register = CType(0,Long)
         Me.ovlBuckOC.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -596,7 +596,7 @@ Partial Class frmCharger
         Me.ovlThermRegActive.Location = New System.Drawing.Point(10, 2)
         Me.ovlThermRegActive.Name = "ovlThermRegActive"
         Me.ovlThermRegActive.NumOfBits = 0
-        Me.ovlThermRegActive.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlThermRegActive.PartFamilyList = Nothing
         Me.ovlThermRegActive.PartModule = Nothing
         Me.ovlThermRegActive.Register = CType(0,Long)
         Me.ovlThermRegActive.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -648,7 +648,7 @@ Partial Class frmCharger
         Me.ovlTYPEC_TRYSINK_DETECT_STATUS.Location = New System.Drawing.Point(10, 2)
         Me.ovlTYPEC_TRYSINK_DETECT_STATUS.Name = "ovlTYPEC_TRYSINK_DETECT_STATUS"
         Me.ovlTYPEC_TRYSINK_DETECT_STATUS.NumOfBits = 0
-        Me.ovlTYPEC_TRYSINK_DETECT_STATUS.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlTYPEC_TRYSINK_DETECT_STATUS.PartFamilyList = Nothing
         Me.ovlTYPEC_TRYSINK_DETECT_STATUS.PartModule = Nothing
         Me.ovlTYPEC_TRYSINK_DETECT_STATUS.Register = CType(0,Long)
         Me.ovlTYPEC_TRYSINK_DETECT_STATUS.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -688,7 +688,7 @@ Partial Class frmCharger
         Me.ovlTYPEC_TRYSOURCE_DETECT_STATUS.Location = New System.Drawing.Point(10, 2)
         Me.ovlTYPEC_TRYSOURCE_DETECT_STATUS.Name = "ovlTYPEC_TRYSOURCE_DETECT_STATUS"
         Me.ovlTYPEC_TRYSOURCE_DETECT_STATUS.NumOfBits = 0
-        Me.ovlTYPEC_TRYSOURCE_DETECT_STATUS.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlTYPEC_TRYSOURCE_DETECT_STATUS.PartFamilyList = Nothing
         Me.ovlTYPEC_TRYSOURCE_DETECT_STATUS.PartModule = Nothing
         Me.ovlTYPEC_TRYSOURCE_DETECT_STATUS.Register = CType(0,Long)
         Me.ovlTYPEC_TRYSOURCE_DETECT_STATUS.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]
@@ -741,7 +741,7 @@ Partial Class frmCharger
         Me.ovlTYPEC_NONCOMP_LEGACY_CABLE_STATUS.Location = New System.Drawing.Point(10, 2)
         Me.ovlTYPEC_NONCOMP_LEGACY_CABLE_STATUS.Name = "ovlTYPEC_NONCOMP_LEGACY_CABLE_STATUS"
         Me.ovlTYPEC_NONCOMP_LEGACY_CABLE_STATUS.NumOfBits = 0
-        Me.ovlTYPEC_NONCOMP_LEGACY_CABLE_STATUS.PartFamilyList = CType(Nothing,System.Collections.Generic.List(Of String))
+        Me.ovlTYPEC_NONCOMP_LEGACY_CABLE_STATUS.PartFamilyList = Nothing
         Me.ovlTYPEC_NONCOMP_LEGACY_CABLE_STATUS.PartModule = Nothing
         Me.ovlTYPEC_NONCOMP_LEGACY_CABLE_STATUS.Register = CType(0,Long)
         Me.ovlTYPEC_NONCOMP_LEGACY_CABLE_STATUS.RegisterType = BadgerRegisterType.BadgerRegisterTypes.[STATUS]

@@ -17,10 +17,10 @@ Partial Class frmCharger
         Me.optInhibit2.PartModule = Nothing
         Me.optInhibit2.Register = CType(0, Long)
         Me.optInhibit2.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optInhibit2.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optInhibit2.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optInhibit2.Size = New System.Drawing.Size(32, 17)
         Me.optInhibit2.StartingBit = 0
-        Me.optInhibit2.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optInhibit2.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optInhibit2.TabIndex = 1
         Me.optInhibit2.TabStop = True
         Me.optInhibit2.Tag = "300"
@@ -40,10 +40,10 @@ Partial Class frmCharger
         Me.optInhibit1.PartModule = Nothing
         Me.optInhibit1.Register = CType(0, Long)
         Me.optInhibit1.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optInhibit1.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optInhibit1.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optInhibit1.Size = New System.Drawing.Size(32, 17)
         Me.optInhibit1.StartingBit = 0
-        Me.optInhibit1.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optInhibit1.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optInhibit1.TabIndex = 0
         Me.optInhibit1.TabStop = True
         Me.optInhibit1.Tag = "200"
@@ -65,10 +65,10 @@ Partial Class frmCharger
         Me.cboPreChargeCurrent.PartModule = Nothing
         Me.cboPreChargeCurrent.Register = CType(0, Long)
         Me.cboPreChargeCurrent.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.cboPreChargeCurrent.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.cboPreChargeCurrent.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.cboPreChargeCurrent.Size = New System.Drawing.Size(77, 21)
         Me.cboPreChargeCurrent.StartingBit = 0
-        Me.cboPreChargeCurrent.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.cboPreChargeCurrent.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.cboPreChargeCurrent.TabIndex = 221
         '
         'lblPreChargeCurrent
@@ -106,10 +106,10 @@ Partial Class frmCharger
         Me.pnlAFVC.Register = CType(0, Long)
         Me.pnlAFVC.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
         Me.pnlAFVC.SettingIndex = 0
-        Me.pnlAFVC.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.pnlAFVC.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.pnlAFVC.Size = New System.Drawing.Size(404, 96)
         Me.pnlAFVC.StartingBit = 0
-        Me.pnlAFVC.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.pnlAFVC.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.pnlAFVC.TabIndex = 206
         '
         'optAFVC4
@@ -125,10 +125,10 @@ Partial Class frmCharger
         Me.optAFVC4.PartModule = Nothing
         Me.optAFVC4.Register = CType(0, Long)
         Me.optAFVC4.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optAFVC4.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optAFVC4.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optAFVC4.Size = New System.Drawing.Size(32, 17)
         Me.optAFVC4.StartingBit = 0
-        Me.optAFVC4.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optAFVC4.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optAFVC4.TabIndex = 15
         Me.optAFVC4.TabStop = True
         Me.optAFVC4.Tag = "100"
@@ -148,10 +148,10 @@ Partial Class frmCharger
         Me.optAFVC7.PartModule = Nothing
         Me.optAFVC7.Register = CType(0, Long)
         Me.optAFVC7.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optAFVC7.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optAFVC7.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optAFVC7.Size = New System.Drawing.Size(32, 17)
         Me.optAFVC7.StartingBit = 0
-        Me.optAFVC7.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optAFVC7.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optAFVC7.TabIndex = 14
         Me.optAFVC7.TabStop = True
         Me.optAFVC7.Tag = "400"
@@ -171,10 +171,10 @@ Partial Class frmCharger
         Me.optAFVC6.PartModule = Nothing
         Me.optAFVC6.Register = CType(0, Long)
         Me.optAFVC6.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optAFVC6.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optAFVC6.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optAFVC6.Size = New System.Drawing.Size(32, 17)
         Me.optAFVC6.StartingBit = 0
-        Me.optAFVC6.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optAFVC6.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optAFVC6.TabIndex = 13
         Me.optAFVC6.TabStop = True
         Me.optAFVC6.Tag = "300"
@@ -194,10 +194,10 @@ Partial Class frmCharger
         Me.optAFVC5.PartModule = Nothing
         Me.optAFVC5.Register = CType(0, Long)
         Me.optAFVC5.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optAFVC5.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optAFVC5.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optAFVC5.Size = New System.Drawing.Size(32, 17)
         Me.optAFVC5.StartingBit = 0
-        Me.optAFVC5.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optAFVC5.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optAFVC5.TabIndex = 12
         Me.optAFVC5.TabStop = True
         Me.optAFVC5.Tag = "200"
@@ -219,10 +219,10 @@ Partial Class frmCharger
         Me.chkTaperModeDisablesAFVC.PartModule = Nothing
         Me.chkTaperModeDisablesAFVC.Register = CType(0, Long)
         Me.chkTaperModeDisablesAFVC.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.chkTaperModeDisablesAFVC.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.chkTaperModeDisablesAFVC.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.chkTaperModeDisablesAFVC.Size = New System.Drawing.Size(189, 17)
         Me.chkTaperModeDisablesAFVC.StartingBit = 0
-        Me.chkTaperModeDisablesAFVC.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.chkTaperModeDisablesAFVC.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.chkTaperModeDisablesAFVC.TabIndex = 181
         Me.chkTaperModeDisablesAFVC.Text = "Disable AFVC In Taper Mode"
         Me.chkTaperModeDisablesAFVC.UseVisualStyleBackColor = True
@@ -240,10 +240,10 @@ Partial Class frmCharger
         Me.optAFVC0.PartModule = Nothing
         Me.optAFVC0.Register = CType(0, Long)
         Me.optAFVC0.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optAFVC0.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optAFVC0.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optAFVC0.Size = New System.Drawing.Size(32, 17)
         Me.optAFVC0.StartingBit = 0
-        Me.optAFVC0.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optAFVC0.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optAFVC0.TabIndex = 11
         Me.optAFVC0.TabStop = True
         Me.optAFVC0.Tag = "100"
@@ -263,10 +263,10 @@ Partial Class frmCharger
         Me.optAFVC3.PartModule = Nothing
         Me.optAFVC3.Register = CType(0, Long)
         Me.optAFVC3.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optAFVC3.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optAFVC3.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optAFVC3.Size = New System.Drawing.Size(32, 17)
         Me.optAFVC3.StartingBit = 0
-        Me.optAFVC3.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optAFVC3.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optAFVC3.TabIndex = 2
         Me.optAFVC3.TabStop = True
         Me.optAFVC3.Tag = "400"
@@ -299,10 +299,10 @@ Partial Class frmCharger
         Me.optAFVC2.PartModule = Nothing
         Me.optAFVC2.Register = CType(0, Long)
         Me.optAFVC2.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optAFVC2.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optAFVC2.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optAFVC2.Size = New System.Drawing.Size(32, 17)
         Me.optAFVC2.StartingBit = 0
-        Me.optAFVC2.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optAFVC2.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optAFVC2.TabIndex = 1
         Me.optAFVC2.TabStop = True
         Me.optAFVC2.Tag = "300"
@@ -322,10 +322,10 @@ Partial Class frmCharger
         Me.optAFVC1.PartModule = Nothing
         Me.optAFVC1.Register = CType(0, Long)
         Me.optAFVC1.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optAFVC1.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optAFVC1.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optAFVC1.Size = New System.Drawing.Size(32, 17)
         Me.optAFVC1.StartingBit = 0
-        Me.optAFVC1.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optAFVC1.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optAFVC1.TabIndex = 0
         Me.optAFVC1.TabStop = True
         Me.optAFVC1.Tag = "200"
@@ -351,10 +351,10 @@ Partial Class frmCharger
         Me.pnlMinVSYS.Register = CType(0, Long)
         Me.pnlMinVSYS.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
         Me.pnlMinVSYS.SettingIndex = 0
-        Me.pnlMinVSYS.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.pnlMinVSYS.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.pnlMinVSYS.Size = New System.Drawing.Size(403, 56)
         Me.pnlMinVSYS.StartingBit = 0
-        Me.pnlMinVSYS.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.pnlMinVSYS.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.pnlMinVSYS.TabIndex = 199
         '
         'optMinVSYS0
@@ -370,10 +370,10 @@ Partial Class frmCharger
         Me.optMinVSYS0.PartModule = Nothing
         Me.optMinVSYS0.Register = CType(0, Long)
         Me.optMinVSYS0.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optMinVSYS0.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optMinVSYS0.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optMinVSYS0.Size = New System.Drawing.Size(32, 17)
         Me.optMinVSYS0.StartingBit = 0
-        Me.optMinVSYS0.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optMinVSYS0.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optMinVSYS0.TabIndex = 11
         Me.optMinVSYS0.TabStop = True
         Me.optMinVSYS0.Tag = "100"
@@ -393,10 +393,10 @@ Partial Class frmCharger
         Me.optMinVSYS3.PartModule = Nothing
         Me.optMinVSYS3.Register = CType(0, Long)
         Me.optMinVSYS3.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optMinVSYS3.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optMinVSYS3.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optMinVSYS3.Size = New System.Drawing.Size(32, 17)
         Me.optMinVSYS3.StartingBit = 0
-        Me.optMinVSYS3.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optMinVSYS3.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optMinVSYS3.TabIndex = 2
         Me.optMinVSYS3.TabStop = True
         Me.optMinVSYS3.Tag = "400"
@@ -429,10 +429,10 @@ Partial Class frmCharger
         Me.optMinVSYS2.PartModule = Nothing
         Me.optMinVSYS2.Register = CType(0, Long)
         Me.optMinVSYS2.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optMinVSYS2.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optMinVSYS2.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optMinVSYS2.Size = New System.Drawing.Size(32, 17)
         Me.optMinVSYS2.StartingBit = 0
-        Me.optMinVSYS2.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optMinVSYS2.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optMinVSYS2.TabIndex = 1
         Me.optMinVSYS2.TabStop = True
         Me.optMinVSYS2.Tag = "300"
@@ -452,10 +452,10 @@ Partial Class frmCharger
         Me.optMinVSYS1.PartModule = Nothing
         Me.optMinVSYS1.Register = CType(0, Long)
         Me.optMinVSYS1.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optMinVSYS1.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optMinVSYS1.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optMinVSYS1.Size = New System.Drawing.Size(32, 17)
         Me.optMinVSYS1.StartingBit = 0
-        Me.optMinVSYS1.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optMinVSYS1.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optMinVSYS1.TabIndex = 0
         Me.optMinVSYS1.TabStop = True
         Me.optMinVSYS1.Tag = "200"
@@ -490,10 +490,10 @@ Partial Class frmCharger
         Me.chkCurrentTerminationEnabled.PartModule = Nothing
         Me.chkCurrentTerminationEnabled.Register = CType(0, Long)
         Me.chkCurrentTerminationEnabled.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.chkCurrentTerminationEnabled.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.chkCurrentTerminationEnabled.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.chkCurrentTerminationEnabled.Size = New System.Drawing.Size(271, 17)
         Me.chkCurrentTerminationEnabled.StartingBit = 0
-        Me.chkCurrentTerminationEnabled.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.chkCurrentTerminationEnabled.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.chkCurrentTerminationEnabled.TabIndex = 186
         Me.chkCurrentTerminationEnabled.Text = "Current Temination Ends A Charging Cycle"
         Me.chkCurrentTerminationEnabled.UseVisualStyleBackColor = True
@@ -532,10 +532,10 @@ Partial Class frmCharger
         Me.pnlTerminationCurrent.Register = CType(0, Long)
         Me.pnlTerminationCurrent.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
         Me.pnlTerminationCurrent.SettingIndex = 0
-        Me.pnlTerminationCurrent.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.pnlTerminationCurrent.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.pnlTerminationCurrent.Size = New System.Drawing.Size(396, 70)
         Me.pnlTerminationCurrent.StartingBit = 0
-        Me.pnlTerminationCurrent.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.pnlTerminationCurrent.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.pnlTerminationCurrent.TabIndex = 159
         '
         'optTerminationCurrent4
@@ -551,10 +551,10 @@ Partial Class frmCharger
         Me.optTerminationCurrent4.PartModule = Nothing
         Me.optTerminationCurrent4.Register = CType(0, Long)
         Me.optTerminationCurrent4.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optTerminationCurrent4.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optTerminationCurrent4.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optTerminationCurrent4.Size = New System.Drawing.Size(32, 17)
         Me.optTerminationCurrent4.StartingBit = 0
-        Me.optTerminationCurrent4.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optTerminationCurrent4.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optTerminationCurrent4.TabIndex = 15
         Me.optTerminationCurrent4.TabStop = True
         Me.optTerminationCurrent4.Tag = "100"
@@ -574,10 +574,10 @@ Partial Class frmCharger
         Me.optTerminationCurrent7.PartModule = Nothing
         Me.optTerminationCurrent7.Register = CType(0, Long)
         Me.optTerminationCurrent7.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optTerminationCurrent7.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optTerminationCurrent7.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optTerminationCurrent7.Size = New System.Drawing.Size(32, 17)
         Me.optTerminationCurrent7.StartingBit = 0
-        Me.optTerminationCurrent7.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optTerminationCurrent7.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optTerminationCurrent7.TabIndex = 14
         Me.optTerminationCurrent7.TabStop = True
         Me.optTerminationCurrent7.Tag = "400"
@@ -597,10 +597,10 @@ Partial Class frmCharger
         Me.optTerminationCurrent6.PartModule = Nothing
         Me.optTerminationCurrent6.Register = CType(0, Long)
         Me.optTerminationCurrent6.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optTerminationCurrent6.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optTerminationCurrent6.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optTerminationCurrent6.Size = New System.Drawing.Size(32, 17)
         Me.optTerminationCurrent6.StartingBit = 0
-        Me.optTerminationCurrent6.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optTerminationCurrent6.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optTerminationCurrent6.TabIndex = 13
         Me.optTerminationCurrent6.TabStop = True
         Me.optTerminationCurrent6.Tag = "300"
@@ -620,10 +620,10 @@ Partial Class frmCharger
         Me.optTerminationCurrent5.PartModule = Nothing
         Me.optTerminationCurrent5.Register = CType(0, Long)
         Me.optTerminationCurrent5.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optTerminationCurrent5.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optTerminationCurrent5.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optTerminationCurrent5.Size = New System.Drawing.Size(32, 17)
         Me.optTerminationCurrent5.StartingBit = 0
-        Me.optTerminationCurrent5.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optTerminationCurrent5.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optTerminationCurrent5.TabIndex = 12
         Me.optTerminationCurrent5.TabStop = True
         Me.optTerminationCurrent5.Tag = "200"
@@ -643,10 +643,10 @@ Partial Class frmCharger
         Me.optTerminationCurrent0.PartModule = Nothing
         Me.optTerminationCurrent0.Register = CType(0, Long)
         Me.optTerminationCurrent0.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optTerminationCurrent0.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optTerminationCurrent0.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optTerminationCurrent0.Size = New System.Drawing.Size(32, 17)
         Me.optTerminationCurrent0.StartingBit = 0
-        Me.optTerminationCurrent0.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optTerminationCurrent0.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optTerminationCurrent0.TabIndex = 11
         Me.optTerminationCurrent0.TabStop = True
         Me.optTerminationCurrent0.Tag = "100"
@@ -666,10 +666,10 @@ Partial Class frmCharger
         Me.optTerminationCurrent3.PartModule = Nothing
         Me.optTerminationCurrent3.Register = CType(0, Long)
         Me.optTerminationCurrent3.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optTerminationCurrent3.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optTerminationCurrent3.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optTerminationCurrent3.Size = New System.Drawing.Size(32, 17)
         Me.optTerminationCurrent3.StartingBit = 0
-        Me.optTerminationCurrent3.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optTerminationCurrent3.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optTerminationCurrent3.TabIndex = 2
         Me.optTerminationCurrent3.TabStop = True
         Me.optTerminationCurrent3.Tag = "400"
@@ -702,10 +702,10 @@ Partial Class frmCharger
         Me.optTerminationCurrent2.PartModule = Nothing
         Me.optTerminationCurrent2.Register = CType(0, Long)
         Me.optTerminationCurrent2.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optTerminationCurrent2.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optTerminationCurrent2.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optTerminationCurrent2.Size = New System.Drawing.Size(32, 17)
         Me.optTerminationCurrent2.StartingBit = 0
-        Me.optTerminationCurrent2.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optTerminationCurrent2.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optTerminationCurrent2.TabIndex = 1
         Me.optTerminationCurrent2.TabStop = True
         Me.optTerminationCurrent2.Tag = "300"
@@ -725,10 +725,10 @@ Partial Class frmCharger
         Me.optTerminationCurrent1.PartModule = Nothing
         Me.optTerminationCurrent1.Register = CType(0, Long)
         Me.optTerminationCurrent1.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optTerminationCurrent1.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optTerminationCurrent1.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optTerminationCurrent1.Size = New System.Drawing.Size(32, 17)
         Me.optTerminationCurrent1.StartingBit = 0
-        Me.optTerminationCurrent1.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optTerminationCurrent1.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optTerminationCurrent1.TabIndex = 0
         Me.optTerminationCurrent1.TabStop = True
         Me.optTerminationCurrent1.Tag = "200"
@@ -786,10 +786,10 @@ Partial Class frmCharger
         Me.chkAutoRechargeEnabled.PartModule = Nothing
         Me.chkAutoRechargeEnabled.Register = CType(0, Long)
         Me.chkAutoRechargeEnabled.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.chkAutoRechargeEnabled.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.chkAutoRechargeEnabled.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.chkAutoRechargeEnabled.Size = New System.Drawing.Size(190, 17)
         Me.chkAutoRechargeEnabled.StartingBit = 0
-        Me.chkAutoRechargeEnabled.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.chkAutoRechargeEnabled.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.chkAutoRechargeEnabled.TabIndex = 186
         Me.chkAutoRechargeEnabled.Text = "Automatic Recharge Enabled"
         Me.chkAutoRechargeEnabled.UseVisualStyleBackColor = True
@@ -812,10 +812,10 @@ Partial Class frmCharger
         Me.pnlRechargeThreshold.Register = CType(0, Long)
         Me.pnlRechargeThreshold.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
         Me.pnlRechargeThreshold.SettingIndex = 0
-        Me.pnlRechargeThreshold.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.pnlRechargeThreshold.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.pnlRechargeThreshold.Size = New System.Drawing.Size(337, 72)
         Me.pnlRechargeThreshold.StartingBit = 0
-        Me.pnlRechargeThreshold.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.pnlRechargeThreshold.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.pnlRechargeThreshold.TabIndex = 163
         '
         'optRechargeThreshold2
@@ -831,10 +831,10 @@ Partial Class frmCharger
         Me.optRechargeThreshold2.PartModule = Nothing
         Me.optRechargeThreshold2.Register = CType(0, Long)
         Me.optRechargeThreshold2.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optRechargeThreshold2.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optRechargeThreshold2.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optRechargeThreshold2.Size = New System.Drawing.Size(32, 17)
         Me.optRechargeThreshold2.StartingBit = 0
-        Me.optRechargeThreshold2.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optRechargeThreshold2.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optRechargeThreshold2.TabIndex = 13
         Me.optRechargeThreshold2.TabStop = True
         Me.optRechargeThreshold2.Tag = "100"
@@ -854,10 +854,10 @@ Partial Class frmCharger
         Me.optRechargeThreshold3.PartModule = Nothing
         Me.optRechargeThreshold3.Register = CType(0, Long)
         Me.optRechargeThreshold3.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optRechargeThreshold3.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optRechargeThreshold3.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optRechargeThreshold3.Size = New System.Drawing.Size(32, 17)
         Me.optRechargeThreshold3.StartingBit = 0
-        Me.optRechargeThreshold3.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optRechargeThreshold3.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optRechargeThreshold3.TabIndex = 12
         Me.optRechargeThreshold3.TabStop = True
         Me.optRechargeThreshold3.Tag = "200"
@@ -877,10 +877,10 @@ Partial Class frmCharger
         Me.optRechargeThreshold0.PartModule = Nothing
         Me.optRechargeThreshold0.Register = CType(0, Long)
         Me.optRechargeThreshold0.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optRechargeThreshold0.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optRechargeThreshold0.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optRechargeThreshold0.Size = New System.Drawing.Size(32, 17)
         Me.optRechargeThreshold0.StartingBit = 0
-        Me.optRechargeThreshold0.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optRechargeThreshold0.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optRechargeThreshold0.TabIndex = 11
         Me.optRechargeThreshold0.TabStop = True
         Me.optRechargeThreshold0.Tag = "100"
@@ -913,10 +913,10 @@ Partial Class frmCharger
         Me.optRechargeThreshold1.PartModule = Nothing
         Me.optRechargeThreshold1.Register = CType(0, Long)
         Me.optRechargeThreshold1.RegisterType = BadgerRegisterType.BadgerRegisterTypes.STATUS
-        Me.optRechargeThreshold1.SettingType = BadgerModel.clsBadgerMain.SettingType.Configuration
+        Me.optRechargeThreshold1.SettingType = SMB1380GUI.clsBadgerMain.SettingType.Configuration
         Me.optRechargeThreshold1.Size = New System.Drawing.Size(32, 17)
         Me.optRechargeThreshold1.StartingBit = 0
-        Me.optRechargeThreshold1.SummitRegisterType = BadgerModel.clsBadgerMain.SummitRegisterType.Configuration
+        Me.optRechargeThreshold1.SummitRegisterType = SMB1380GUI.clsBadgerMain.SummitRegisterType.Configuration
         Me.optRechargeThreshold1.TabIndex = 0
         Me.optRechargeThreshold1.TabStop = True
         Me.optRechargeThreshold1.Tag = "200"

@@ -63,6 +63,8 @@ Partial Public Class frmCharger
     Friend WithEvents optBATOCP_TH4 As BadgerControls.BadgerRadioButton
     Friend WithEvents optBATOCP_TH1 As BadgerControls.BadgerRadioButton
 
+    Private strChecksum As String
+
     Public Property GUICheckSum() As String
         Get
             Return strChecksum
@@ -118,7 +120,7 @@ Partial Public Class frmCharger
 
         '' this flag is set to true at the end of load
         '' to prevent other stuff in control events from running prematurely
-        gblnIsModuleFormLoaded = True
+        clsChargerGlobals.gblnIsModuleFormLoaded = True
 
         Call Controller.UpdatePartRevision()
 
@@ -155,15 +157,15 @@ Partial Public Class frmCharger
     Private Sub optFormat_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optFormatHex.CheckedChanged, optFormatDec.CheckedChanged, optFormatBin.CheckedChanged
 
         If optFormatBin.Checked Then
-            Call Controller.ShowGridData(clsEnums.enmFormatCodes.BIN, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
+            Call Controller.ShowGridData(BadgerControls.BaseIndex.BINARY, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
         End If
 
         If optFormatHex.Checked Then
-            Call Controller.ShowGridData(clsEnums.enmFormatCodes.HEX, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
+            Call Controller.ShowGridData(BadgerControls.BaseIndex.HEXADECIMAL, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
         End If
 
         If optFormatDec.Checked Then
-            Call Controller.ShowGridData(clsEnums.enmFormatCodes.DEC, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
+            Call Controller.ShowGridData(BadgerControls.BaseIndex.DECIMAL, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
         End If
 
     End Sub
@@ -187,7 +189,7 @@ Partial Public Class frmCharger
     Private Sub txtVinChart_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVinChart.ValueChanged
         ' Skips replotting until the form has finished loading and while gblnRead is set, so
         ' intermediate values do not each trigger a plot.
-        If gblnIsModuleFormLoaded And (gblnRead = False) Then
+        If clsChargerGlobals.gblnIsModuleFormLoaded And (gblnRead = False) Then
             Call Controller.PlotChart()
         End If
     End Sub

@@ -19,7 +19,7 @@ Public Class frmREVID
     End Sub
 
     Private Sub ShowPartName()
-        lblHover.Text = "Module: " & strModuleName
+        lblHover.Text = "Module: " & clsREVIDGlobals.strModuleName
     End Sub
 
     Private Sub frmModule_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -70,7 +70,7 @@ Public Class frmREVID
         ' Starts the register grid scrolled to its first row.
         Me.grdRegisters.FirstDisplayedScrollingRowIndex = 0
 
-        gblnIsModuleFormLoaded = True
+        clsREVIDGlobals.gblnIsModuleFormLoaded = True
     End Sub
 
     Private Sub grdRegisters_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdRegisters.CellEnter

@@ -115,6 +115,9 @@ Public Class BadgerCheckBox
     End Property
 
     <System.ComponentModel.Category("Badger Specific Settings")> _
+    Public Property SetValueOnPopulate As Boolean
+
+    <System.ComponentModel.Category("Badger Specific Settings")> _
     Public Property HiddenInGUI As Boolean Implements clsBadgerIF.IBadgerControlProperties.HiddenInGUI
         Get
             Return _blnHiddenInGUI

@@ -207,7 +207,7 @@ Namespace BadgerControls
         ''' </summary>
         Protected Overrides Sub OnMouseMove(e As System.Windows.Forms.MouseEventArgs)
             MyBase.OnMouseMove(e)
-            Dim clsTemp As New BadgerControls.clsBadgerControls
+            Dim clsTemp As New clsBadgerControls
             clsTemp.ControlMouseMove(RegisterBitDesc(), Me.FindForm.Name)
         End Sub
 

@@ -76,7 +76,7 @@ Namespace BadgerControls
                 ' dropped. _NumOfRegs takes the register count that the encoding returns for the
                 ' type.
                 If value <> clsADCEncoding.DataType.NONE Then
-                    If clsChargerGlobals.gblnAutoGenStarted = False Then
+                    If clsADCGlobals.gblnAutoGenStarted = False Then
                         Exit Property
                     End If
                     _DataType = value
@@ -274,7 +274,7 @@ Namespace BadgerControls
 
         Protected Overrides Sub OnMouseMove(ByVal e As System.Windows.Forms.MouseEventArgs)
             MyBase.OnMouseMove(e)
-            Dim clsTemp As New BadgerControls.clsBadgerControls
+            Dim clsTemp As New clsBadgerControls
             clsTemp.ControlMouseMove(RegisterBitDesc(), Me.FindForm.Name)
         End Sub
 

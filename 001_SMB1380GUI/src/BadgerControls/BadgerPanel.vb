@@ -141,7 +141,7 @@ Namespace BadgerControls
         ''' </summary>
         Protected Overrides Sub OnMouseMove(ByVal e As System.Windows.Forms.MouseEventArgs)
             MyBase.OnMouseMove(e)
-            Dim clsTemp As New BadgerControls.clsBadgerControls
+            Dim clsTemp As New clsBadgerControls
             clsTemp.ControlMouseMove(RegisterBitDesc(), Me.FindForm.Name)
         End Sub
 

@@ -113,6 +113,9 @@ Public Class BadgerTrackBar
     End Property
 
     <System.ComponentModel.Category("Badger Specific Settings")> _
+    Public Property FactoryDefault() As Long
+
+    <System.ComponentModel.Category("Badger Specific Settings")> _
     Public Property HiddenInGUI() As Boolean Implements IBadgerControlProperties.HiddenInGUI
         Get
             Return _blnHiddenInGUI
