@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
-# Builds the dongle stand-in, SPMIDongle, the PowerPacks stand-in and the tests, then runs the
-# tests under Mono with xunit's console runner inside xvfb-run.
+# Builds the dongle stand-in and, through the test project, SPMIDongle, SMB1380GUI and the other
+# stand-ins, then runs the tests under Mono with xunit's console runner inside xvfb-run.
 set -euo pipefail
 cd "$(dirname "$0")"
 make -C stubs/dongle
