@@ -17,9 +17,9 @@ Public Class frmUserSettings
 
         ' Both speeds are stored separately; the box shows only the one for the chosen I2C type.
         If gblnI2CHW Then
-            txtI2CSpeed.Text = CStr(gintI2CSpeedHW)
+            txtI2CSpeed.Value = gintI2CSpeedHW
         Else
-            txtI2CSpeed.Text = CStr(gintI2CSpeed)
+            txtI2CSpeed.Value = gintI2CSpeed
         End If
 
         gintI2CLevel = CType(GetSetting(Controller.GetApplicationProductName(), "UserSettings", "I2CLevel", CStr(2)), Integer)
@@ -136,9 +136,9 @@ Public Class frmUserSettings
     Private Sub I2C_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optI2CSW.CheckedChanged, optI2CHW.CheckedChanged
 
         If optI2CHW.Checked Then
-            txtI2CSpeed.Text = CStr(gintI2CSpeedHW)
+            txtI2CSpeed.Value = gintI2CSpeedHW
         Else
-            txtI2CSpeed.Text = CStr(gintI2CSpeed)
+            txtI2CSpeed.Value = gintI2CSpeed
         End If
     End Sub
 
