@@ -32,6 +32,8 @@ Public Module TestSupport
         _uiControl.Invoke(New MethodInvoker(Sub()
                                                 Try
                                                     body()
+                                                    ' Lets pending repaints finish before the next test.
+                                                    Application.DoEvents()
                                                 Catch ex As Exception
                                                     err = ex
                                                 End Try
@@ -66,6 +68,19 @@ Public Module TestSupport
         End If
         Return f
     End Function
+
+    ''' <summary>
+    ''' Engineering mode on, as Controller.SambaMode leaves it when LoginForm1 accepts the password
+    ''' (the flag, the engineering buttons, the module forms closed), or off again.
+    ''' </summary>
+    Public Sub EngineeringMode(ByVal blnOn As Boolean)
+        Dim f As frmMain = MainForm()
+        gblnSambaMode = blnOn
+        For Each c As Control In New Control() {f.cmdVerifyCSIR, f.cmdWriteCSIR, f.cmdLoadConfigFile, f.cmdGP, f.cmdRevID}
+            c.Visible = blnOn
+        Next
+        AnswerDialogs(DialogResult.Yes, Sub() Controller.CloseModuleForms())
+    End Sub
 
     ''' <summary>
     ''' Runs action and answers every modal message box it opens with result. Returns the texts

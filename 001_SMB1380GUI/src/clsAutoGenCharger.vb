@@ -11699,38 +11699,6 @@ Partial Public Class clsAutoGenCharger
             .chkDisableAZPWM.HiddenInGUI = False
             .chkDisableAZPWM.PartModule = "smb2chg_misc"
 
-            ' commands whose registers (0x1645, 0x1646) are not in clsChargerRegisters
-
-            .chkCommandRBIAS1Enable.Text = "Command RBIAS1Enable"
-            .chkCommandRBIAS1Enable.InversePolarity = False
-            .chkCommandRBIAS1Enable.Register = &H1645
-            .chkCommandRBIAS1Enable.StartingBit = 0
-            .chkCommandRBIAS1Enable.NumOfBits = 1
-            .chkCommandRBIAS1Enable.SummitRegisterType = clsBadgerMain.SummitRegisterType.Command
-            .chkCommandRBIAS1Enable.PartFamilyList = "SMB1380"
-            .chkCommandRBIAS1Enable.HiddenInGUI = False
-            .chkCommandRBIAS1Enable.PartModule = "smb2chg_misc"
-
-            .chkCommandRBIAS2Enable.Text = "Command RBIAS2Enable"
-            .chkCommandRBIAS2Enable.InversePolarity = False
-            .chkCommandRBIAS2Enable.Register = &H1645
-            .chkCommandRBIAS2Enable.StartingBit = 1
-            .chkCommandRBIAS2Enable.NumOfBits = 1
-            .chkCommandRBIAS2Enable.SummitRegisterType = clsBadgerMain.SummitRegisterType.Command
-            .chkCommandRBIAS2Enable.PartFamilyList = "SMB1380"
-            .chkCommandRBIAS2Enable.HiddenInGUI = False
-            .chkCommandRBIAS2Enable.PartModule = "smb2chg_misc"
-
-            .chkCommandDualPhase.Text = "Command Dual Phase"
-            .chkCommandDualPhase.InversePolarity = False
-            .chkCommandDualPhase.Register = &H1646
-            .chkCommandDualPhase.StartingBit = 0
-            .chkCommandDualPhase.NumOfBits = 1
-            .chkCommandDualPhase.SummitRegisterType = clsBadgerMain.SummitRegisterType.Command
-            .chkCommandDualPhase.PartFamilyList = "SMB1380"
-            .chkCommandDualPhase.HiddenInGUI = False
-            .chkCommandDualPhase.PartModule = "smb2chg_misc"
-
         End With
 
     End Sub

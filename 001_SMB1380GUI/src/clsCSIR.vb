@@ -56,13 +56,14 @@ Public Class clsCSIR
     End Function
 
     ''' <summary>
-    ''' Mode 0 asks for a CSIR file and mode 3 takes strFileName; both load its settings into the
-    ''' shared charger and ADC registers and forms, and its name and CSIR registers into
-    ''' frmCreateVerifyCSIR. Mode 1 asks for a CSIR file and writes its registers to the part.
+    ''' Mode 0 asks for a CSIR file (unless strFileName names one) and mode 3 takes strFileName; both
+    ''' load its settings into the shared charger and ADC registers and forms, and its name and CSIR
+    ''' registers into frmCreateVerifyCSIR. Mode 1 asks for a CSIR file in the same way and writes
+    ''' its registers to the part.
     ''' Returns 0, -1 when no file is chosen, -2 when the file cannot be read.
     ''' </summary>
     Public Function LoadCSIRFile(ByVal intMode As Integer, ByVal strFileName As String) As Integer
-        If intMode = 0 Or intMode = 1 Then
+        If (intMode = 0 Or intMode = 1) And strFileName.Length = 0 Then
             With frmMain.OpenFileDialog1
                 .FileName = ""
                 .Filter = "Text files (*.txt)|*.txt|All files|*.*"

@@ -413,7 +413,9 @@ Public Class clsController
         End Select
     End Sub
     Sub TextBoxLostFocus(ByVal sender As Object)
-        Select Case sender.findform.name.toupper
+        ' Mono takes the editing box out of the grid before its LostFocus, so the form is found
+        ' through the grid it edits.
+        Select Case sender.EditingControlDataGridView.findform.name.toupper
             Case "frmCharger".ToUpper()
                 Dim lstBadgerRegisters As List(Of BadgerRegister) = objRegUpdatesCharger.Registers
                 TextBoxLostFocusHelper(sender, _frmCharger.grdRegisters, lstBadgerRegisters)
@@ -689,6 +691,13 @@ Public Class clsController
                     _frmADC.txtSkinThermR1.Value = .ThermParams(3)
                     _frmADC.txtSkinThermRT.Value = .ThermParams(4)
                     _frmADC.txtSkinThermBeta.Value = .ThermParams(5)
+                    Dim objEncoding As clsADCEncoding = clsADCEncoding.GetADCEncoding()
+                    objEncoding.Battery_Temp_R1 = .ThermParams(0)
+                    objEncoding.Battery_Temp_RT0 = .ThermParams(1)
+                    objEncoding.Battery_Temp_Beta = .ThermParams(2)
+                    objEncoding.Skin_Temp_R1 = .ThermParams(3)
+                    objEncoding.Skin_Temp_RT0 = .ThermParams(4)
+                    objEncoding.Skin_Temp_Beta = .ThermParams(5)
                     UpdateControlsFromRegs(_frmADC.Name)
                     Dim iADCSetup As New clsADCUI(_frmADC)
                     iADCSetup.ShowRegValues(objRegUpdatesADC.Registers, 16) 'Byte 16 for Hex
@@ -836,6 +845,7 @@ Public Class clsController
                         ' Clearing the field makes GetFormInstance build a fresh form next time,
                         ' instead of handing back the disposed one.
                         _frmCharger = Nothing
+                        clsChargerGlobals.gblnIsModuleFormLoaded = False
                     Case "frmREVID".ToUpper
                         _frmRevID = Nothing
                     Case "frmADC".ToUpper
@@ -1188,9 +1198,9 @@ Public Class clsController
             iXML.AppendLine("    </pmic>")
             iXML.AppendLine("  </target>")
             iXML.AppendLine("</pmicDump>")
-            ' The XML name is the whole path upper-cased with ".CSV" replaced, e.g.
-            ' "c:\dump\regs.csv" becomes "C:\DUMP\REGS.XML".
-            Dim strXMLFile As String = strFileName.ToUpper.Replace(".CSV", ".XML")
+            ' The XML name is the path with ".CSV" replaced in any case, e.g.
+            ' "c:\dump\regs.csv" becomes "c:\dump\regs.XML".
+            Dim strXMLFile As String = Replace(strFileName, ".CSV", ".XML", , , CompareMethod.Text)
             Dim strXMLWriter As New IO.StreamWriter(strXMLFile, False)
             strXMLWriter.Write(iXML.ToString)
             strXMLWriter.Close()

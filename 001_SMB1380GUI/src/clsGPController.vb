@@ -1085,7 +1085,7 @@ Public Class clsGPController
                     ' The new-row placeholder at the end holds no values, so the walk stops there.
                     If grdRow.IsNewRow Then Exit For
                     If grdRow.Cells(0).Value.ToString.ToUpper.StartsWith("MESSAGEBOX") Then
-                        If IsNothing(grdRow.Cells(1).Value) Then
+                        If IsNothing(grdRow.Cells(1).Value) OrElse grdRow.Cells(1).Value.ToString.Length = 0 Then
                             ' The prefix is stripped from the upper-cased text, so the rest of the
                             ' message shows in capitals.
                             MsgBox(grdRow.Cells(0).Value.ToString.ToUpper.Replace("MESSAGEBOX", ""))

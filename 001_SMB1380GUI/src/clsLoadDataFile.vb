@@ -502,7 +502,7 @@ Public Class clsLoadDataFile
 
         Dim arrResult() As String
         Dim intRowNum As Integer
-        Dim arrData() As String = al(0)
+        Dim arrData As Object = al(0)
 
         ' A negative first element is the error marker set by the parsers.
         If arrData(0) < 0 Then
@@ -540,7 +540,7 @@ Public Class clsLoadDataFile
 
         Try
 
-            Dim arrData() As String = al(0)
+            Dim arrData As Object = al(0)
 
             If Val(arrData(2)) < 0 Then
                 MsgBox("Error in file")

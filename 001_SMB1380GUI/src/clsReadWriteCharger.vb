@@ -546,7 +546,7 @@ Public Class clsReadWriteCharger
                         End If
                     End If
                 Case "CMD1043", "CMD1140", "CMD1240", "CMD1640", "CMD1641", "CMD1642", "CMD1643", "CMD1644", "CMD1645", _
-                        "CMD1340", "CMD1341", "CMD1343", "CMD1440", "CMD1041"
+                        "CMD1340", "CMD1341", "CMD1343", "CMD1440", "CMD1041", "CMD1040"
 
                     ' Replacing "CMD" with "&H" makes Val parse the rest as hex, so "CMD1640"
                     ' gives &H1640 (5696). The stored value of that register is what gets written.

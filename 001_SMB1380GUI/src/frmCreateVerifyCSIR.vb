@@ -286,9 +286,9 @@ Public Class frmCreateVerifyCSIR
             ddir = New DirectoryInfo(dir)
             rgFiles = ddir.GetFiles("*.txt")
             For Each fi In rgFiles
-                cboCSIRs.Items.Add(fi.ToString)
-                cboCompare1.Items.Add(fi.ToString)
-                cboCompare2.Items.Add(fi.ToString)
+                cboCSIRs.Items.Add(fi.Name)
+                cboCompare1.Items.Add(fi.Name)
+                cboCompare2.Items.Add(fi.Name)
             Next
             cboCSIRs.Items.Add("Browse...")
             cboCompare1.Items.Add("Browse...")
