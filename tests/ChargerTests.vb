@@ -12,10 +12,7 @@ Public Class ChargerTests
     ''' </summary>
     Private Shared Function OpenCharger(Optional ByVal blnEng As Boolean = False) As frmCharger
         Dim m As frmMain = MainForm()
-        gblnSambaMode = blnEng
-        Dim f As frmCharger = Controller.GetFormInstance("frmCharger", False)
-        ' The login closes the module forms, so the window is rebuilt for the mode.
-        If f IsNot Nothing AndAlso f.tabMain.TabPages.Contains(f.tabTrim) <> blnEng Then AnswerDialogs(DialogResult.Yes, Sub() Controller.CloseModuleForms())
+        EngineeringMode(blnEng)
         m.cmdCharger.PerformClick()
         Return Controller.GetFormInstance("frmCharger", False)
     End Function
