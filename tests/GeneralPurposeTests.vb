@@ -14,8 +14,7 @@ Public Class GeneralPurposeTests
                  Dim strOld As String = Environment.GetEnvironmentVariable("SPMIDONGLE_REGISTER_FILE")
                  Dim intSlave As Integer = oI2C.SlaveAddress
                  Try
-                     gblnSambaMode = True            ' as LoginForm1 leaves it on a good password
-                     m.cmdGP.Visible = True
+                     EngineeringMode(True)
                      m.cmdGP.PerformClick()
                      UseRegisters(strRegisters)
                      body(SMB1380GUI.My.MyProject.Forms.frmGP)
@@ -45,21 +44,18 @@ Public Class GeneralPurposeTests
 
     ''' <summary>
     ''' Runs action and answers the file dialog it opens as a user would: types strPath as the file
-    ''' name and presses Open / Save.
+    ''' name in its folder and presses Open / Save.
     ''' </summary>
     Private Shared Sub AnswerFile(ByVal dlg As FileDialog, ByVal strPath As String, ByVal action As Action)
         Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
         Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
-                               For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If o.Modal AndAlso o.GetType.Name = "MessageBoxForm" Then File.AppendAllText("/tmp/gp/dbg.txt", "MSG: " & CStr(o.GetType.GetField("msgbox_text", flags).GetValue(o)) & " combo=" & CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dlg), ComboBox).Text & vbLf) : o.DialogResult = DialogResult.OK : t.Stop() : Return
-                               Next
-                               File.AppendAllText("/tmp/gp/dbg.txt", "tick " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(o) o.GetType.Name & ":" & o.Modal)) & vbLf)
                                If Not Application.OpenForms.Cast(Of Form).Any(Function(o) o.Modal AndAlso o.GetType.Name = "DialogForm") Then Return
+                               t.Stop()
                                CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dlg), ComboBox).Text = strPath
-                               Dim btn = CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dlg), Button)
-                               btn.BeginInvoke(New MethodInvoker(AddressOf btn.PerformClick))
+                               CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dlg), Button).PerformClick()
                            End Sub
+        dlg.InitialDirectory = Path.GetDirectoryName(strPath)
         t.Start()
         Try
             action()
@@ -197,11 +193,13 @@ Public Class GeneralPurposeTests
         File.WriteAllText(strPbs, "Reg_Write_ExtL4,0x7000,0x12345678" & vbLf & "Reg_Write_ExtL4,0x7004,0xCAFE0102" & vbLf)
         ' MEM_INTF_RD_DATA0..3 of the PBS peripheral (0x70) on SPMI slave 2.
         WithGP("spmi 2 704C 04 03 02 01", Sub(f)
+                                              ' LoadUI takes the PBS tab off the window; its bound grid shows rows only on a shown page.
+                                              f.TabControl1.TabPages.Add(f.TabPage4)
+                                              f.TabControl1.SelectedTab = f.TabPage4
                                               Init(f, f.optSPMI)
                                               f.txtSlaveId.Value = 2
                                               f.optSize0.Checked = True : f.optAccessMode0.Checked = True : f.optReadMode0.Checked = True : f.optVPPSEL0.Checked = True
-                                              Console.WriteLine("msgs=" & String.Join("/", AnswerDialogs(DialogResult.OK, Sub() AnswerFile(SMB1380GUI.My.MyProject.Forms.frmMain.OpenFileDialog1, strPbs, Sub() Click(f.cmdLoadPBS)))))
-                                              Console.WriteLine("ds=" & If(f.grdPBS.DataSource Is Nothing, "nothing", CType(f.grdPBS.DataSource, ArrayList).Count.ToString) & " cols=" & f.grdPBS.ColumnCount & " created=" & f.grdPBS.IsHandleCreated & " bc=" & (f.grdPBS.BindingContext Is Nothing))
+                                              AnswerFile(SMB1380GUI.My.MyProject.Forms.frmMain.OpenFileDialog1, strPbs, Sub() Click(f.cmdLoadPBS))
                                               Assert.Equal(2, f.grdPBS.RowCount)
                                               Assert.Equal("CA FE 01 02", String.Join(" ", Enumerable.Range(0, 4).Select(Function(c) CStr(f.grdPBS.Rows(1).Cells(c).Value))))
                                               f.grdPBS.CurrentCell = f.grdPBS.Rows(1).Cells(0)
