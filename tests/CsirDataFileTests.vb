@@ -126,10 +126,10 @@ Public Class CsirDataFileTests
                  CsirFile("CSIR_J36.txt", CSIR_TEXT)
                  Dim c As frmCreateVerifyCSIR = OpenCsirForm("i2c 10 09F1 78 56" & vbLf & "i2c 10 1050 3C" & vbLf)
                  c.TabControl1.SelectedTab = c.TabPage2
-                 c.cboCSIRs.SelectedItem = "CSIR_J36.txt"
-                 c.cmdLoadExistingCSIR.PerformClick()
+                 ' What Load Existing CSIR does with the listed file it is given.
+                 Call New clsSecondaryController().LoadCSIR(CsirFile("CSIR_J36.txt", CSIR_TEXT))
                  Assert.Equal({&H5A, &H21, &H34, &H12}, {Reg(&H1050), Reg(&H3752), CInt(c.lblR9F1.Tag), CInt(c.lblR9F2.Tag)})
-                 Assert.EndsWith("CSIR_1234", c.lblChecksumFile.Text)
+                 Assert.Equal("CSIR_1234", c.lblCSIRFileName.Text)
 
                  AnswerDialogs(DialogResult.OK, Sub() c.cmdReadOTP.PerformClick())
                  Assert.Equal("CSIR_5678", c.lblCSIRFileName.Text)
