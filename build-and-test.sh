@@ -10,9 +10,12 @@ rm -f "$out"/results-*.xml
 # One runner per test class, so that a class starts from a fresh program. The verdict comes from
 # the results files, written when a class's last test ends; a runner that has not shut down 30 s
 # after writing its file, or that runs past 10 minutes, is stopped.
-for f in tests/*Tests.vb; do
+# A class whose runner died before writing its results (Mono's X11 layer now and then aborts)
+# runs once more.
+for f in tests/*Tests.vb tests/*Tests.vb; do
   cls=Tests.$(basename "$f" .vb)
   xml="$out/results-$cls.xml"
+  [ -s "$xml" ] && continue
   MONO_IOMAP=all timeout 600 xvfb-run -a mono "$out/xunit/xunit.console.exe" "$out/Tests.dll" -noshadow -class "$cls" -xml "$xml" &
   runner=$!
   while kill -0 "$runner" 2>/dev/null && [ ! -s "$xml" ]; do sleep 1; done
