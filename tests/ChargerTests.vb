@@ -45,36 +45,6 @@ Public Class ChargerTests
         Return Path.Combine(strDir, strName)
     End Function
 
-    ''' <summary>
-    ''' Runs action and answers, as a user would, the file dialog it opens (types strFile, presses
-    ''' Open/Save) and its input boxes (types strInput, presses OK).
-    ''' </summary>
-    Private Shared Sub AnswerFileDialog(ByVal strFile As String, ByVal action As Action, Optional ByVal strInput As String = "")
-        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-        Dim t As New Timer With {.Interval = 20}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-                                   If f.GetType.Name = "DialogForm" Then
-                                       ' What Open/Save does once it accepts the typed name.
-                                       Dim d As FileDialog = f.GetType.GetField("owner", flags).GetValue(f)
-                                       d.FileName = strFile
-                                       GetType(FileDialog).GetMethod("CleanupOnClose", flags).Invoke(d, Nothing)
-                                       f.DialogResult = DialogResult.OK
-                                   ElseIf f.GetType Is GetType(Form) Then
-                                       f.Controls.OfType(Of TextBox).Single().Text = strInput
-                                       f.DialogResult = DialogResult.OK
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-    End Sub
-
     <Fact>
     Public Sub OpenBuildsTheWindowAndQuitHidesIt()
         OnUi(Sub()

@@ -1,8 +1,7 @@
 ''' <summary>
 ''' CSIR tools (J33-J37: frmCreateVerifyCSIR, clsCSIR, clsPrint.PrintFile, frmDiff) and register data
 ''' files (J38: frmLoadDataFile, clsLoadDataFile), in engineering mode, against the dongle stand-in.
-''' File dialogs can't be answered, so where a handler asks for a path the test calls the code that
-''' takes it.
+''' Where the compare test needs CSIRs, it calls the code that Create CSIR runs once a path is chosen.
 ''' </summary>
 Public Class CsirDataFileTests
 
@@ -68,8 +67,10 @@ Public Class CsirDataFileTests
 
                  c.txtCSIRNum.Value = 1234
                  c.txtCustomerName.Text = "Customer"
-                 Dim strFN As String = Path.Combine(Path.GetTempPath(), "CSIR_1234.txt")
-                 Assert.Equal(0, CreateCsir(c, strFN))
+                 ' Saved into a folder whose name holds a dot.
+                 Dim strFN As String = Path.Combine(Path.GetTempPath(), "j.doe", "CSIR_1234.txt")
+                 Directory.CreateDirectory(Path.GetDirectoryName(strFN))
+                 Assert.Empty(AnswerDialogs(DialogResult.OK, Sub() AnswerFileDialog(strFN, Sub() c.cmdCreateCSIR.PerformClick())))
                  Dim strLines() As String = File.ReadAllLines(strFN)
                  Assert.Equal({"Part: SMB1380", "Customer: Customer", "CSIR: 1234"}, strLines.Take(3))
                  Assert.Equal({"[CSIR]", "009F1, 34", "009F2, 12", "[Charger]", "01050, 5A"}, strLines.Skip(5).Take(5))
@@ -77,6 +78,7 @@ Public Class CsirDataFileTests
                  Dim strText As String = File.ReadAllText(strFN.Replace(".txt", "_Text.txt"))
                  Assert.Contains("MISC_CSIR_7_0 = 0x34    MISC_CSIR_15_8 = 0x12", strText)
                  Assert.Contains("01050          5A             090            01011010", strText)
+                 Assert.True(File.Exists(strFN.Replace(".txt", "_Customer_Text.txt")))
              End Sub)
     End Sub
 

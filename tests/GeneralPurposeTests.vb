@@ -42,29 +42,6 @@ Public Class GeneralPurposeTests
         Click(f.cmdInit)
     End Sub
 
-    ''' <summary>
-    ''' Runs action and answers the file dialog it opens as a user would: types strPath as the file
-    ''' name in its folder and presses Open / Save.
-    ''' </summary>
-    Private Shared Sub AnswerFile(ByVal dlg As FileDialog, ByVal strPath As String, ByVal action As Action)
-        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               If Not Application.OpenForms.Cast(Of Form).Any(Function(o) o.Modal AndAlso o.GetType.Name = "DialogForm") Then Return
-                               t.Stop()
-                               CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dlg), ComboBox).Text = strPath
-                               CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dlg), Button).PerformClick()
-                           End Sub
-        dlg.InitialDirectory = Path.GetDirectoryName(strPath)
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-    End Sub
-
     Private Shared Function Column(ByVal grd As DataGridView, ByVal intCol As Integer, ByVal intRows As Integer) As String
         Return String.Join("|", Enumerable.Range(0, intRows).Select(Function(i) CStr(grd.Rows(i).Cells(intCol).Value)))
     End Function
@@ -147,7 +124,7 @@ Public Class GeneralPurposeTests
 
     <Fact>
     Public Sub BusParkSecAccessAckAndFindNextSlave()
-        WithGP("i2c 10" & vbLf & "i2c 40" & vbLf, Sub(f)
+        WithGP("i2c 10" & vbLf & "i2c 40" & vbLf & "i2c 6A" & vbLf, Sub(f)
                                                       Init(f, f.optSPMI)
                                                       Assert.Empty(AnswerDialogs(DialogResult.OK, Sub() Click(f.cmdSendSPMIBusPark)))
                                                       f.txtSlaveId.Value = 2 : f.txtUpperAddress.Value = &H12 : f.txtLowerAddress.Value = &HD0 : f.txtByteCount.Value = 1
@@ -162,6 +139,7 @@ Public Class GeneralPurposeTests
                                                       Assert.Equal({"No Ack"}, AnswerDialogs(DialogResult.OK, Sub() Click(f.cmdCheckForAck)))
                                                       f.txtSlaveId16.Value = &H10
                                                       Assert.Equal({"Found 40"}, AnswerDialogs(DialogResult.OK, Sub() Click(f.cmdFindNextSlaveAddress)))
+                                                      Assert.Equal({"Found 6A"}, AnswerDialogs(DialogResult.OK, Sub() Click(f.cmdFindNextSlaveAddress)))
                                                   End Sub)
     End Sub
 
@@ -172,7 +150,7 @@ Public Class GeneralPurposeTests
         File.WriteAllText(strScript, "Address,Data" & vbLf & "// slave 2" & vbLf & "2011A, 5A" & vbLf & vbLf & "MESSAGEBOX Registers written" & vbLf & "2011B,C3" & vbLf)
         WithGP("", Sub(f)
                        Init(f, f.optSPMI)
-                       AnswerFile(SMB1380GUI.My.MyProject.Forms.frmMain.OpenFileDialog1, strScript, Sub() Click(f.cmdLoadFile))
+                       AnswerFileDialog(strScript, Sub() Click(f.cmdLoadFile))
                        Assert.Equal("// slave 2|2011A|MESSAGEBOX Registers written|2011B", Column(f.grdLoadFile, 0, 4))
                        Assert.Equal("|5A||C3", Column(f.grdLoadFile, 1, 4))
 
@@ -181,7 +159,7 @@ Public Class GeneralPurposeTests
                        Click(f.cmdRead)
                        Assert.Equal("5A|C3", Column(f.grdData, 1, 2))
 
-                       AnswerFile(f.SaveFileDialog1, strSaved, Sub() Click(f.cmdSaveFile))
+                       AnswerFileDialog(strSaved, Sub() Click(f.cmdSaveFile))
                        Assert.Equal({"Address,Data", "// slave 2,", "2011A,5A", "MESSAGEBOX Registers written,", "2011B,C3"}, File.ReadAllLines(strSaved).Take(5))
                    End Sub)
     End Sub
@@ -199,7 +177,7 @@ Public Class GeneralPurposeTests
                                               Init(f, f.optSPMI)
                                               f.txtSlaveId.Value = 2
                                               f.optSize0.Checked = True : f.optAccessMode0.Checked = True : f.optReadMode0.Checked = True : f.optVPPSEL0.Checked = True
-                                              AnswerFile(SMB1380GUI.My.MyProject.Forms.frmMain.OpenFileDialog1, strPbs, Sub() Click(f.cmdLoadPBS))
+                                              AnswerFileDialog(strPbs, Sub() Click(f.cmdLoadPBS))
                                               Assert.Equal(2, f.grdPBS.RowCount)
                                               Assert.Equal("CA FE 01 02", String.Join(" ", Enumerable.Range(0, 4).Select(Function(c) CStr(f.grdPBS.Rows(1).Cells(c).Value))))
                                               f.grdPBS.CurrentCell = f.grdPBS.Rows(1).Cells(0)
@@ -216,7 +194,7 @@ Public Class GeneralPurposeTests
                                               Assert.Equal(128, f.grdPBS.RowCount)
                                               Assert.Equal("01 02 03 04", String.Join(" ", Enumerable.Range(0, 4).Select(Function(c) CStr(f.grdPBS.Rows(127).Cells(c).Value))))
 
-                                              Assert.Equal({"PBS Saved To File"}, AnswerDialogs(DialogResult.OK, Sub() AnswerFile(SMB1380GUI.My.MyProject.Forms.frmMain.SaveFileDialog1, strSaved, Sub() Click(f.cmdSavePBS))))
+                                              Assert.Equal({"PBS Saved To File"}, AnswerDialogs(DialogResult.OK, Sub() AnswerFileDialog(strSaved, Sub() Click(f.cmdSavePBS))))
                                               Dim lines = File.ReadAllLines(strSaved)
                                               Assert.Equal("Byte3,Byte2,Byte1,Byte0", lines(0))
                                               Assert.Equal("01,02,03,04", lines(128))

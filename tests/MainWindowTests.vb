@@ -72,20 +72,21 @@ Public Class MainWindowTests
                  Dim f As frmMain = MainForm()
                  Dim strApp As String = Controller.GetApplicationProductName()
                  Dim saved As String(,) = GetAllSettings(strApp, "UserSettings")
-                 Dim blnHW As Boolean, decSpeed As Decimal, blnLevel As Boolean
+                 Dim blnHW As Boolean, decSpeed As Decimal, blnLevel As Boolean, strApps As String = ""
                  Dim msgs As New List(Of String)
                  Try
                      WithDialog(Of frmUserSettings)(Sub(d)
                                                         d.optI2CHW.Checked = True
                                                         d.txtI2CSpeed.Value = 100
                                                         d.opt3p3.Checked = True
+                                                        d.txtAppsFilesLocation.Text = Path.GetTempPath()
                                                         d.cmdSave.PerformClick()
                                                     End Sub, Sub() f.cmdUserSettings.PerformClick())
                      Assert.Equal("True", GetSetting(strApp, "UserSettings", "I2CHW"))
                      Assert.Equal("100", GetSetting(strApp, "UserSettings", "I2CSpeedHW"))
                      Assert.Equal(CStr(CInt(I2CLevel._3P3)), GetSetting(strApp, "UserSettings", "I2CLevel"))
                      WithDialog(Of frmUserSettings)(Sub(d)
-                                                        blnHW = d.optI2CHW.Checked : decSpeed = d.txtI2CSpeed.Value : blnLevel = d.opt3p3.Checked
+                                                        blnHW = d.optI2CHW.Checked : decSpeed = d.txtI2CSpeed.Value : blnLevel = d.opt3p3.Checked : strApps = d.txtAppsFilesLocation.Text
                                                         d.txtTrimTemplateLocation.Text = Path.GetTempPath()
                                                         msgs.AddRange(AnswerDialogs(DialogResult.OK, Sub() d.cmdVerifyPathTrimTempl.PerformClick()))
                                                         d.txtAppsFilesLocation.Text = Path.Combine(Path.GetTempPath(), "no such folder")
@@ -95,6 +96,7 @@ Public Class MainWindowTests
                      Assert.True(blnHW)
                      Assert.Equal(100D, decSpeed)
                      Assert.True(blnLevel)
+                     Assert.Equal(Path.GetTempPath(), strApps)
                      Assert.Equal({"ok", "folder does not exist"}, msgs)
                  Finally
                      DeleteSetting(strApp, "UserSettings")
@@ -113,18 +115,24 @@ Public Class MainWindowTests
         OnUi(Sub()
                  Dim f As frmMain = MainForm()
                  Try
-                     UseRegisters("i2c 00" & vbLf & "i2c 40" & vbLf)
+                     UseRegisters("i2c 10" & vbLf & "i2c 40" & vbLf & "i2c 6A" & vbLf)
                      f.cmdResetDongle.PerformClick()
                      f.cboSlaveAddress.SelectedIndex = 3
                      Assert.Equal("Slave address for writes = 06h", f.lblSlaveAddressWrite.Text)
                      Assert.Equal("Slave address for reads = 07h", f.lblSlaveAddressRead.Text)
                      Assert.Equal(6, oI2C.SlaveAddress)
                      f.cmdFindSlaveAddress.PerformClick()
-                     Assert.Equal("00", f.cboSlaveAddress.Text)
-                     Assert.Equal(0, oI2C.SlaveAddress)
+                     Assert.Equal("10", f.cboSlaveAddress.Text)
+                     Assert.Equal(&H10, oI2C.SlaveAddress)
+                     ' Find Next walks on from the address chosen in the combo.
                      f.cmdFindNextSlaveAddress.PerformClick()
                      Assert.Equal("40", f.cboSlaveAddress.Text)
-                     Assert.Equal(&H40, oI2C.SlaveAddress)
+                     f.cmdFindNextSlaveAddress.PerformClick()
+                     Assert.Equal("6A", f.cboSlaveAddress.Text)
+                     Assert.Equal(&H6A, oI2C.SlaveAddress)
+                     f.cboSlaveAddress.SelectedItem = "50"
+                     f.cmdFindNextSlaveAddress.PerformClick()
+                     Assert.Equal("6A", f.cboSlaveAddress.Text)
                  Finally
                      ConnectPart(f)
                  End Try

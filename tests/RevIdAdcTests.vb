@@ -112,6 +112,23 @@ Public Class RevIdAdcTests
     End Sub
 
     <Fact>
+    Public Sub TypedTemperatureThresholdIsWrittenToThePartAndReadsBackAsTyped()
+        OnUi(Sub()
+                 Dim f As frmADC = OpenAdc("")
+                 f.cmdDefaults.PerformClick()
+                 f.tabMain.SelectedTab = f.tabThresholds
+                 f.dudThreshold1_CH1.Focus()
+                 f.dudThreshold1_CH1.Text = "44.95C"
+                 GetType(BadgerControls.BadgerDomainUpDown).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.dudThreshold1_CH1, {New KeyPressEventArgs(ChrW(Keys.Return))})
+                 f.cmdWriteRegisters.PerformClick()
+                 Assert.Equal(New Byte() {&H29, &H1}, oI2C.ReadI2C(&H3752, 2))
+                 f.cmdDefaults.PerformClick()
+                 f.cmdReadRegisters.PerformClick()
+                 Assert.Equal("44.95C", f.dudThreshold1_CH1.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AdcConversionShowsConvertedResultsAndUpdateSetsTelemetry()
         OnUi(Sub()
                  Dim f As frmADC = OpenAdc("i2c 10 3660 00 02 00 00 1C 01 00 00 00 02" & vbLf)

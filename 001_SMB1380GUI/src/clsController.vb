@@ -1116,7 +1116,7 @@ Public Class clsController
         FindNextAddress()
     End Sub
     Private Sub FindNextAddress()
-        Dim intSlaveAddress As Integer = oI2C.FindSlaveAddress(True, True)
+        Dim intSlaveAddress As Integer = oI2C.FindSlaveAddress(True, True, _frmMain.cboSlaveAddress.SelectedIndex)
         ' &HFE is treated the same as -1 (nothing found), and both select combo index 0.
         If intSlaveAddress = &HFE Then intSlaveAddress = -1
         If intSlaveAddress = -1 Then

@@ -470,7 +470,7 @@ Public Class clsGPController
         End If
 
         If intRes <> -1 Then
-            _frm.txtSlaveId.Value = intRes
+            _frm.txtSlaveId16.Value = intRes
             MsgBox("Found " & Hex(intRes).ToString.PadLeft(2, "0"c))
         Else
             MsgBox("Not found")

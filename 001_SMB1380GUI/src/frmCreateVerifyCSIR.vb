@@ -103,10 +103,10 @@ Public Class frmCreateVerifyCSIR
 
         ' Both a chosen file name and a non-empty comment are required. Otherwise -6 is set.
         If strFN.Length <> 0 And txtCustomerName.Text.Trim.Length <> 0 Then
-            ' Replace acts on every dot in the full path, not only the extension's. For example,
-            ' "C:\out\CSIR_12.txt" becomes "C:\out\CSIR_12_Text.txt".
-            Dim txtFN As String = strFN.Replace(".", "_Text.")
-            Dim cusFN As String = strFN.Replace(".", "_Customer_Text.")
+            ' Only the file name's extension part changes, so a dot in a folder name stays. For
+            ' example, "C:\j.doe\CSIR_12.txt" becomes "C:\j.doe\CSIR_12_Text.txt".
+            Dim txtFN As String = IO.Path.ChangeExtension(strFN, Nothing) & "_Text" & IO.Path.GetExtension(strFN)
+            Dim cusFN As String = IO.Path.ChangeExtension(strFN, Nothing) & "_Customer_Text" & IO.Path.GetExtension(strFN)
 
             ' Index 0 holds the low byte (MISC_CSIR_7_0) and index 1 the high byte
             ' (MISC_CSIR_15_8), taken from the Tags set by UpdateRegisters or cmdReadOTP_Click.

@@ -94,6 +94,7 @@ Public Class frmUserSettings
         If Not IsNothing(frm3) Then frm3.ToolTip1.Active = CBool(chkCaptions.Checked)
 
         SaveSetting(Controller.GetApplicationProductName(), "UserSettings", "TrimFileLocation", txtTrimTemplateLocation.Text)
+        SaveSetting(Controller.GetApplicationProductName(), "UserSettings", "AppsFileLocation", txtAppsFilesLocation.Text)
 
         ' The enum value is saved, not the index; Load subtracts 1 to get back the index.
         gintTFDIOSelect = CType(cboTF_I2C_DIO_Select.SelectedItem, Integer)

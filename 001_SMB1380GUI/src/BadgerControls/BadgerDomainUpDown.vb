@@ -348,8 +348,9 @@ Namespace BadgerControls
 
         End Sub
         ''' <summary>
-        ''' The listed 16-bit types always write two whole bytes, the LSB at Register and the MSB at
-        ''' Register + 1. COULOMB is not in that list, so it takes the bit-field path.
+        ''' The listed 16-bit types and the 11-bit temperature thresholds always write two whole
+        ''' bytes, the LSB at Register and the MSB at Register + 1. COULOMB is not in that list, so
+        ''' it takes the bit-field path.
         ''' </summary>
         Private Sub UpdateRegValuesPerIndex(ByVal IndexValue As Long)
             Dim strFormName As String
@@ -359,7 +360,8 @@ Namespace BadgerControls
                 Case clsADCEncoding.DataType.VOLT, clsADCEncoding.DataType.VOLT_IGNORE_OVERFLOW,
                     clsADCEncoding.DataType.TEMP, clsADCEncoding.DataType.CURRENT,
                     clsADCEncoding.DataType.TEMP_IGNORE_OVERFLOW, clsADCEncoding.DataType.UV_OV_UPPER,
-                    clsADCEncoding.DataType.UV_OV_LOWER
+                    clsADCEncoding.DataType.UV_OV_LOWER, clsADCEncoding.DataType.BATTERY_TEMP,
+                    clsADCEncoding.DataType.SKIN_TEMP, clsADCEncoding.DataType.DIE_TEMP
 
                     Dim lngLSB As Integer
                     Dim lngMSB As Integer
