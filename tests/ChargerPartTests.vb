@@ -172,11 +172,11 @@ Public Class ChargerPartTests
     <Fact>
     Public Sub ReadDieTemperatureComputesFromTheADC()
         OnUi(Sub()
-                 Dim f As frmCharger = OpenCharger(SMB1380_PART & "i2c 10 11FF 21" & vbLf & "i2c 10 3160 00 92" & vbLf)
+                 ' Channels 09 and 0A, the 0.625 V and 1.25 V references, read 0.65 V and 1.275 V
+                 ' (m = 1, c = 0.025); the die channel 0D reads 1.225 V, so 1.2 V calibrated.
+                 Dim f As frmCharger = OpenCharger(SMB1380_PART & "i2c 10 11FF 21" & vbLf & "adc 10 09 7A00" & vbLf & "adc 10 0A 9300" & vbLf & "adc 10 0D 9100" & vbLf)
                  Click(f.cmdReadDieTemperature)
-                 ' The stand-in holds one code for all three conversions, so the two references
-                 ' read alike and the calibration divides 0 by 0.
-                 Assert.Equal("NaNC", f.lblDieTemp.Text)
+                 Assert.Equal("51.63C", f.lblDieTemp.Text)
                  Assert.Equal(&H21, Part(&H11FF))
                  Assert.Equal(0, Part(&H3146))
                  Assert.Equal(10, Part(&H3148))
@@ -193,6 +193,7 @@ Public Class ChargerPartTests
                  Click(f.cmdTMRoute)
                  Assert.Equal(119, Part(5860))
                  Assert.Equal(2, Part(5864))
+                 Assert.Equal({f.cmdTMReadStatus}, f.cmdTMReadStatus.Parent.Controls.OfType(Of Button).Where(Function(b) b.Text = "Read Status"))
                  Click(f.cmdTMReadStatus)
                  Assert.Equal("d_a2d_usbin_9vov= 1", f.lblTMStatus.Text)
                  f.optCHGLED3.Checked = True

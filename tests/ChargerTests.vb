@@ -74,7 +74,8 @@ Public Class ChargerTests
                  Dim orphans As New List(Of String), unbound As New List(Of String)
                  For Each fi In GetType(frmCharger).GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                      Dim c As Control = TryCast(fi.GetValue(f), Control)
-                     If c IsNot Nothing AndAlso c.Parent Is Nothing AndAlso c IsNot f.tabEngConfig AndAlso c IsNot f.tabTrim Then orphans.Add(c.Name)
+                     ' cmdReadStatusTM repeats the Test Modes' Read Status button (cmdTMReadStatus) and is not placed.
+                     If c IsNot Nothing AndAlso c.Parent Is Nothing AndAlso c IsNot f.tabEngConfig AndAlso c IsNot f.tabTrim AndAlso c IsNot f.cmdReadStatusTM Then orphans.Add(c.Name)
                      ' Controls the part family does not name stay hidden and need no register.
                      Dim p As clsBadgerIF.IBadgerControlProperties = TryCast(fi.GetValue(f), clsBadgerIF.IBadgerControlProperties)
                      If p Is Nothing OrElse p.HiddenInGUI OrElse p.PartFamilyList <> "SMB1380" Then Continue For
@@ -214,6 +215,10 @@ Public Class ChargerTests
         OnUi(Sub()
                  Dim f As frmCharger = OpenCharger()
                  Dim s As SearchDescriptions = f.SearchDescriptions1
+                 ' The search box shows below the tab control, where a click reaches it.
+                 Dim pt As Point = f.PointToClient(s.cboSearch.PointToScreen(New Point(s.cboSearch.Width \ 2, s.cboSearch.Height \ 2)))
+                 Assert.True(pt.Y > f.tabMain.Bottom AndAlso f.ClientRectangle.Contains(pt))
+                 Assert.Same(s, f.GetChildAtPoint(pt))
                  Dim tp As Control = f.chkCurrentTerminationEnabled
                  Do Until TypeOf tp Is TabPage AndAlso tp.Parent Is f.tabMain
                      tp = tp.Parent

@@ -68,7 +68,7 @@ Public Class CsirDataFileTests
                  c.txtCSIRNum.Value = 1234
                  c.txtCustomerName.Text = "Customer"
                  ' Saved into a folder whose name holds a dot.
-                 Dim strFN As String = Path.Combine(Path.GetTempPath(), "j.doe", "CSIR_1234.txt")
+                 Dim strFN As String = Path.Combine(Path.GetTempPath(), "j.doe" & Guid.NewGuid.ToString("N"), "CSIR_1234.txt")
                  Directory.CreateDirectory(Path.GetDirectoryName(strFN))
                  Assert.Empty(AnswerDialogs(DialogResult.OK, Sub() AnswerFileDialog(strFN, Sub() c.cmdCreateCSIR.PerformClick())))
                  Dim strLines() As String = File.ReadAllLines(strFN)

@@ -123,6 +123,28 @@ Public Class GeneralPurposeTests
     End Sub
 
     <Fact>
+    Public Sub TypingInTheDataGridTakesHexDigitsPadded()
+        WithGP("", Sub(f)
+                       Init(f, f.optSPMI)
+                       f.grdData.CurrentCell = f.grdData.Rows(0).Cells(1)
+                       f.grdData.BeginEdit(True)
+                       Dim tb As TextBox = CType(f.grdData.EditingControl, TextBox)
+                       tb.Text = ""
+                       ' Each key goes through the editing box's own KeyPress, as a key press does.
+                       Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+                       For Each ch As Char In "g5"
+                           Dim e As New KeyPressEventArgs(ch)
+                           GetType(Control).GetMethod("OnKeyPress", flags).Invoke(tb, {e})
+                           If Not e.Handled Then tb.AppendText(e.KeyChar)
+                       Next
+                       Assert.Equal("5", tb.Text)
+                       f.grdData.EndEdit()
+                       GetType(Control).GetMethod("OnLostFocus", flags).Invoke(tb, {EventArgs.Empty})
+                       Assert.Equal("05", CStr(f.grdData.Rows(0).Cells(1).Value))
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub BusParkSecAccessAckAndFindNextSlave()
         WithGP("i2c 10" & vbLf & "i2c 40" & vbLf & "i2c 6A" & vbLf, Sub(f)
                                                       Init(f, f.optSPMI)

@@ -864,9 +864,9 @@ Public Class clsGPController
     Public Sub TextBoxLostFocus(ByVal sender As Object, ByVal blnTrim As Boolean)
         Dim gryParent As DataGridView
 
-        ' The editing TextBox sits in the grid's editing panel, so its grandparent is the
-        ' DataGridView.
-        gryParent = sender.parent.parent
+        ' The editing TextBox names the DataGridView it edits, wherever the grid places it (in an
+        ' editing panel, or under Mono in the grid itself).
+        gryParent = sender.EditingControlDataGridView
         If (gryParent.Name = "grdData" And gryParent.CurrentCell.ColumnIndex = 1) Or _
                 (gryParent.Name = "grdPBS" And gryParent.CurrentCell.ColumnIndex = 0 Or gryParent.CurrentCell.ColumnIndex = 1 Or gryParent.CurrentCell.ColumnIndex = 2 Or gryParent.CurrentCell.ColumnIndex = 3) Then
             Dim strText As String
@@ -882,7 +882,7 @@ Public Class clsGPController
 
     Public Sub TextBoxKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim gryParent As DataGridView
-        gryParent = sender.parent.parent
+        gryParent = sender.EditingControlDataGridView
         e.KeyChar = Char.ToUpper(e.KeyChar)
 
 

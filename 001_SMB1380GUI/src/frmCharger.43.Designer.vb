@@ -271,7 +271,6 @@ Partial Class frmCharger
         grpTestModes.Controls.Add(Me.cmdTMRoute)
         grpTestModes.Controls.Add(Me.cboTMSignalAnalogInput)
         grpTestModes.Controls.Add(Me.Label9)
-        grpTestModes.Controls.Add(Me.cmdReadStatusTM)
         grpTestModes.Location = New System.Drawing.Point(11, 3)
         grpTestModes.Name = "grpTestModes"
         grpTestModes.Size = New System.Drawing.Size(765, 503)

@@ -12,6 +12,9 @@
  *                                   8-bit write address (7-bit address << 1), e.g. 10 for 7-bit 08
  *   i2c  <slave> <reg> <v> [<v>..]  the same, with registers from <reg> (0..FFFF) set to <v>...
  *   spmi <sid> <addr> <v> [<v>..]   SPMI slave id 0..F, registers from 16-bit <addr> set to <v>...
+ *   adc  <slave> <channel> <code>   a conversion result of I2C <slave>: whenever channel <channel>
+ *                                   (0..FF) is written to register 3148, registers 3160 (low byte)
+ *                                   and 3161 (high byte) take the 16-bit <code>
  *
  * Registers not set read 0; writes store, reads return what is stored. Slaves not listed NACK.
  * The memory lasts for the process (across reconnects) and is loaded afresh only when the
@@ -52,6 +55,7 @@ static char loaded_file[4096];
 static uint8_t i2c_ack[128];
 static uint8_t *i2c_mem[128];   /* by 7-bit address, 64K registers each */
 static uint8_t *spmi_mem[16];   /* by slave id, 64K registers each */
+static uint32_t adc_code[128][256];   /* by 7-bit address and channel: 0x10000 | code, 0 unset */
 
 static uint8_t *regs(uint8_t **slot)
 {
@@ -71,6 +75,7 @@ static void load_file(const char *path)
         free(i2c_mem[i]);
         i2c_mem[i] = NULL;
         i2c_ack[i] = 0;
+        memset(adc_code[i], 0, sizeof adc_code[i]);
     }
     for (int i = 0; i < 16; i++) {
         free(spmi_mem[i]);
@@ -98,6 +103,8 @@ static void load_file(const char *path)
             i2c_ack[v[1] >> 1] = 1;
             for (int i = 3; i < k; i++)
                 regs(&i2c_mem[v[1] >> 1])[(v[2] + i - 3) & 0xFFFF] = (uint8_t)v[i];
+        } else if (ok && !strcmp(tok[0], "adc") && k == 4 && v[1] <= 0xFF && v[2] <= 0xFF && v[3] <= 0xFFFF) {
+            adc_code[v[1] >> 1][v[2]] = 0x10000 | (uint32_t)v[3];
         } else if (ok && !strcmp(tok[0], "spmi") && k >= 4 && v[1] <= 0xF && v[2] <= 0xFFFF) {
             for (int i = 3; i < k; i++)
                 regs(&spmi_mem[v[1]])[(v[2] + i - 3) & 0xFFFF] = (uint8_t)v[i];
@@ -125,6 +132,19 @@ static int plugged_in(void)
 static uint8_t *i2c_reg(int slave, int addr, int i)
 {
     return &regs(&i2c_mem[slave >> 1])[(addr & 0xFF00) | ((addr + i) & 0xFF)];
+}
+
+/* Writes one byte of an I2C slave; a channel selected at 3148 puts its conversion result at 3160. */
+static void i2c_write(int slave, int addr, int i, uint8_t value)
+{
+    uint32_t code;
+
+    *i2c_reg(slave, addr, i) = value;
+    code = adc_code[slave >> 1][value];
+    if (i2c_reg(slave, addr, i) == i2c_reg(slave, 0x3148, 0) && code) {
+        *i2c_reg(slave, 0x3160, 0) = code & 0xFF;
+        *i2c_reg(slave, 0x3161, 0) = (code >> 8) & 0xFF;
+    }
 }
 
 /*
@@ -187,7 +207,7 @@ static int dev_command(const uint8_t *cmd, uint8_t *rep)
         break;
     case 0x98: case 0x9A:                 /* write one byte: data echoed, error */
         if (ack)
-            *i2c_reg(slave, addr, 0) = cmd[i];
+            i2c_write(slave, addr, 0, cmd[i]);
         rep[i + 1] = !ack;
         break;
     case 0x92: case 0x94:                 /* read page: count read, data */
@@ -199,7 +219,7 @@ static int dev_command(const uint8_t *cmd, uint8_t *rep)
     case 0x99: case 0x9B:                 /* write page: count written, error */
         count = cmd[i] > 16 ? 16 : cmd[i];
         for (int j = 0; ack && j < count; j++)
-            *i2c_reg(slave, addr, j) = cmd[i + 1 + j];
+            i2c_write(slave, addr, j, cmd[i + 1 + j]);
         rep[i] = ack ? count : 0;
         rep[i + 1] = !ack;
         break;
