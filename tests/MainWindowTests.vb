@@ -225,21 +225,13 @@ Public Class MainWindowTests
     ''' <summary> Runs action; answer handles the modal dialog of type T that it opens. </summary>
     Private Shared Sub WithDialog(Of T As Form)(ByVal answer As Action(Of T), ByVal action As Action)
         Dim blnDone As Boolean = False
-        Dim tmr As New System.Windows.Forms.Timer With {.Interval = 20}
-        AddHandler tmr.Tick, Sub()
-                                 Dim d As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                 If Not blnDone AndAlso d IsNot Nothing Then
-                                     blnDone = True
-                                     answer(d)
-                                 End If
-                             End Sub
-        tmr.Start()
-        Try
-            action()
-        Finally
-            tmr.Stop()
-            tmr.Dispose()
-        End Try
+        WhileTicking(Sub()
+                         Dim d As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                         If Not blnDone AndAlso d IsNot Nothing Then
+                             blnDone = True
+                             answer(d)
+                         End If
+                     End Sub, action)
         Assert.True(blnDone, GetType(T).Name & " was not shown")
     End Sub
 

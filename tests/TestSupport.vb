@@ -89,22 +89,14 @@ Public Module TestSupport
     Public Function AnswerDialogs(ByVal result As DialogResult, ByVal action As Action) As List(Of String)
         Dim texts As New List(Of String)
         Dim answered As New HashSet(Of Form)
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 20}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.Modal AndAlso f.GetType.Name = "MessageBoxForm" AndAlso answered.Add(f) Then
-                                       texts.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
-                                       f.DialogResult = result
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
+        WhileTicking(Sub()
+                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                             If f.Modal AndAlso f.GetType.Name = "MessageBoxForm" AndAlso answered.Add(f) Then
+                                 texts.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
+                                 f.DialogResult = result
+                             End If
+                         Next
+                     End Sub, action)
         Return texts
     End Function
 
@@ -114,21 +106,28 @@ Public Module TestSupport
     ''' </summary>
     Public Sub AnswerFileDialog(ByVal strFile As String, ByVal action As Action, Optional ByVal strInput As String = "")
         Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        WhileTicking(Sub()
+                         For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                             If f.GetType.Name = "DialogForm" Then
+                                 ' What Open/Save does once it accepts the typed name.
+                                 Dim d As FileDialog = f.GetType.GetField("owner", flags).GetValue(f)
+                                 d.FileName = strFile
+                                 GetType(FileDialog).GetMethod("CleanupOnClose", flags).Invoke(d, Nothing)
+                                 f.DialogResult = DialogResult.OK
+                             ElseIf f.GetType Is GetType(Form) Then
+                                 f.Controls.OfType(Of TextBox).Single().Text = strInput
+                                 f.DialogResult = DialogResult.OK
+                             End If
+                         Next
+                     End Sub, action)
+    End Sub
+
+    ''' <summary>
+    ''' Runs action (which may open modal windows) while tick runs every 20 ms on the UI thread.
+    ''' </summary>
+    Public Sub WhileTicking(ByVal tick As Action, ByVal action As Action)
         Dim t As New System.Windows.Forms.Timer With {.Interval = 20}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-                                   If f.GetType.Name = "DialogForm" Then
-                                       ' What Open/Save does once it accepts the typed name.
-                                       Dim d As FileDialog = f.GetType.GetField("owner", flags).GetValue(f)
-                                       d.FileName = strFile
-                                       GetType(FileDialog).GetMethod("CleanupOnClose", flags).Invoke(d, Nothing)
-                                       f.DialogResult = DialogResult.OK
-                                   ElseIf f.GetType Is GetType(Form) Then
-                                       f.Controls.OfType(Of TextBox).Single().Text = strInput
-                                       f.DialogResult = DialogResult.OK
-                                   End If
-                               Next
-                           End Sub
+        AddHandler t.Tick, Sub() tick()
         t.Start()
         Try
             action()

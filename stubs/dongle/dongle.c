@@ -137,11 +137,11 @@ static uint8_t *i2c_reg(int slave, int addr, int i)
 /* Writes one byte of an I2C slave; a channel selected at 3148 puts its conversion result at 3160. */
 static void i2c_write(int slave, int addr, int i, uint8_t value)
 {
-    uint32_t code;
+    uint8_t *reg = i2c_reg(slave, addr, i);
+    uint32_t code = adc_code[slave >> 1][value];
 
-    *i2c_reg(slave, addr, i) = value;
-    code = adc_code[slave >> 1][value];
-    if (i2c_reg(slave, addr, i) == i2c_reg(slave, 0x3148, 0) && code) {
+    *reg = value;
+    if (reg == i2c_reg(slave, 0x3148, 0) && code) {
         *i2c_reg(slave, 0x3160, 0) = code & 0xFF;
         *i2c_reg(slave, 0x3161, 0) = (code >> 8) & 0xFF;
     }
