@@ -1,6 +1,9 @@
 Partial Class frmCharger
     Inherits System.Windows.Forms.Form
 
+    ' Laid out first: Mono's collector may miss a young string stored near the end of this large form.
+    Private strChecksum As String
+
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents tbtnOpenFile As System.Windows.Forms.ToolStripButton
     Friend WithEvents tbtnSaveFile As System.Windows.Forms.ToolStripButton

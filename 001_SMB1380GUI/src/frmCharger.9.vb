@@ -63,8 +63,6 @@ Partial Public Class frmCharger
     Friend WithEvents optBATOCP_TH4 As BadgerControls.BadgerRadioButton
     Friend WithEvents optBATOCP_TH1 As BadgerControls.BadgerRadioButton
 
-    Private strChecksum As String
-
     Public Property GUICheckSum() As String
         Get
             Return strChecksum
