@@ -6,23 +6,6 @@ Imports SMB1380GUI.clsTestsModes
 ''' </summary>
 Public Class ChargerPartTests
 
-    ''' <summary>
-    ''' The charger window as frmMain opens it, the stand-in holding regs after Reset Dongle, built
-    ''' in or out of engineering mode as the login leaves it (the login closes the module forms).
-    ''' </summary>
-    Private Shared Function OpenCharger(ByVal regs As String, Optional ByVal blnEng As Boolean = False) As frmCharger
-        Dim m As frmMain = MainForm()
-        UseRegisters(regs)
-        AnswerDialogs(DialogResult.OK, Sub() m.cmdResetDongle.PerformClick())
-        EngineeringMode(blnEng)
-        m.cmdCharger.PerformClick()
-        Return Controller.GetFormInstance("frmCharger", False)
-    End Function
-
-    Private Shared Function Reg(ByVal lngAddress As Long) As BadgerRegister
-        Return clsRegisterUpdatesCharger.GetRegUpdates.GetBadgerRegisterFromAddress(lngAddress)
-    End Function
-
     ''' <summary>Clicks b as a user does, on its tab.</summary>
     Private Shared Sub Click(ByVal b As Button)
         Dim c As Control = b

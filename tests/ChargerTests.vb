@@ -6,21 +6,6 @@ Imports SMB1380GUI.BadgerControls
 ''' </summary>
 Public Class ChargerTests
 
-    ''' <summary>
-    ''' The charger window as cmdCharger opens it, built in (or out of) engineering mode as the login
-    ''' leaves it.
-    ''' </summary>
-    Private Shared Function OpenCharger(Optional ByVal blnEng As Boolean = False) As frmCharger
-        Dim m As frmMain = MainForm()
-        EngineeringMode(blnEng)
-        m.cmdCharger.PerformClick()
-        Return Controller.GetFormInstance("frmCharger", False)
-    End Function
-
-    Private Shared Function Reg(ByVal lngAddress As Long) As BadgerRegister
-        Return clsRegisterUpdatesCharger.GetRegUpdates.GetBadgerRegisterFromAddress(lngAddress)
-    End Function
-
     ''' <summary>The register's value as the grid shows it.</summary>
     Private Shared Function Cell(ByVal f As frmCharger, ByVal lngAddress As Long) As String
         Return CStr(f.grdRegisters.Rows.Cast(Of DataGridViewRow).First(Function(r) CLng("&h" & r.Cells(0).Value) = lngAddress).Cells(1).Value)
@@ -237,7 +222,7 @@ Public Class ChargerTests
     <Fact>
     Public Sub PrintFileWritesTheFullAndCustomerReports()
         OnUi(Sub()
-                 Dim f As frmCharger = OpenCharger(True)
+                 Dim f As frmCharger = OpenCharger(blnEng:=True)
                  Dim strFile As String = TempFile("report.txt")
                  AnswerFileDialog(strFile, Sub() Controller.PrintFile(False, False, False, {1, 0}), "ACME")
                  Dim strFull As String = File.ReadAllText(strFile)

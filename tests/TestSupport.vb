@@ -83,6 +83,27 @@ Public Module TestSupport
     End Sub
 
     ''' <summary>
+    ''' The charger window as frmMain's cmdCharger opens it, built in or out of engineering mode as
+    ''' the login leaves it (the login closes the module forms); given regs, the stand-in holds them
+    ''' after Reset Dongle first.
+    ''' </summary>
+    Public Function OpenCharger(Optional ByVal regs As String = Nothing, Optional ByVal blnEng As Boolean = False) As frmCharger
+        Dim m As frmMain = MainForm()
+        If regs IsNot Nothing Then
+            UseRegisters(regs)
+            AnswerDialogs(DialogResult.OK, Sub() m.cmdResetDongle.PerformClick())
+        End If
+        EngineeringMode(blnEng)
+        m.cmdCharger.PerformClick()
+        Return Controller.GetFormInstance("frmCharger", False)
+    End Function
+
+    ''' <summary>The charger's register at lngAddress, as the program holds it.</summary>
+    Public Function Reg(ByVal lngAddress As Long) As BadgerRegister
+        Return clsRegisterUpdatesCharger.GetRegUpdates.GetBadgerRegisterFromAddress(lngAddress)
+    End Function
+
+    ''' <summary>
     ''' Runs action and answers every modal message box it opens with result. Returns the texts
     ''' of those boxes, in order.
     ''' </summary>
