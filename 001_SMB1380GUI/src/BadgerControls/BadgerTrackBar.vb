@@ -24,7 +24,7 @@ Public Class BadgerTrackBar
     Private _strPartFamilyList As String
     Private _strPartModule As String
     Private _SettingType As SettingType
-    Private _BadgerMain As clsBadgerMain = clsBadgerMain.GetBadgerMain(Me.FindForm().Name)
+    Private _BadgerMain As clsBadgerMain = If(Me.FindForm() Is Nothing, Nothing, clsBadgerMain.GetBadgerMain(Me.FindForm().Name))
     Private _intOffset As Int32
     Private _SummitType As SummitRegisterType
 
