@@ -53,7 +53,7 @@ Friend Class ViFpga
                                           ByVal iRegData As Integer, ByVal eBusSel As Integer)
 
         ' eBusSel is not used here.
-        Debug.Print(Hex(iSlaveAddr) & ", ", Hex(iRegAddr) & ", " & Hex(iRegData))
+        Debug.Print(Hex(iSlaveAddr) & ", " & Hex(iRegAddr) & ", " & Hex(iRegData))
 
 
     End Sub
@@ -69,7 +69,7 @@ Friend Class ViFpga
                                            ByVal iRegDataArray() As Integer, ByVal eBusSel As Integer)
 
         ' A Nothing array throws here, because Length is read.
-        Debug.Print(Hex(iSlaveAddr) & ", ", Hex(iRegAddr) & ", " & (iRegDataArray.Length))
+        Debug.Print(Hex(iSlaveAddr) & ", " & Hex(iRegAddr) & ", " & (iRegDataArray.Length))
 
     End Sub
     Public Shared Function I2CExtCtrlReadArray(ByVal iSlaveAddr As Integer, ByVal iRegAddrStart As Integer, _
