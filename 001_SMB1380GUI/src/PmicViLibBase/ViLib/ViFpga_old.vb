@@ -85,7 +85,7 @@ Friend Class ViFpga
 
 
         ' eBusSel and bIs16BitRegAddr are not used.
-        Debug.Print(Hex(iSlaveAddr) & ", ", Hex(iRegAddr) & ", " & Hex(iRegData))
+        Debug.Print(Hex(iSlaveAddr) & ", " & Hex(iRegAddr) & ", " & Hex(iRegData))
 
 
     End Sub
@@ -102,7 +102,7 @@ Friend Class ViFpga
                                            Optional ByVal bIs16BitRegAddr As Boolean = False)
 
         ' A Nothing array throws here, because Length is read.
-        Debug.Print(Hex(iSlaveAddr) & ", ", Hex(iRegAddr) & ", " & (iRegDataArray.Length))
+        Debug.Print(Hex(iSlaveAddr) & ", " & Hex(iRegAddr) & ", " & (iRegDataArray.Length))
 
     End Sub
     Public Shared Function I2CExtCtrlReadArray(ByVal iSlaveAddr As Integer, ByVal iRegAddrStart As Integer, _
