@@ -44,7 +44,7 @@ Public Class RegisterAccessType
     End Function
     ''' <summary>
     ''' Name and CSVName comparisons are exact and case-sensitive, so "rw" or "Read_Write" find
-    ''' nothing.
+    ''' nothing and return -1, which is no access type's id.
     ''' </summary>
     Public Function GetAccessTypeId(ByVal strName As String) As Integer
         For Each objRead As clsBadgerGlobals.BadgerReadWriteAttribute In _lstRegisterAccess
@@ -53,7 +53,7 @@ Public Class RegisterAccessType
             End If
         Next
 
-        Return Nothing
+        Return -1
 
     End Function
 
@@ -65,7 +65,7 @@ Public Class RegisterAccessType
             End If
         Next
 
-        Return Nothing
+        Return -1
 
     End Function
     Public Function GetAccessTypeNameFromCSV(ByVal strName As String) As String
