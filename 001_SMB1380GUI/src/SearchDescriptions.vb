@@ -450,9 +450,11 @@ Public Class SearchDescriptions
                     cboSearch.SelectedText = lstSearch.Text
                     lstSearch.Visible = False
                     Me.SendToBack()
-                ElseIf e.KeyCode = Keys.Space Or (e.KeyCode = Keys.Back) Then
+                ElseIf e.KeyCode = Keys.Space Then
                     'For Back or Spaceto Work I have to cut this event to reverse.
-                    cboSearch.SelectedText = cboSearch.Text
+                    cboSearch.SelectedText = cboSearch.Text & " "
+                ElseIf e.KeyCode = Keys.Back Then
+                    cboSearch.SelectedText = cboSearch.Text.Substring(0, Math.Max(0, cboSearch.Text.Length - 1))
                 Else
                     ' KeyCode.ToString gives the key name, so pressing Keys.B appends "b".
                     cboSearch.SelectedText = cboSearch.Text & e.KeyCode.ToString.ToLower
