@@ -277,7 +277,7 @@ Public Class clsADCEncoding
         ' gives 511.5, stored as 512.
         lngIndexValue = Math.Abs(dblValue) / dblUnits
 
-        If dblValue < 0 Then
+        If dblValue < 0 AndAlso lngIndexValue <> 0 Then
             lngIndexValue = ADCEncoding.TwosComplement(lngIndexValue, intBitCount)
             ' The sign goes at bit intBitCount. For 10 bits that is bit 2 of the high byte,
             ' which CalculateADC tests.
