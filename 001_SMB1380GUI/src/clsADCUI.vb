@@ -69,7 +69,7 @@ Public Class clsADCUI
 
             For Each s As clsBadgerMain.BadgerSettings In objCtrlRegs
 
-                Dim val As Long
+                Dim val As Long = -1
                 Dim acBits = s.NumOfBits
                 ' Fields of up to 8 bits are cut from this register's value alone. CByte throws
                 ' OverflowException for values above 255.
@@ -81,7 +81,7 @@ Public Class clsADCUI
                     Dim regValLow = Reg.RegisterValue
                     Dim regObj = objRegUpdates.GetBadgerRegisterFromAddress(Reg.FullAddress + 1)
                     Dim regValHigh = regObj.RegisterValue
-                    regValHigh = regValHigh And &HF
+                    regValHigh = regValHigh And &H7
                     Dim regValLong As Long = (regValHigh << 8) Or (regValLow And &HFF)
                     val = regValLong
                 ElseIf acBits = 16 Then
