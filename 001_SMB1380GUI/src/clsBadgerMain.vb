@@ -329,8 +329,8 @@ Public Class clsBadgerMain
         Dim tmpBit As Integer = 0
         ' The list must hold one register, sorted by StartingBit descending, as
         ' SortRegisterBitHelper leaves it. Example: fields (start 7, 3 bits) and (start 3, 3 bits)
-        ' give "40". Bit 4 is logged in the loop and bit 0 by the final check. An empty list
-        ' returns "".
+        ' give "40". Bit 4 is logged in the loop and bit 0 by the final loop. An empty list
+        ' returns "76543210".
         Dim intBit As Integer = 7 'the interger used to count from high bit
         For Each baby As BadgerSettings In lst
             tmpBit = baby.StartingBit
@@ -348,11 +348,12 @@ Public Class clsBadgerMain
                 End If
             End While
         Next
-        ' Only a remaining expected bit of exactly 0 is logged here. With fields (7, 3 bits) and
-        ' (3, 2 bits) the loop ends with intBit at 1, so nothing more is added.
-        If intBit = 0 Then
+        ' Every remaining expected bit down to 0 is logged here. With fields (7, 3 bits) and
+        ' (3, 2 bits) the loop ends with intBit at 1, so bits 1 and 0 are added.
+        While intBit >= 0
             strPrompt = strPrompt & intBit 'log missing bits for lsb
-        End If
+            intBit -= 1
+        End While
         Return strPrompt
     End Function
 
