@@ -181,7 +181,7 @@ Public Class clsChargerRegisters
         Registers.Add(Element)
         Element = New BadgerRegister() With {.Ftrim = 1, .No_Doc = 1, .Sec_Lock_Access = 1, .BitsUsedMask = &H7F, .RegisterValue = &H0, .Name = "ENG_SBQ_CFG1", .FullAddress = 4289, .Type = "6", .ReadWriteAttribute = "1"}
         Registers.Add(Element)
-        Element = New BadgerRegister() With {.Ftrim = 1, .No_Doc = 1, .Sec_Lock_Access = 1, .BitsUsedMask = &HFF, .RegisterValue = &H0, .Name = "ENG_SBQ_RESERVE2", .FullAddress = 4290, .Type = "6", .ReadWriteAttribute = "1"}
+        Element = New BadgerRegister() With {.Ftrim = 1, .No_Doc = 1, .Sec_Lock_Access = 1, .BitsUsedMask = &HFF, .RegisterValue = &H0, .Name = "ENG_SBQ_RESERVE1", .FullAddress = 4290, .Type = "6", .ReadWriteAttribute = "1"}
         Registers.Add(Element)
         Element = New BadgerRegister() With {.Ftrim = 1, .No_Doc = 1, .Sec_Lock_Access = 1, .BitsUsedMask = &HFF, .RegisterValue = &H0, .Name = "ENG_SBQ_RESERVE2", .FullAddress = 4291, .Type = "6", .ReadWriteAttribute = "1"}
         Registers.Add(Element)
