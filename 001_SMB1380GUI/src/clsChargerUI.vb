@@ -104,6 +104,7 @@ Public Class clsChargerUI
                         ' Only widths up to 8 and exactly 12 are decoded; any other width shows
                         ' this message.
                         MsgBox("Invalid bit count")
+                        lngValue = -1
 
                     End If
 
@@ -1266,7 +1267,7 @@ Public Class clsChargerUI
             If Not _frmCharger.ActiveControl.Name.ToUpper = "cboFloatVoltageCompensation".ToUpper Then
 
                 With _frmCharger.cboFloatVoltageCompensation
-                    Dim intIndex As Integer = .SelectedIndex
+                    Dim intIndex As Integer
                     .Items.Clear()
 
                     Dim intFVCompReg As Integer
@@ -1283,6 +1284,12 @@ Public Class clsChargerUI
                         .Items.Add(New BadgerList(_frmCharger.cboFloatVoltage.Items(intFVCompReg).ToString, intIndex, ""))
 
                     Next
+                    ' The selection follows the register, and is restored as a read, so no stale
+                    ' value is written and the float voltage change is not refreshed away.
+                    Dim blnRead As Boolean = gblnRead
+                    gblnRead = True
+                    .SelectedIndex = .GetItemDataIndex(clsRegisterUpdatesCharger.GetRegUpdates.GetBadgerRegisterValueFromAddress(.Register))
+                    gblnRead = blnRead
 
                 End With
 
