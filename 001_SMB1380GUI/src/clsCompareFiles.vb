@@ -39,7 +39,7 @@ Public Class clsCompareFiles
 
         If strFilePath1.Length <> 0 And (IO.File.Exists(strFilePath1) = True) Then
             lst1 = GetListFromFile(strFilePath1)
-            If lst1(0) = "Error" Then
+            If lst1.Count > 0 AndAlso lst1(0) = "Error" Then
                 Return
             End If
         Else
@@ -49,7 +49,7 @@ Public Class clsCompareFiles
 
         If strFilePath2.Length <> 0 And (IO.File.Exists(strFilePath2) = True) Then
             lst2 = GetListFromFile(strFilePath2)
-            If lst2(0) = "Error" Then
+            If lst2.Count > 0 AndAlso lst2(0) = "Error" Then
                 Return
             End If
         Else
