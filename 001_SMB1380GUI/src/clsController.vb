@@ -615,7 +615,8 @@ Public Class clsController
                     .WriteConfigCSV(strFileName)
                 End If
             End With
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Sub LoadHexFileCharger(Optional ByVal strPath As String = "")
@@ -624,9 +625,17 @@ Public Class clsController
                 ' This flag stays set for the whole load and is cleared in Finally, even when the
                 ' read throws.
                 gblnReadingFromHexFile = True
+                Dim intResult As Integer
+                Try
+                    intResult = .ReadXML("Select hex file", strPath)
+                Catch ex As Exception
+                    ' A file that fails partway may have updated some registers, so the form is
+                    ' still refreshed from them below.
+                    MessageBox.Show(ex.Message)
+                End Try
                 ' Nothing compares as zero for a numeric result, so only a negative return from
                 ' ReadXML counts as failure and leaves the form untouched.
-                If .ReadXML("Select hex file", strPath) < Nothing Then
+                If intResult < Nothing Then
                     'Error
                 Else
                     UpdateControlsFromRegs(_frmCharger.Name)
@@ -636,7 +645,8 @@ Public Class clsController
                     ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
                 End If
             End With
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             gblnReadingFromHexFile = False
         End Try
@@ -673,7 +683,8 @@ Public Class clsController
                     .WriteConfigCSV(strFileName)
                 End If
             End With
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Sub LoadHexFileADC(Optional ByVal strPath As String = "")
@@ -1206,6 +1217,7 @@ Public Class clsController
             strXMLWriter.Close()
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -1228,6 +1240,7 @@ Public Class clsController
             Exit Sub
         Finally
         End Try
+        If strFileName.Length = 0 Then Exit Sub
 
         Try
             Cursor.Current = Cursors.WaitCursor
@@ -1237,7 +1250,8 @@ Public Class clsController
             lstRegisters.AddRange(objRegUpdatesADC.Registers)
             Controller.DumpRegsToCSV(strFileName, lstRegisters, blnPrintAll, True)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Sub
         Finally
             Cursor.Current = Cursors.Default
         End Try
