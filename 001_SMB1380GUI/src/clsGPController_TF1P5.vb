@@ -374,7 +374,7 @@ Public Class clsGPController_TF1P5
     Public Sub SendBusPark(ByVal intType As ProtocolType)
         With _frm
             Select Case intType
-                Case 0
+                Case ProtocolType.TF_SPMI
                     Dim spmi As New SPMIDongle.clsSPMI
                     spmi.SendSPMIBusPark()
                 Case Else
@@ -664,7 +664,7 @@ Public Class clsGPController_TF1P5
 
                     If row.Cells(0).Value.ToString.ToUpper.StartsWith("MESSAGEBOX") Then
                         'check for possible exception
-                        If IsNothing(row.Cells(1).Value.ToString) = True Or row.Cells(1).Value.ToString.Length = 0 Then
+                        If IsNothing(row.Cells(1).Value) = True OrElse row.Cells(1).Value.ToString.Length = 0 Then
                             ' With an empty data cell, the text after "MESSAGEBOX" on the address
                             ' cell becomes the message.
                             MsgBox(row.Cells(0).Value.ToString.ToUpper.Replace("MESSAGEBOX", ""))
@@ -715,7 +715,7 @@ Public Class clsGPController_TF1P5
 
                     If row.Cells(0).Value.ToString.ToUpper.StartsWith("MESSAGEBOX") Then
                         'check for possible exception
-                        If IsNothing(row.Cells(1).Value) = True Then
+                        If IsNothing(row.Cells(1).Value) = True OrElse row.Cells(1).Value.ToString.Length = 0 Then
                             MsgBox(row.Cells(0).Value.ToString.ToUpper.Replace("MESSAGEBOX", ""))
                         Else
                             MsgBox(row.Cells(1).Value.ToString)
@@ -960,7 +960,7 @@ Public Class clsGPController_TF1P5
         Dim intByteCount As Integer = 1
 
         Select Case _ProtocolType
-            Case 2
+            Case ProtocolType.TF_I2C
 
             Case Else
                 Exit Sub
