@@ -359,8 +359,7 @@ Public Class clsGPController_TF3P0
 
                 Case ProtocolType.TF_I2C
                     clsProjectGlobals.oI2C.SlaveAddress = .txtSlaveId.Value
-                    Dim lngLowAddress As Long = GetRegisterAddress()
-                    clsProjectGlobals.oI2C.WriteI2C(lngLowAddress, &HD0)
+                    clsProjectGlobals.oI2C.WriteI2C(&HD0, intData)
             End Select
 
         End With
@@ -471,7 +470,7 @@ Public Class clsGPController_TF3P0
                     If .RowCount >= 256 Then intAddressLower = 0 'Only for assuming every address is scanned
                     For i As Integer = 0 To .RowCount - 1 Step intByteCount
                         If ((intAddressLower + i) >= 256) Then Exit For 'Completed 256 reads
-                        lngLowAddress = ((intAddressUpper << 8) Or (intAddressLower + 1)) And &HFFFF  '2 byte address
+                        lngLowAddress = ((intAddressUpper << 8) Or (intAddressLower + i)) And &HFFFF  '2 byte address
                         Dim intData() As Integer = clsProjectGlobals.oI2C.ReadI2C(lngLowAddress, intByteCount)
                         If intData(0) <> -1 Then
                             .Rows(i).Cells(1).Value = Hex(intData(0)).PadLeft(2, "0")
@@ -557,9 +556,10 @@ Public Class clsGPController_TF3P0
         ' A cancelled dialog leaves the name empty and nothing is loaded.
         If Len(Trim(strFileName)) = 0 Then Exit Sub
 
-        Dim reader As StreamReader = File.OpenText(strFileName)
+        Dim reader As StreamReader = Nothing
 
         Try
+            reader = File.OpenText(strFileName)
             If Len(Trim(strFileName)) <> 0 Then
                 If File.Exists(strFileName) Then
                     'Data read back
@@ -618,7 +618,7 @@ Public Class clsGPController_TF3P0
             MessageBox.Show(ex.Message)
         Finally
             ' The reader is closed even when a line fails to parse.
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
     End Sub
@@ -677,7 +677,7 @@ Public Class clsGPController_TF3P0
                 For Each row As DataGridViewRow In .grdLoadFile.Rows
                     If row.IsNewRow Then Exit For
                     If row.Cells(0).Value.ToString.ToUpper.StartsWith("MESSAGEBOX") Then
-                        If IsNothing(row.Cells(1).Value) Then
+                        If IsNothing(row.Cells(1).Value) OrElse row.Cells(1).Value.ToString.Length = 0 Then
                             MsgBox(row.Cells(0).Value.ToString.ToUpper.Replace("MESSAGEBOX", ""))  'Remove keyword, column1 has message
                         Else
                             MsgBox(row.Cells(1).Value.ToString)
@@ -879,7 +879,7 @@ Public Class clsGPController_TF3P0
         Dim oHWI2C As New SPMIDongle.clsHWI2C
         Dim i As Integer = 1
         Select Case _ProtocolType
-            Case 2
+            Case ProtocolType.TF_I2C
                 With frmGP.grdReadMultiple
                     ' Repeats until the button text is no longer "Stop". DoEvents lets the click
                     ' that changes it be handled, and each pass waits 500 ms.
@@ -929,6 +929,8 @@ Public Class clsGPController_TF3P0
         Select Case _ProtocolType
             Case ProtocolType.TF_I2C_16
                 intRetVal = clsProjectGlobals.oI2C.CheckForAck(intSlaveId)
+            Case ProtocolType.TF_I2C
+                intRetVal = clsProjectGlobals.oI2C.CheckForAck(Convert.ToInt32(_frm.txtSlaveId.Value))
         End Select
         ' A return value of 1 means no acknowledge.
         If intRetVal = 1 Then
@@ -939,18 +941,18 @@ Public Class clsGPController_TF3P0
     End Sub
 
     Public Sub FindNextAddress(ByVal intType As SPMIDongle.clsGlobals.ProtocolType)
-        ' The search starts one above the current slave ID, so repeated clicks walk upward through
-        ' addresses.
-        Dim intSlaveId As Integer = Convert.ToInt32(_frm.txtSlaveId16.Value + 1)
+        ' The search starts two above the current slave ID (oI2C probes even addresses only), so
+        ' repeated clicks walk upward through addresses.
+        Dim intSlaveId As Integer = Convert.ToInt32(If(_ProtocolType = ProtocolType.TF_I2C_16, _frm.txtSlaveId16.Value, _frm.txtSlaveId.Value) + 2)
         Dim intRetVal As Integer = -1
         Select Case _ProtocolType
-            Case ProtocolType.TF_I2C_16
+            Case ProtocolType.TF_I2C_16, ProtocolType.TF_I2C
                 intRetVal = clsProjectGlobals.oI2C.FindNextSlaveAddress(intSlaveId)
         End Select
 
         ' -1 means no responding address was found.
         If intRetVal <> -1 Then
-            _frm.txtSlaveId.Value = intRetVal
+            If _ProtocolType = ProtocolType.TF_I2C_16 Then _frm.txtSlaveId16.Value = intRetVal Else _frm.txtSlaveId.Value = intRetVal
             MsgBox("Found " & Hex(intRetVal).ToString.PadLeft(2, "0"))
         Else
             MsgBox("Not found")
