@@ -400,9 +400,8 @@ Public Class clsHexFileADC
         If Not IsNothing(nodDoc) Then
             R1 = doc.SelectSingleNode("/TalvavanPMIC/battery_thermistor_values/R1")
             If Not IsNothing(R1) Then
-                ' CLng rounds to a whole number before storing as Double, so a saved 10000.5 reads
-                ' back as 10000 (banker's rounding).
-                dblThermParams(0) = CLng(R1.InnerText)
+                ' CDbl keeps the fractional part, so a saved 10000.5 reads back as 10000.5.
+                dblThermParams(0) = CDbl(R1.InnerText)
             Else
                 intRet = -25
             End If
@@ -410,7 +409,7 @@ Public Class clsHexFileADC
 
             RT = doc.SelectSingleNode("/TalvavanPMIC/battery_thermistor_values/RT")
             If Not IsNothing(RT) Then
-                dblThermParams(1) = CLng(RT.InnerText)
+                dblThermParams(1) = CDbl(RT.InnerText)
             Else
                 intRet = -26
             End If
@@ -418,7 +417,7 @@ Public Class clsHexFileADC
 
             Beta = doc.SelectSingleNode("/TalvavanPMIC/battery_thermistor_values/Beta")
             If Not IsNothing(Beta) Then
-                dblThermParams(2) = CLng(Beta.InnerText)
+                dblThermParams(2) = CDbl(Beta.InnerText)
             Else
                 intRet = -27
             End If
@@ -426,7 +425,7 @@ Public Class clsHexFileADC
 
             skinR1 = doc.SelectSingleNode("/TalvavanPMIC/skin_thermistor_values/R1")
             If Not IsNothing(skinR1) Then
-                dblThermParams(3) = CLng(skinR1.InnerText)
+                dblThermParams(3) = CDbl(skinR1.InnerText)
             Else
                 intRet = -28
             End If
@@ -434,7 +433,7 @@ Public Class clsHexFileADC
 
             skinRT = doc.SelectSingleNode("/TalvavanPMIC/skin_thermistor_values/RT")
             If Not IsNothing(skinRT) Then
-                dblThermParams(4) = CLng(skinRT.InnerText)
+                dblThermParams(4) = CDbl(skinRT.InnerText)
             Else
                 intRet = -29
             End If
@@ -442,7 +441,7 @@ Public Class clsHexFileADC
 
             skinBeta = doc.SelectSingleNode("/TalvavanPMIC/skin_thermistor_values/Beta")
             If Not IsNothing(skinBeta) Then
-                dblThermParams(5) = CLng(skinBeta.InnerText)
+                dblThermParams(5) = CDbl(skinBeta.InnerText)
             Else
                 intRet = -30
             End If
