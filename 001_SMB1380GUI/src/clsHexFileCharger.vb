@@ -150,7 +150,13 @@ Public Class clsHexFileCharger
             ' With no resolver, external DTDs and entities are not fetched while loading.
             xmlDoc.XmlResolver = Nothing
 
-            xmlDoc.Load(strFilePath)
+            Try
+                xmlDoc.Load(strFilePath)
+            Catch ex As Exception
+                MsgBox("Error reading hex file" & vbCrLf & ex.Message)
+                xmlDoc = Nothing
+                Return -1
+            End Try
 
             ' The header is read first, so a header error returns before any register is updated.
             intError = GetHeaderInfo(xmlDoc)
@@ -282,9 +288,9 @@ Public Class clsHexFileCharger
     End Function
 
     Public Sub WriteConfigCSV(ByVal strFileName As String)
-        ' Only a lowercase ".xml" is swapped for ".csv". Any other name is used as given, and
-        ' CreateText overwrites an existing file.
-        strFileName = strFileName.Replace(".xml", ".csv")
+        ' An ".xml" ending in any letter case is swapped for ".csv". Any other name is used as
+        ' given, and CreateText overwrites an existing file.
+        strFileName = System.Text.RegularExpressions.Regex.Replace(strFileName, "\.xml$", ".csv", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
         Dim mUpdates As clsRegisterUpdatesCharger = clsRegisterUpdatesCharger.GetRegUpdates
         Dim lst As List(Of BadgerRegister) = mUpdates.Registers
 
