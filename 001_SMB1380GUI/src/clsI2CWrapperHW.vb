@@ -134,7 +134,7 @@ Public Class clsI2CWrapperHW
             'write byte
             objI2C.WriteByte_16Bit(_SlaveAddress, intSA(1), br.RegisterValue)
         Catch ex As Exception
-            'DO NOTHING
+            Throw
         End Try
         Return br
     End Function
@@ -229,8 +229,9 @@ Public Class clsI2CWrapperHW
 
         Dim ack As Boolean = False
         Dim intRetries As Integer = 5
-        Dim intSlaveAddrFound As Integer = objI2C.CheckForAck(intSlaveId)
+        Dim intSlaveAddrFound As Integer
         For i As Integer = 0 To intRetries - 1
+            intSlaveAddrFound = objI2C.CheckForAck(intSlaveId)
             If Not intSlaveAddrFound = &HFF Then
                 ack = True
                 Exit For
