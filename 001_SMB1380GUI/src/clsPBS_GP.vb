@@ -183,9 +183,10 @@ Public Class clsPBS_GP
             MessageBox.Show(ex.Message)
         End Try
 
+        Dim objReader As StreamReader = Nothing
         Try
             If File.Exists(sFileName) Then
-                Dim objReader As StreamReader = System.IO.File.OpenText(sFileName)
+                objReader = System.IO.File.OpenText(sFileName)
 
                 Dim alTemp As New ArrayList
                 Do While objReader.Peek() >= 0
@@ -200,7 +201,7 @@ Public Class clsPBS_GP
                         sValue = sValue.Replace("0x", "")
                         ' Hex text is padded to 8 digits, so "0xFF" becomes "000000FF".
                         If sValue.Length > 8 Then
-                            sValue = sValue.Substring(0, 7)
+                            sValue = sValue.Substring(0, 8)
                         End If
                         sValue = sValue.PadLeft(8, "0")
                         Dim iData(3) As Integer
@@ -233,6 +234,7 @@ Public Class clsPBS_GP
                 Return alReturn
             End If
         Catch ex As Exception
+            If objReader IsNot Nothing Then objReader.Close()
             MsgBox(ex.Message)
             Dim alErr(3) As Integer
             alErr(0) = -1000
