@@ -192,9 +192,10 @@ Public Class clsPBS_GP_TF1P5
         Finally
         End Try
 
+        Dim sr As StreamReader = Nothing
         Try
             If File.Exists(strFileName) Then
-                Dim sr As StreamReader = System.IO.File.OpenText(strFileName)
+                sr = System.IO.File.OpenText(strFileName)
                 Dim alVals As New ArrayList(), alValsOut As New ArrayList
                 Dim strLine As String
                 Dim aLine() As String
@@ -211,7 +212,7 @@ Public Class clsPBS_GP_TF1P5
                         ' load in the -1000 result.
                         strData = aLine(2)
                         strData = strData.Replace("0x", "")
-                        If strData.Length > 8 Then strData = strData.Substring(0, 7)
+                        If strData.Length > 8 Then strData = strData.Substring(0, 8)
                         strData = strData.PadLeft(8, "0")
                         Dim intResult(3) As Integer
                         For i = 0 To 3
@@ -244,6 +245,7 @@ Public Class clsPBS_GP_TF1P5
                 Return alValsOut
             End If
         Catch ex As Exception
+            If sr IsNot Nothing Then sr.Close()
             MsgBox(ex.Message)
             Dim intVal(3) As Integer
             intVal(0) = -1000
