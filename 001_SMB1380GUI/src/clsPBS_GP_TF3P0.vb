@@ -245,9 +245,9 @@ Public Class clsPBS_GP_TF3P0
 
         ' If the dialog threw, strFileName is still "", File.Exists fails, and the -2000 result is
         ' returned.
+        Dim fileReader As IO.StreamReader = Nothing
         Try
             If IO.File.Exists(strFileName) Then
-                Dim fileReader As IO.StreamReader
                 fileReader = IO.File.OpenText(strFileName)
                 Dim alIntFromFile As New ArrayList
                 Dim intBytes() As Integer
@@ -256,11 +256,11 @@ Public Class clsPBS_GP_TF3P0
                     If strLine.Contains("Reg_Write_ExtL4") Then
                         Dim s() As String = strLine.Split(",")
                         Dim straddress As String = s(2)
-                        straddress = straddress.Replace("0x", "")
-                        ' Values longer than 8 hex digits keep only their first seven characters
-                        ' before padding. For example, "123456789" becomes "01234567".
+                        straddress = straddress.Replace("0x", "").Trim()
+                        ' Values longer than 8 hex digits keep only their first eight characters
+                        ' before padding. For example, "123456789" becomes "12345678".
                         If straddress.Length > 8 Then
-                            straddress = straddress.Substring(0, 7)
+                            straddress = straddress.Substring(0, 8)
                         End If
                         ' For example, "0x1234ABCD" becomes "1234ABCD". Then i = 0 takes
                         ' Substring(6, 2) = "CD" as byte 0, and i = 3 takes Substring(0, 2) = "12"
@@ -291,6 +291,7 @@ Public Class clsPBS_GP_TF3P0
             alErr.Add(intErr)
             Return alErr
         Catch exp As Exception
+            If fileReader IsNot Nothing Then fileReader.Close()
             MsgBox(exp.Message)
             Dim alErr = New ArrayList
             Dim intErr(3) As Integer
