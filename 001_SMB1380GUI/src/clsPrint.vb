@@ -159,6 +159,7 @@ Public Class clsPrint
                             mainCtrl1 = bm.GetControlFromRegBit(tCtrl1, lngReg, l1.StartingBit, l1.NumOfBits, l1.RegType)
                             If mainCtrl1 Is Nothing Then
                                 MsgBox("Could not find matching control for: " & ControlChars.NewLine & "Register: " & Hex(lngReg) & ControlChars.NewLine & "Bit: " & l1.StartingBit & ControlChars.NewLine & "Num of bits: " & l1.NumOfBits)
+                                Continue For
                             End If
                             ' GetPrintInfo receives a copy of sLine1, so nothing it sets comes
                             ' back here. Each line it produces goes straight into AL1.
@@ -253,14 +254,16 @@ Public Class clsPrint
                             Dim ctrl1 As Control = T1
                             Dim ctrl As SMB1380GUI.BadgerControls.BadgerTrackBar = CType(ctrl1, SMB1380GUI.BadgerControls.BadgerTrackBar)
                             If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And O1.SearchPartFamily(ctrl.PartFamilyList) Then
-                                ' For these two track bars Value is not assigned, so it keeps
-                                ' whatever the passed-in copy of sLine1 held.
+                                ' These two track bars print the track bar Value like the
+                                ' others.
                                 Select Case ctrl1.Name
                                     Case "trkLBVDT"
                                         sLine1.Description = CType(mainCtrl1.Tag, String)
+                                        sLine1.Value = CType(ctrl.Value, String)
                                         sLine1.RegisterBit = ctrl.RegisterBitDescNoType()
                                     Case "trkFloatVoltage"
                                         sLine1.Description = CType(mainCtrl1.Tag, String)
+                                        sLine1.Value = CType(ctrl.Value, String)
                                         sLine1.RegisterBit = ctrl.RegisterBitDescNoType()
                                     Case Else
                                         sLine1.Description = CType(mainCtrl1.Tag, String)
@@ -367,6 +370,7 @@ Public Class clsPrint
             mainCtrl1 = bm.GetControlFromRegBit(tabCtrl, lngReg, l1.StartingBit, l1.NumOfBits, l1.RegType)
             If mainCtrl1 Is Nothing Then
                 MsgBox("Could not find matching control for: " & ControlChars.NewLine & "Register: " & Hex(lngReg) & ControlChars.NewLine & "Bit: " & l1.StartingBit & ControlChars.NewLine & "Num of bits: " & l1.NumOfBits)
+                Continue For
             End If
             ' A new PrintLine starts with all fields Nothing, which concatenates as an empty
             ' string.
