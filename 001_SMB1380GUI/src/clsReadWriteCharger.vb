@@ -98,6 +98,7 @@ Public Class clsReadWriteCharger
             obj.PlotChart()
             clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             clsProjectGlobals.Controller.UpdateDongleStatus()
@@ -404,6 +405,7 @@ Public Class clsReadWriteCharger
             _frmCharger.ToolStripProgressBar1.Visible = False
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             clsProjectGlobals.Controller.UpdateDongleStatus()
@@ -419,6 +421,7 @@ Public Class clsReadWriteCharger
     ''' queued with its value as held here, without merging a chip read-back.
     ''' </summary>
     Public Sub WriteRegistersChargerSeq()
+        Dim blnSeqOpen As Boolean = False
         Cursor.Current = Cursors.WaitCursor
         objUICharger.EnableDisableOnI2CTx(False)
 
@@ -436,6 +439,7 @@ Public Class clsReadWriteCharger
             lstRegs = objRegUpdatesCharger.Registers
 
             clsProjectGlobals.oI2C.SeqInit(clsProjectGlobals.gintTFSeqSelect) 'just calling one time
+            blnSeqOpen = True
             For Each Reg In lstRegs
                 If Reg.FullAddress = &HE45 Then
 
@@ -500,10 +504,17 @@ Public Class clsReadWriteCharger
                 End If
             Next
 
+            blnSeqOpen = False
             clsProjectGlobals.oI2C.SeqDone()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            If blnSeqOpen Then
+                Try
+                    clsProjectGlobals.oI2C.SeqDone()
+                Catch
+                End Try
+            End If
         Finally
             objUICharger.EnableDisableOnI2CTx(True)
             Cursor.Current = Cursors.Default
@@ -553,7 +564,8 @@ Public Class clsReadWriteCharger
                     iCmd = CLng(Val(strCommand.ToUpper.Replace("CMD", "&H")))
                     objWrReg = CType(objRegUpdatesCharger.GetBadgerRegisterFromAddress(iCmd), BadgerRegister)
                     objWrReg = CType(clsProjectGlobals.oI2C.WriteI2C(objWrReg), BadgerRegister)
-                    _frmCharger.ToolTip1.SetToolTip(_frmCharger.cmd1240, "Last command sent: " & Hex(objWrReg.RegisterValue).PadLeft(2, "0"c))
+                    Dim ctlCmd() As Control = _frmCharger.Controls.Find(strCommand, True)
+                    If ctlCmd.Length > 0 Then _frmCharger.ToolTip1.SetToolTip(ctlCmd(0), "Last command sent: " & Hex(objWrReg.RegisterValue).PadLeft(2, "0"c))
 
                 Case "CMD1042"
                     Dim RegStatus As BadgerRegister
@@ -642,10 +654,11 @@ Public Class clsReadWriteCharger
     ''' </summary>
     Public Function ReadDieTemperature() As String
         Dim str As String
+        Dim intOrgTLIM As Integer = -1
         Try
             ' The TLIM bit is forced on for the measurement, and its prior value is kept so the
             ' restore call below can write it back.
-            Dim intOrgTLIM As Integer = ForceTLIM(True)
+            intOrgTLIM = ForceTLIM(True)
             Dim Hexcode As Long = ReadADCRegister(ADCChannel._DieTemp)
             Dim dblV_0p625 As Double = GetADCVoltageFromHexCode(Hexcode)
             Dim dblV_0p625_Caliberated As Double = GetCaliberatedValue(dblV_0p625)
@@ -660,6 +673,12 @@ Public Class clsReadWriteCharger
         Catch ex As Exception
             ' Any failure in the ADC sequence returns an empty string instead of a temperature.
             str = ""
+            If intOrgTLIM >= 0 Then
+                Try
+                    ForceTLIM(False, intOrgTLIM)
+                Catch
+                End Try
+            End If
         End Try
         Return str
     End Function
@@ -997,6 +1016,8 @@ Public Class clsReadWriteCharger
 
         End Try
 
+        If Len(Trim(strFilename)) = 0 Then Exit Sub
+
         ' The answer is passed on as blnReadRegister.
         blnReadRegister = MsgBox("Read registers?" + vbCrLf + "Select 'Yes' to read registers again" + vbCrLf & "Select 'No' to dump current values", vbYesNo) = vbYes
 
@@ -1008,7 +1029,8 @@ Public Class clsReadWriteCharger
             clsProjectGlobals.Controller.DumpRegsToCSV(strFilename, lstRegs, blnPrintAll, blnReadRegister)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Sub
         Finally
 
         End Try
