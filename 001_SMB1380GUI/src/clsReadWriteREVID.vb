@@ -22,7 +22,7 @@ Public Class clsReadWriteREVID
         Dim intI2CRegister As Integer = &H8 'must readall since clrs the bits on a read
         Dim intAnalogCount As Integer = 0
         Cursor.Current = Cursors.WaitCursor
-        ' Any exception ends the read without reaching the caller. The Finally block still
+        ' Any exception ends the read and is reported to the user. The Finally block still
         ' refreshes the dongle status, resets the bar and restores the cursor.
         Try
             Dim lstRegs As List(Of BadgerRegister) = objRegUpdatesREVID.Registers
@@ -61,6 +61,7 @@ Public Class clsReadWriteREVID
             clsUpdateRevIdReg.ShowRegValues(objRegUpdatesREVID.Registers, &H10)
             Controller.ScrollConfigGridByRegister(_frmREVID.grdRegisters, &H0)
         Catch ex As Exception
+            MessageBox.Show("Register read failed: " & ex.Message, "Read Registers", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Controller.UpdateDongleStatus()
             _frmREVID.ToolStripProgressBar1.Value = 0
@@ -96,6 +97,7 @@ Public Class clsReadWriteREVID
                 End With
             Next
         Catch ex As Exception
+            MessageBox.Show("Register write failed; the chip may be partly written: " & ex.Message, "Write Registers", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Controller.UpdateDongleStatus()
             Cursor.Current = Cursors.Default
