@@ -54,8 +54,7 @@ Public Class clsSPMIWrapper_TF_3P0
     ''' <param name="br"></param>
     ''' <returns>a 1-byte array </returns>
     Public Function ReadI2C(ByVal br As BadgerRegister) As Byte()
-        ' Starts empty, so any failure caught below returns a zero-length array rather than
-        ' Nothing.
+        ' Starts empty. Any failure caught below is passed on to the caller.
         Dim bytRegisters() As Byte = {}
         Dim intRawData() As Integer = {}
         Dim intSID As Integer
@@ -89,12 +88,12 @@ Public Class clsSPMIWrapper_TF_3P0
             ReDim bytRegisters(0 To intRawData.Length - 1)
             For i = 0 To intRawData.Length - 1
                 ' Each Integer is narrowed into a Byte. A value outside 0 to 255 throws
-                ' OverflowException, which the Catch swallows, so that byte and the ones after
-                ' it stay 0.
+                ' OverflowException, which reaches the caller.
                 bytRegisters(i) = CInt(intRawData(i))
             Next
 
         Catch ex As Exception
+            Throw
         End Try
 
         'done
@@ -152,8 +151,7 @@ Public Class clsSPMIWrapper_TF_3P0
     ''' </summary>
     ''' <param name="br">Example: DCS_CTL_REG_BASE for DCS_CTL_REG_BASE altered with data</param>
     Public Sub WriteI2C(ByVal br As BadgerRegister)
-        ' Any exception, including one from either bus write, is swallowed, so the caller gets
-        ' no sign that the write failed.
+        ' Any exception, including one from either bus write, is passed on to the caller.
         Try
             Dim intDataArray(0) As Integer
             Dim lngFullAddress As Long
@@ -192,6 +190,7 @@ Public Class clsSPMIWrapper_TF_3P0
             ViLib.ViFpga.SpmiSendWriteCmdExtLong(lngSIDPID, intAddress, strData)
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -285,6 +284,7 @@ Public Class clsSPMIWrapper_TF_3P0
             ViLib.ViFpga.SpmiSendWriteCmdExtLong(lngSIDPID, intAddress, strData)
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -409,10 +409,10 @@ Public Class clsSPMIWrapper_TF_3P0
     End Function
 
     ''' <summary>
-    ''' Read 1-byte at full address from PBS RAM
+    ''' Read 4 bytes at full address from PBS RAM
     ''' </summary>
     ''' <param name="intAddress"></param>
-    ''' <returns>a 1-byte array</returns>
+    ''' <returns>a 4-byte array</returns>
     Private Function Read_Indirect_Single_PBS(ByVal intAddress As Integer) As Byte()
         Dim objIndirect As New IndirectAddressing
         Dim intRawData() As Integer
@@ -426,7 +426,7 @@ Public Class clsSPMIWrapper_TF_3P0
         With objIndirect
             Dim lngSIDPID As Long = GetSIDPID(CInt(.SLAVE_ID), CInt(.PBS_PERIPHERAL_ID))
 
-            intRawData = ViLib.ViFpga.SpmiSendReadCmdExtLong(lngSIDPID, CInt(.MEM_INTF_RD_DATA0), 1)
+            intRawData = ViLib.ViFpga.SpmiSendReadCmdExtLong(lngSIDPID, CInt(.MEM_INTF_RD_DATA0), 4)
 
             'make a byte array
             ReDim bytDataArray(0 To intRawData.Length - 1)
@@ -436,7 +436,7 @@ Public Class clsSPMIWrapper_TF_3P0
 
         End With
 
-        'done, return 1-byte array
+        'done, return 4-byte array
         Return bytDataArray
     End Function
 
