@@ -141,7 +141,7 @@ Public Class clsTestsModes
         TempTestMode.StatusBit = 3
         _dict.Add(TempTestMode, TempTestMode.SignalName)
 
-        TempTestMode.SignalName = "d_a2d_dcin_lvuv"
+        TempTestMode.SignalName = "d_a2d_usbin_lvuv"
         TempTestMode.DTESTNum = 1
         TempTestMode.CommandReg1 = 5860
         TempTestMode.CommandData1 = 114
