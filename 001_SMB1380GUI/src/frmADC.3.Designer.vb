@@ -24,7 +24,7 @@ Partial Class frmADC
         Me.TableLayoutPanel10.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.TableLayoutPanel10.ColumnCount = 1
         Me.TableLayoutPanel10.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.TableLayoutPanel10.Controls.Add(Me.chkHWConvNeededCH8, 0, 0)
+        Me.TableLayoutPanel10.Controls.Add(Me.chkHWConvNeededCH7, 0, 6)
         Me.TableLayoutPanel10.Controls.Add(Me.chkHWConvNeededCH6, 0, 5)
         Me.TableLayoutPanel10.Controls.Add(Me.chkHWConvNeededCH5, 0, 4)
         Me.TableLayoutPanel10.Controls.Add(Me.chkHWConvNeededCH4, 0, 3)

@@ -864,7 +864,7 @@ Partial Class frmADC
         Me.chkHWConvNeededCH8.HiddenInGUI = False
         Me.chkHWConvNeededCH8.SettingIndex = 0
         Me.chkHWConvNeededCH8.InversePolarity = False
-        Me.chkHWConvNeededCH8.Location = New System.Drawing.Point(3, 38)
+        Me.chkHWConvNeededCH8.Location = New System.Drawing.Point(317, 14)
         Me.chkHWConvNeededCH8.Name = "chkHWConvNeededCH8"
         Me.chkHWConvNeededCH8.NumOfBits = 0
         Me.chkHWConvNeededCH8.PartFamilyList = Nothing

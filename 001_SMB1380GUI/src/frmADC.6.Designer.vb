@@ -334,7 +334,7 @@ Partial Class frmADC
         Me.grpChannel8.Controls.Add(Me.chkUseInputBufferCH8)
         Me.grpChannel8.Controls.Add(Me.chkLongHWSettlingEnableCH8)
         Me.grpChannel8.Controls.Add(Me.chkConversionReqCH8)
-        Me.grpChannel8.Controls.Add(Me.chkHWConvNeededCH7)
+        Me.grpChannel8.Controls.Add(Me.chkHWConvNeededCH8)
         Me.grpChannel8.Controls.Add(Me.Label16)
         Me.grpChannel8.Controls.Add(Me.Panel2)
         Me.grpChannel8.Controls.Add(Me.Label273)
