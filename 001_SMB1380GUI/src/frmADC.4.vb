@@ -298,10 +298,11 @@ Public Class clsReadWriteADC
             Controller.ScrollConfigGridByRegister(_frmADC.grdRegisters, 0)
 
         Catch ex As Exception
-
+            MsgBox("Error reading registers", MsgBoxStyle.Critical)
         Finally
             Controller.UpdateDongleStatus()
             _frmADC.ToolStripProgressBar1.Value = 0
+            _frmADC.ToolStripProgressBar1.Visible = False
             Windows.Forms.Cursor.Current = Cursors.Default
         End Try
 
@@ -349,7 +350,7 @@ Public Class clsReadWriteADC
 
 
         Catch ex As Exception
-
+            MsgBox("Error writing registers", MsgBoxStyle.Critical)
         Finally
             Controller.UpdateDongleStatus()
             Windows.Forms.Cursor.Current = Cursors.Default
