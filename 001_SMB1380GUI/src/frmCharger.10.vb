@@ -11,9 +11,10 @@ Partial Public Class frmCharger
     Private Sub llblIpCat_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblIpCat.LinkClicked
         Dim dogIPValueItem As BadgerList
         dogIPValueItem = New BadgerList
-        ' A register must be selected. With none, SelectedItem is Nothing and reading ItemData
-        ' below fails.
+        ' A register must be selected. With none, SelectedItem is Nothing and no link is
+        ' opened.
         dogIPValueItem = CType(cboRegisters.SelectedItem, BadgerList)
+        If dogIPValueItem Is Nothing Then Exit Sub
         Dim ipAddress As Long
         ' Keeps bits 8 to 15 of the item data and drops the low byte, so every register in the
         ' same 256-address block gives the same address. For example, &H1642 becomes &H1600.
