@@ -200,7 +200,7 @@ Partial Public Class frmCharger
     Private Sub cboRegisters_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboRegisters.SelectedIndexChanged
         ' Acts only when the combo itself has focus, so the grid is not changed again when code
         ' sets the selection.
-        If Me.ActiveControl.Name.ToUpper = "cboRegisters".ToUpper Then
+        If Not IsNothing(Me.ActiveControl) AndAlso Me.ActiveControl.Name.ToUpper = "cboRegisters".ToUpper Then
             Call Controller.RegistersComboClick(cboRegisters, grdRegisters)
         End If
     End Sub
