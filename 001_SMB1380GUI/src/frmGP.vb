@@ -461,7 +461,7 @@ Partial Public Class frmGP
                     ' in hex, so address "1234" becomes 4660. A blank, missing or non-hex cell
                     ' throws and ends in the "Error" box with nothing written.
                     intArg3 = Convert.ToInt32(gs.CurrentRow.Cells(1).Value.ToString.Trim, 16)
-                    lngArg2 = Convert.ToInt32(gs.CurrentRow.Cells(0).Value, 16)
+                    lngArg2 = Convert.ToInt32(gs.CurrentRow.Cells(0).Value.ToString.Trim, 16)
                     GPController.WriteByteGrid(GPController.GetTypeSelected, lngArg2, intArg3)
                 Case Else
             End Select
