@@ -65,6 +65,7 @@ Public Class frmLoadDataFile
                 If .ShowDialog = DialogResult.OK Then
                     strFile = .FileName
                 Else
+                    Return
                 End If
             End With
         Catch exp As Exception
@@ -282,9 +283,9 @@ Public Class frmLoadDataFile
                     'initialize progress bar properties
                     .ProgressBar1.Maximum = .grdLoadDataPDM.RowCount()
                     For Each row As System.Windows.Forms.DataGridViewRow In .grdLoadDataPDM.Rows
-                        ' The progress bar follows the Index column value. Maximum is the grid's
-                        ' row count, which includes the new-row placeholder.
-                        .ProgressBar1.Value = row.Cells(0).Value
+                        ' The progress bar follows the row's position in the grid. Maximum is the
+                        ' grid's row count, which includes the new-row placeholder.
+                        .ProgressBar1.Value = row.Index
                         If Not IsNothing(row.Cells(2).Value) Then
                             ' Rows whose Command starts with ";" or "#" are comment lines and are
                             ' skipped even when ticked.
@@ -558,7 +559,7 @@ Public Class frmLoadDataFile
                                     Dim b As BadgerRegister = New BadgerRegister
                                     b.FullAddress = iAddress
                                     Dim data() As Byte
-                                    data = oI2C.ReadI2C(iAddress, 4)
+                                    data = oI2C.ReadI2C(iAddress, 8)
                                     Dim sVal As String = ""
                                     ' Bytes are joined from the highest index down, so the most
                                     ' significant byte comes first, matching the text order of the
@@ -575,7 +576,7 @@ Public Class frmLoadDataFile
                                     Dim b As BadgerRegister = New BadgerRegister
                                     b.FullAddress = iAddress
                                     Dim data() As Byte
-                                    data = oI2C.ReadI2C(iAddress, 4)
+                                    data = oI2C.ReadI2C(iAddress, 7)
                                     Dim sVal As String = ""
                                     For k As Integer = 6 To 0 Step -1
                                         sVal = sVal + Hex(data(k)).ToString.PadLeft(2, "0")
@@ -588,7 +589,7 @@ Public Class frmLoadDataFile
                                     Dim b As BadgerRegister = New BadgerRegister
                                     b.FullAddress = iAddress
                                     Dim data() As Byte
-                                    data = oI2C.ReadI2C(iAddress, 4)
+                                    data = oI2C.ReadI2C(iAddress, 6)
                                     Dim sVal As String = ""
                                     For k As Integer = 5 To 0 Step -1
                                         sVal = sVal + Hex(data(k)).ToString.PadLeft(2, "0")
@@ -601,7 +602,7 @@ Public Class frmLoadDataFile
                                     Dim b As BadgerRegister = New BadgerRegister
                                     b.FullAddress = iAddress
                                     Dim data() As Byte
-                                    data = oI2C.ReadI2C(iAddress, 4)
+                                    data = oI2C.ReadI2C(iAddress, 5)
                                     Dim sVal As String = ""
                                     For k As Integer = 4 To 0 Step -1
                                         sVal = sVal + Hex(data(k)).ToString.PadLeft(2, "0")
@@ -679,12 +680,12 @@ Public Class frmLoadDataFile
                                 Continue For
                             End If
                             If row.Cells(1).Value = True Then
-                                ' Any command starting with Delay, including Delay_S, sleeps its
-                                ' value as milliseconds here.
+                                ' Any command starting with Delay sleeps its value as milliseconds
+                                ' here, except Delay_S, which sleeps it as seconds.
                                 If row.Cells(2).Value.ToString.ToUpper.StartsWith("Delay".ToUpper) Then
                                     Dim lval As Integer = CLng(row.Cells(3).Value.ToString)
                                     Application.DoEvents()
-                                    Thread.Sleep(lval)
+                                    Thread.Sleep(If(row.Cells(2).Value.ToString.ToUpper.StartsWith("Delay_S".ToUpper), lval * 1000, lval))
                                     Application.DoEvents()
                                 Else
                                     Dim iAddress As Long = "&h" & row.Cells(2).Value.ToString
@@ -733,9 +734,9 @@ Public Class frmLoadDataFile
         If optFormatPDM.Checked Then
             ' Rows can be deleted only through this button, since AllowUserToDeleteRows is off in
             ' both grids.
-            grdLoadDataPDM.Rows.Remove(grdLoadDataPDM.CurrentRow)
+            If grdLoadDataPDM.CurrentRow IsNot Nothing AndAlso Not grdLoadDataPDM.CurrentRow.IsNewRow Then grdLoadDataPDM.Rows.Remove(grdLoadDataPDM.CurrentRow)
         Else
-            grdLoadFile.Rows.Remove(grdLoadFile.CurrentRow)
+            If grdLoadFile.CurrentRow IsNot Nothing AndAlso Not grdLoadFile.CurrentRow.IsNewRow Then grdLoadFile.Rows.Remove(grdLoadFile.CurrentRow)
         End If
 
     End Sub
@@ -818,9 +819,15 @@ Public Class frmLoadDataFile
         Next
 
         ' False overwrites an existing file instead of appending to it.
-        Dim oSWriter As New StreamWriter(sFileContents, False)
-        oSWriter.Write(builder.ToString)
-        oSWriter.Close()
+        ' The writer is closed inside the Try, so an error while flushing on close is caught too.
+        Try
+            Using oSWriter As New StreamWriter(sFileContents, False)
+                oSWriter.Write(builder.ToString)
+            End Using
+        Catch exp As Exception
+            MessageBox.Show(exp.Message)
+            Return
+        End Try
 
         MsgBox("File saved")
 
