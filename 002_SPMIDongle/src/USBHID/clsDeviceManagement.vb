@@ -109,6 +109,10 @@ Namespace USBHID
                         SetupDiGetDeviceInterfaceDetail(deviceInfoSet, deviceInfoData, IntPtr.Zero, 0, deviceInfoListRequired, IntPtr.Zero)
 
                         'allocate memory for the DeviceInterfaceDetailData
+                        If (p <> IntPtr.Zero) Then
+                            Marshal.FreeHGlobal(p)
+                            p = IntPtr.Zero
+                        End If
                         p = Marshal.AllocHGlobal(deviceInfoListRequired)
                         '(This part done in the 4th edition of the book only. Required for running under Vista/Win7)
                         'store the structure's size in the memory block (cbSize) 
