@@ -19,6 +19,7 @@ Namespace USBHID
         Private myHid As New clsHID
         Private _blnError As Boolean
         Private _LastSlaveAddressUsed As Integer
+        Private ReadOnly ioLock As New Object
 
         Private Shared SummitIO As clsIO
         Private Sub New()
@@ -57,8 +58,10 @@ Namespace USBHID
         Private Sub OnReadTimeout(ByVal source As Object, ByVal e As ElapsedEventArgs)
             ' The timer is stopped after closing; AutoReset would otherwise fire again every 2000
             ' ms.
-            CloseCommunications()
-            tmrReadTimeout.Stop()
+            SyncLock ioLock
+                CloseCommunications()
+                tmrReadTimeout.Stop()
+            End SyncLock
         End Sub
 
         'returns the status of the dongle communication status
@@ -115,6 +118,7 @@ Namespace USBHID
             Dim blnreturn As Boolean
 
             Try
+                _blnError = False
                 If mySummitHIDIF.DeviceHandle.IsInvalid = False Then
                     ''Write the Output Packet Buffer
                     If fs.CanWrite Then
@@ -162,9 +166,11 @@ Namespace USBHID
                 ' clsTalk waits out its 6000 ms limit.
                 _inputBuffer = CType(ar.AsyncState, Byte())
 
-                fs.EndRead(ar)
-                ' Stopping the timer here cancels the pending 2000 ms close.
-                tmrReadTimeout.Stop()
+                SyncLock ioLock
+                    fs.EndRead(ar)
+                    ' Stopping the timer here cancels the pending 2000 ms close.
+                    tmrReadTimeout.Stop()
+                End SyncLock
                 Dim myDongleTalk As clsTalk = clsTalk.GetTalk
 
                 If ar.IsCompleted Then
