@@ -53,7 +53,7 @@ Namespace USBHID
                     Return False
                 Else
                     'The hidHandle is set when the OpenNthDevice method is run.
-                    Return Not (hidHandle.IsClosed And hidHandle.IsInvalid)
+                    Return Not (hidHandle.IsClosed Or hidHandle.IsInvalid)
                 End If
             End Get
         End Property
@@ -128,6 +128,7 @@ Namespace USBHID
 
             'Connect to the device using a Shared, synchronous read.
 
+            Call hidHandle.Close()
             hidHandle = FileIO.CreateFile(myDevicePathName, (FileIO.GENERIC_READ Or FileIO.GENERIC_WRITE), FileIO.FILE_SHARE_READ Or FileIO.FILE_SHARE_WRITE, _
             IntPtr.Zero, FileIO.OPEN_EXISTING, 0, 0)
 
@@ -141,6 +142,7 @@ Namespace USBHID
             End If
 
             _blnDongleFound = True
+            _blnDongleOpen = True
             OpenNthDevice = 0
         End Function
 
