@@ -319,7 +319,7 @@ Public Class clsHWI2C
 
         'Output into our log file
         If oLog.DLLLogInitialized Then
-            strLogMsg = "Read Data: " & Left(strLogMsg, strLogMsg.Length - 2) & IIf(bytInputBytes(3) = 0, "No errors", "NACK " & bytInputBytes(3)) & ", " & IIf(_DongleFound, "Dongle OK", "Dongle Error")
+            strLogMsg = "Read Data: " & Left(strLogMsg, strLogMsg.Length - 2) & IIf(Not _I2CError, "No errors", "NACK") & ", " & IIf(_DongleFound, "Dongle OK", "Dongle Error")
             strLogCall = "HWI2C_ReadPage(SlaveId=" & Hex(intSlaveId).ToString.PadLeft(2, "0"c) & ", AddressUpper=" & Hex(intAddress).ToString.PadLeft(2, "0"c) & _
             ", BytesToRead=" & Hex(intCount).ToString.PadLeft(2, "0"c) & ")"
             oLog.LogLine(Now.ToString & ": " & strLogCall)
@@ -447,8 +447,9 @@ Public Class clsHWI2C
         ' example, &H1A5 is sent as &HA5.
         bytCommandBytes(2) = intSlaveId And &HFF                'Slave ID<<Inline I2C control byte
         bytCommandBytes(3) = intAddress And &HFF                'Address we want to write to<<Address in bank
-        ' Only the count byte is clamped. The loop below still copies all intByteCount values
-        ' starting at index 5.
+        ' The count is clamped to 16, and the loop below copies that many values starting at
+        ' index 5.
+        If intByteCount > 16 Then intByteCount = 16
         bytCommandBytes(4) = IIf(intByteCount > 16, 16, intByteCount)       'Num bytes<<Reduced to 16 if larger than 16 to prevent bus lockup
 
         'Variable portion of command block
