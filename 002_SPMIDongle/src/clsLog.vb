@@ -44,9 +44,9 @@ Public Class clsLog
     End Function
 
     Public Sub LogInit(ByVal oDongleInit As clsDongleInit)
-        ' hh is the 12-hour clock with no AM/PM marker. Two runs twelve hours apart on the same
-        ' day therefore share a file name, and AppendText adds to the existing file.
-        strDongleDLLLogFile = _strApplicationPath & "\LogFiles\DongleDLL_Log_" & Format(Now, "MMddyyyy_hhmmss") & ".txt"
+        ' HH is the 24-hour clock, so runs at different times of the same day get distinct file
+        ' names. AppendText adds to an existing file of the same name.
+        strDongleDLLLogFile = _strApplicationPath & "\LogFiles\DongleDLL_Log_" & Format(Now, "MMddyyyy_HHmmss") & ".txt"
         ' The initialized flag is set only after the header has been written, so a failed open
         ' leaves DLLLogInitialized False.
         Using fsDLLOpLog As StreamWriter = File.AppendText(strDongleDLLLogFile)
