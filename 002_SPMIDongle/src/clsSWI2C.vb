@@ -293,7 +293,7 @@ Public Class clsSWI2C
 			'--------------------
 			Dim strCommand As String
 			strCommand = "SWI2C_ReadPage" & "(SlaveId=" & Hex(intSlaveId).ToString.PadLeft(2, "0") & ", " & "AddressUpper=" & Hex(intAddress).ToString.PadLeft(2, "0") & ", " & "BytesToRead=" & Hex(intCount).ToString.PadLeft(2, "0") & ")"
-			strHex = "Read Data: " & Left(strHex, strHex.Length - 2) & IIf(bytRetn(3) = 0, "No errors", "NACK " & bytRetn(3))
+			strHex = "Read Data: " & Left(strHex, strHex.Length - 2) & IIf(Me._I2CError = False, "No errors", "NACK")
 			oLog.LogLine(Now.ToString & ": " & strCommand)
 			oLog.LogLine(strHex)
 		End If
@@ -383,7 +383,7 @@ Public Class clsSWI2C
 			'--------------------
 			Dim strCommand As String
 			strCommand = "SWI2C_ReadPage_16Bit" & "(SlaveId=" & Hex(intSlaveId).ToString.PadLeft(2, "0") & ", " & "Address=" & Hex(lngAddress).ToString.PadLeft(4, "0") & ", " & "BytesToRead=" & Hex(intCount).ToString.PadLeft(2, "0") & ")"
-			strHex = "Read Data: " & Left(strHex, strHex.Length - 2) & IIf(bytRetn(3) = 0, "No errors", "NACK " & bytRetn(3))
+			strHex = "Read Data: " & Left(strHex, strHex.Length - 2) & IIf(Me._I2CError = False, "No errors", "NACK")
 			oLog.LogLine(Now.ToString & ": " & strCommand)
 			oLog.LogLine(strHex)
 
