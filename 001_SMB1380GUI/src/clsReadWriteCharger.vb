@@ -103,6 +103,7 @@ Public Class clsReadWriteCharger
         Finally
             clsProjectGlobals.Controller.UpdateDongleStatus()
             _frmCharger.ToolStripProgressBar1.Value = 0
+            _frmCharger.ToolStripProgressBar1.Visible = False
             objUICharger.EnableDisableOnI2CTx(True)
             Cursor.Current = Cursors.Default
         End Try
@@ -143,8 +144,8 @@ Public Class clsReadWriteCharger
 
             ' The buffer holds one value per queued read, in queue order. This loop must use the
             ' same type filter and list order as the queuing loop, or values land on the wrong
-            ' registers. If the buffer is short, the indexer throws and the empty Catch ends the
-            ' read silently, with earlier registers already assigned.
+            ' registers. If the buffer is short, the indexer throws and the Catch ends the read
+            ' with a message, with earlier registers already assigned.
             For Each objReg In lstRegs
                 Select Case objReg.Type
                     Case eRegisterType.I2C
@@ -161,7 +162,7 @@ Public Class clsReadWriteCharger
             obj.PlotChart()
             clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             clsProjectGlobals.Controller.UpdateDongleStatus()
             _frmCharger.ToolStripProgressBar1.Value = 0
@@ -214,10 +215,12 @@ Public Class clsReadWriteCharger
             obj.ShowRegValues(objRegUpdatesCharger.Registers, 16)
             clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             clsProjectGlobals.Controller.UpdateDongleStatus()
             _frmCharger.ToolStripProgressBar1.Value = 0
+            _frmCharger.ToolStripProgressBar1.Visible = False
             objUICharger.EnableDisableOnI2CTx(True)
             Cursor.Current = Cursors.Default
         End Try
@@ -267,7 +270,7 @@ Public Class clsReadWriteCharger
             obj.ShowRegValues(objRegUpdatesCharger.Registers, 16)
             clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             clsProjectGlobals.Controller.UpdateDongleStatus()
             objUICharger.EnableDisableOnI2CTx(True)
@@ -410,6 +413,7 @@ Public Class clsReadWriteCharger
         Finally
             clsProjectGlobals.Controller.UpdateDongleStatus()
             _frmCharger.ToolStripProgressBar1.Value = 0
+            _frmCharger.ToolStripProgressBar1.Visible = False
             objUICharger.EnableDisableOnI2CTx(True)
             Cursor.Current = Cursors.Default
         End Try
@@ -553,7 +557,7 @@ Public Class clsReadWriteCharger
                             iCmd = CLng(Val(strCommand.ToUpper.Replace("CMD", "&H")))
                             objWrReg = CType(objRegUpdatesCharger.GetBadgerRegisterFromAddress(iCmd), BadgerRegister)
                             objWrReg = CType(clsProjectGlobals.oI2C.WriteI2C(objWrReg), BadgerRegister)
-                            _frmCharger.ToolTip1.SetToolTip(_frmCharger.cmd1240, "Last command sent: " & Hex(objWrReg.RegisterValue).PadLeft(2, "0"c))
+                            _frmCharger.ToolTip1.SetToolTip(_frmCharger.cmd1646, "Last command sent: " & Hex(objWrReg.RegisterValue).PadLeft(2, "0"c))
                         End If
                     End If
                 Case "CMD1043", "CMD1140", "CMD1240", "CMD1640", "CMD1641", "CMD1642", "CMD1643", "CMD1644", "CMD1645", _

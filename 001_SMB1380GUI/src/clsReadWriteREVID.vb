@@ -65,6 +65,7 @@ Public Class clsReadWriteREVID
         Finally
             Controller.UpdateDongleStatus()
             _frmREVID.ToolStripProgressBar1.Value = 0
+            _frmREVID.ToolStripProgressBar1.Visible = False
             Cursor.Current = Cursors.Default
         End Try
     End Sub
