@@ -715,7 +715,8 @@ Public Class clsController
                     ScrollConfigGridByRegister(_frmADC.grdRegisters, 0)
                 End If
             End With
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             gblnReadingFromHexFile = False
         End Try

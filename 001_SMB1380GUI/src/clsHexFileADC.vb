@@ -457,8 +457,9 @@ Public Class clsHexFileADC
 
     Public Sub WriteConfigCSV(ByVal strFileName As String)
 
-        ' The replace is case sensitive; a name without ".xml" is used unchanged as the CSV path.
-        strFileName = strFileName.Replace(".xml", ".csv")
+        ' An ".xml" ending in any letter case is swapped for ".csv"; any other name is used
+        ' unchanged as the CSV path.
+        strFileName = System.Text.RegularExpressions.Regex.Replace(strFileName, "\.xml$", ".csv", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
         Dim objRegUpdates As clsRegisterUpdatesADC = clsRegisterUpdatesADC.GetRegUpdates
         Dim lstRegs As List(Of BadgerRegister) = objRegUpdates.Registers
         Dim sw As IO.StreamWriter = IO.File.CreateText(strFileName)

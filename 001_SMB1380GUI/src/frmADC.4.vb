@@ -24,7 +24,7 @@ Partial Public Class frmADC
     Private Sub cboRegisters_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboRegisters.SelectedIndexChanged
         ' Acts only while the combo has focus, so selections changed from code do not reload the
         ' grid; the name test ignores case.
-        If Me.ActiveControl.Name.ToUpper = "cboRegisters".ToUpper Then
+        If Not IsNothing(Me.ActiveControl) AndAlso Me.ActiveControl.Name.ToUpper = "cboRegisters".ToUpper Then
             Controller.RegistersComboClick(cboRegisters, grdRegisters)
         End If
     End Sub
@@ -43,6 +43,7 @@ Partial Public Class frmADC
     Private Sub llblIpCat_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llblIpCat.LinkClicked
         Dim objItem As New BadgerList
         objItem = CType(cboRegisters.SelectedItem, BadgerList)
+        If objItem Is Nothing Then Exit Sub
         ' Keeps the upper byte of the item address and clears the lower one, e.g. 0x3667 becomes
         ' 0x3600.
         Dim lngAddress As Long = objItem.ItemData And &HFF00L

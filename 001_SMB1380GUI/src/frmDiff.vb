@@ -59,6 +59,7 @@ Public Class frmDiff
         Dim lstDiff As New List(Of clsCompareFiles.CompareLines)
 
         lstAll = File.GetAll
+        If lstAll.Count = 0 Then Exit Sub
         Dim Temp As clsCompareFiles.CompareLines = lstAll(0)
 
         If Temp.strLine1 <> "Error" Then

@@ -131,7 +131,7 @@ Public Class frmREVID
     Private Sub cboRegisters_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboRegisters.SelectedIndexChanged
         ' Acts only when the combo itself has focus, so selection changes made from code do not
         ' reload the grid.
-        If (Me.ActiveControl.Name.ToUpper = "cboRegisters".ToUpper) Then Controller.RegistersComboClick(cboRegisters, grdRegisters)
+        If (Not IsNothing(Me.ActiveControl) AndAlso Me.ActiveControl.Name.ToUpper = "cboRegisters".ToUpper) Then Controller.RegistersComboClick(cboRegisters, grdRegisters)
     End Sub
 
     ''' <summary>
@@ -157,6 +157,7 @@ Public Class frmREVID
         Dim lIpBase As Long
 
         bLst = CType(cboRegisters.SelectedItem, BadgerList)
+        If bLst Is Nothing Then Exit Sub
 
         ' Keeps only bits 8 to 15 of the register's item data as the IP base. For example, &H1234
         ' gives &H1200.
