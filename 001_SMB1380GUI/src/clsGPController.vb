@@ -733,8 +733,8 @@ Public Class clsGPController
         ' A cancelled dialog leaves the path empty, so no file is opened.
         If Len(Trim(strPath)) = 0 Then Exit Sub
 
-        sr = System.IO.File.OpenText(strPath)
         Try
+            sr = System.IO.File.OpenText(strPath)
 
             'If textbox is not blank
             If Len(Trim(strPath)) <> 0 Then
@@ -811,7 +811,7 @@ Public Class clsGPController
 
         Finally
             ''Close the reader
-            sr.Close()
+            If sr IsNot Nothing Then sr.Close()
         End Try
     End Sub
 
@@ -838,7 +838,7 @@ Public Class clsGPController
                     If grdRow.Cells(0).Value.ToString.ToUpper.StartsWith("MESSAGEBOX") Then
                         ' An empty data cell shows the text after MESSAGEBOX, in capitals;
                         ' otherwise the data cell itself is the message.
-                        If IsNothing(grdRow.Cells(1).Value.ToString) Or grdRow.Cells(1).Value.ToString.Length = 0 Then
+                        If IsNothing(grdRow.Cells(1).Value) OrElse grdRow.Cells(1).Value.ToString.Length = 0 Then
                             MsgBox(grdRow.Cells(0).Value.ToString.ToUpper.Replace("MESSAGEBOX", ""))
                         Else
                             MsgBox(grdRow.Cells(1).Value.ToString)

@@ -561,9 +561,10 @@ Public Class clsGPController_TF1P5
         If Len(Trim(filename)) = 0 Then Exit Sub
 
         'open the file using a stream reader for an easy way to read
-        Dim sReader As IO.StreamReader = IO.File.OpenText(filename)
+        Dim sReader As IO.StreamReader = Nothing
 
         Try
+            sReader = IO.File.OpenText(filename)
 
             If Not Len(Trim(filename)) = 0 Then
 
@@ -637,9 +638,8 @@ Public Class clsGPController_TF1P5
             MessageBox.Show(ex.Message)
 
         Finally
-            ' The reader is opened before the Try, so it is closed here on both the normal and the
-            ' exception path.
-            sReader.Close()
+            ' The reader is closed here on both the normal and the exception path.
+            If sReader IsNot Nothing Then sReader.Close()
         End Try
 
     End Sub
@@ -1057,7 +1057,7 @@ end_of_test:
     Public Sub FindNextAddress(ByVal intType As SPMIDongle.clsGlobals.ProtocolType)
         For intSlaveId As Integer = (Convert.ToInt32(_frm.txtSlaveId16.Value) + 2) And &HFE To &HFE Step 2
             If AckReceived(intSlaveId) Then
-                _frm.txtSlaveId.Value = intSlaveId
+                _frm.txtSlaveId16.Value = intSlaveId
                 MsgBox("Found " & Hex(intSlaveId).PadLeft(2, "0"))
                 Exit Sub
             End If

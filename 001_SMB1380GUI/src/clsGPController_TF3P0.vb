@@ -338,7 +338,7 @@ Public Class clsGPController_TF3P0
 
                     clsProjectGlobals.oI2C.SlaveAddress = .txtSlaveId.Value
                     Dim lngLowAddress As Long = GetRegisterAddress()
-                    clsProjectGlobals.oI2C.WriteI2C(lngLowAddress, .txtLowerAddress.Value, intData)
+                    clsProjectGlobals.oI2C.WriteI2C(lngLowAddress, intData)
 
             End Select
         End With
@@ -630,7 +630,7 @@ Public Class clsGPController_TF3P0
                 For Each row As DataGridViewRow In .grdLoadFile.Rows
                     If row.IsNewRow Then Exit For
                     If row.Cells(0).Value.ToString.ToUpper.StartsWith("MESSAGEBOX") Then
-                        If IsNothing(row.Cells(1).Value.ToString) Or row.Cells(1).Value.ToString.Length = 0 Then
+                        If IsNothing(row.Cells(1).Value) OrElse row.Cells(1).Value.ToString.Length = 0 Then
                             ' ToUpper runs before Replace, so the message is shown in upper case
                             ' with the keyword removed. Loaded MessageBox rows have an empty
                             ' column 1, so this branch applies to them.

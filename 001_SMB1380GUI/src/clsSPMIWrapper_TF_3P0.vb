@@ -140,6 +140,7 @@ Public Class clsSPMIWrapper_TF_3P0
             Next
 
         Catch ex As Exception
+            Throw
         End Try
 
         'done
