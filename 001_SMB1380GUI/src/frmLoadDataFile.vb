@@ -473,7 +473,7 @@ Public Class frmLoadDataFile
                     .ProgressBar1.Maximum = .grdLoadFile.RowCount()
 
                     For Each row As System.Windows.Forms.DataGridViewRow In .grdLoadFile.Rows
-                        .ProgressBar1.Value = row.Cells(0).Value
+                        .ProgressBar1.Value = row.Index
                         If Not IsNothing(row.Cells(2).Value) Then
                             ' The uncommitted new row at the bottom ends the loop.
                             If row.IsNewRow Then
@@ -538,7 +538,7 @@ Public Class frmLoadDataFile
                 If optFormatPDM.Checked Then
                     .ProgressBar1.Maximum = .grdLoadDataPDM.RowCount()
                     For Each row As System.Windows.Forms.DataGridViewRow In .grdLoadDataPDM.Rows
-                        .ProgressBar1.Value = row.Cells(0).Value
+                        .ProgressBar1.Value = row.Index
                         If Not IsNothing(row.Cells(2).Value) Then
                             If row.Cells(2).Value.ToString.ToUpper.StartsWith(";") Or row.Cells(2).Value.ToString.ToUpper.StartsWith("#") Then
                                 Continue For
@@ -673,7 +673,7 @@ Public Class frmLoadDataFile
                     .ProgressBar1.Maximum = .grdLoadFile.RowCount()
                     For Each row As System.Windows.Forms.DataGridViewRow In .grdLoadFile.Rows
 
-                        .ProgressBar1.Value = row.Cells(0).Value
+                        .ProgressBar1.Value = row.Index
 
                         If Not IsNothing(row.Cells(2).Value) Then
                             If row.Cells(2).Value.ToString.ToUpper.StartsWith("//") Then
@@ -724,9 +724,9 @@ Public Class frmLoadDataFile
         If optFormatPDM.Checked Then
             ' The new empty row goes in at the current row's index, so it appears above the
             ' selected row.
-            grdLoadDataPDM.Rows.Insert(grdLoadDataPDM.CurrentRow.Index, 1)
+            If grdLoadDataPDM.CurrentRow IsNot Nothing Then grdLoadDataPDM.Rows.Insert(grdLoadDataPDM.CurrentRow.Index, 1)
         Else
-            grdLoadFile.Rows.Insert(grdLoadFile.CurrentRow.Index, 1)
+            If grdLoadFile.CurrentRow IsNot Nothing Then grdLoadFile.Rows.Insert(grdLoadFile.CurrentRow.Index, 1)
         End If
     End Sub
 
