@@ -848,7 +848,7 @@ Public Class clsHWI2C
         'Output into our log file 
         If oLog.DLLLogInitialized Then
             strLogMsg = "Read Data: " & Left(strLogMsg, strLogMsg.Length - 2) & _
-                        IIf(bytInputBytes(3) = 0, "No errors", "NACK " & bytInputBytes(3))
+                        IIf(Not _I2CError, "No errors", "NACK")
             strLogCall = "HWI2C_ReadPage_16Bit(SlaveId=" & Hex(intSlaveId).ToString.PadLeft(2, "0"c) & ", Address=" & Hex(lngAddress).ToString.PadLeft(4, "0"c) & _
                                      ", BytesToRead=" & Hex(intCount).ToString.PadLeft(2, "0"c)
 
@@ -983,8 +983,9 @@ Public Class clsHWI2C
         bytCommandBytes(2) = intSlaveId And &HFF                  'Slave ID<<Inline I2C control byte
         bytCommandBytes(3) = intAddressHigh And &HFF                   'Address we want to write to<<Address in bank
         bytCommandBytes(4) = intAddressLow And &HFF
-        ' Only the count byte is clamped. The data loop copies all intByteCount values starting at
-        ' index 6, and each value must be 0 to 255.
+        ' The count is clamped to 16, and the data loop copies that many values starting at
+        ' index 6; each value must be 0 to 255.
+        If intByteCount > 16 Then intByteCount = 16
         bytCommandBytes(5) = IIf(intByteCount > 16, 16, intByteCount)       'Num bytes<<Reduced to 16 if larger than 16 to prevent bus lockup
 
         'Variable portion of command block

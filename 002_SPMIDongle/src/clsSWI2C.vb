@@ -579,9 +579,9 @@ Public Class clsSWI2C
 		bytTemp(1) = &H79
 		bytTemp(2) = intSlaveId And &HFF
 		bytTemp(3) = intAddress And &HFF
-		' Keep intByteCount between 1 and 16. The count byte sent is capped at 16, but the loop
-		' below copies intByteCount values and the reply check compares the uncapped count. A
-		' count of 0 leaves the hex string empty, so the trim below throws.
+		' Keep intByteCount at least 1. The count is clamped to 16 and the loop below copies that
+		' many values. A count of 0 leaves the hex string empty, so the trim below throws.
+		If intByteCount > 16 Then intByteCount = 16
 		bytTemp(4) = IIf(intByteCount > 16, 16, intByteCount)
 		strHex = ""
 		For i = 0 To intByteCount - 1
@@ -668,7 +668,8 @@ Public Class clsSWI2C
 		bytTemp(2) = intSlaveId And &HFF
 		bytTemp(3) = intAddressUpper And &HFF
 		bytTemp(4) = intAddressLower And &HFF
-		' Same 1 to 16 limit on intByteCount as WritePage.
+		' intByteCount is clamped to 16, as in WritePage.
+		If intByteCount > 16 Then intByteCount = 16
 		bytTemp(5) = IIf(intByteCount > 16, 16, intByteCount)
 		strHex = ""
 		For i = 0 To intByteCount - 1
