@@ -200,8 +200,8 @@ Public Class clsBatteryChargerCalculations
                     'Once setpoint equals Float Voltage (constant voltage mode)
                     dataPoint.VCell = CDbl(dblStartVCell + myDataPoint * _
                         (_BatteryChargerParams.FloatVoltage - dblStartVCell))
-                    ' Example: (4.2 - 4.1) * 1000 / 100 = 1. An ESR of zero gives Infinity or NaN
-                    ' as Double, not an exception.
+                    ' Example: (4.2 - 4.1) * 1000 / 0.1 = 1000 mA. An ESR of zero gives Infinity
+                    ' or NaN as Double, not an exception.
                     dataPoint.IBattCalc = CDbl((dataPoint.VPack - dataPoint.VCell) * 1000 / _
                                                _BatteryChargerParams.ESR)
                 End If
@@ -243,8 +243,8 @@ Public Class clsBatteryChargerCalculations
 
                 'VCell calculations
                 If Not blnDataPointZeroFound Then
-                    ' The cell voltage is the pack voltage less the ESR drop. Example: 4.0 - 100 *
-                    ' 1000 / 1000 = 3.9.
+                    ' The cell voltage is the pack voltage less the ESR drop (ESR in ohms, current
+                    ' in mA). Example: 4.0 - 0.1 * 1000 / 1000 = 3.9.
                     dataPoint.VCell = dataPoint.VPack _
                      - (_BatteryChargerParams.ESR * dataPoint.IBattGraph / 1000)
                     ' Only the last value before the 0 point is used, as the start of the
