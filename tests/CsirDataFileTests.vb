@@ -195,14 +195,14 @@ Public Class CsirDataFileTests
                  Assert.Equal("Error in file", lstMsgs.Last())
                  Assert.Equal(2, Rows(o.grdLoadFile).Count)
 
-                 ' CSV2 (PDM): a two-byte write, split into single-byte rows, written and read back.
+                 ' CSV2 (PDM): a two-byte write, split into single-byte rows, and an eight-byte write kept whole, written and read back.
                  o.optFormatPDM.Checked = True
-                 File.WriteAllText(strFN, "; comment" & vbLf & "Reg_Write_ExtL2, 0x1052, 0x7788" & vbLf & "Reg_Write, 0x50, 0x11, SMB2CHG_CHGR" & vbLf)
+                 File.WriteAllText(strFN, "; comment" & vbLf & "Reg_Write_ExtL2, 0x1052, 0x7788" & vbLf & "Reg_Write, 0x50, 0x11, SMB2CHG_CHGR" & vbLf & "Reg_Write_ExtL8, 0x1060, 0x0102030405060708" & vbLf)
                  lo.GetData_LoadGrid(strFN, o.grdLoadDataPDM, clsLoadDataFile.FileType.PDM, 2)
-                 Assert.Equal({"Reg_Write_ExtL1,1052,88,", "Reg_Write_ExtL1,1053,77,"}, Rows(o.grdLoadDataPDM))
+                 Assert.Equal({"Reg_Write_ExtL1,1052,88,", "Reg_Write_ExtL1,1053,77,", "Reg_Write_ExtL8,01060,0102030405060708,"}, Rows(o.grdLoadDataPDM))
                  AnswerDialogs(DialogResult.OK, Sub() o.cmdWriteCSV.PerformClick())
-                 AnswerDialogs(DialogResult.OK, Sub() o.cmdReadFromPart.PerformClick())
-                 Assert.Equal({"Reg_Write_ExtL1,1052,88,88", "Reg_Write_ExtL1,1053,77,77"}, Rows(o.grdLoadDataPDM))
+                 Assert.Equal({"Read done"}, AnswerDialogs(DialogResult.OK, Sub() o.cmdReadFromPart.PerformClick()))
+                 Assert.Equal({"Reg_Write_ExtL1,1052,88,88", "Reg_Write_ExtL1,1053,77,77", "Reg_Write_ExtL8,01060,0102030405060708,0102030405060708"}, Rows(o.grdLoadDataPDM))
                  o.Close()
              End Sub)
     End Sub

@@ -56,6 +56,12 @@ Public Class DongleStubTests
 
         Assert.Equal(New Byte() {3, 0}, CType(oI2C.WritePage(SLAVE, &H40, 3, New Integer() {1, 2, 3}), Byte()))
         Assert.Equal(New Integer() {1, 2, 3}, CType(oI2C.ReadBytePage(SLAVE, &H40, 3), Integer()))
+        If blnHW Then
+            ' Past the dongle's 16-byte page, the first 16 values are written.
+            Assert.Equal(New Byte() {16, 0}, CType(oI2C.WritePage(SLAVE, &H50, 20, Enumerable.Range(1, 20).ToArray()), Byte()))
+            Assert.False(oI2C.I2CError)
+            Assert.Equal(Enumerable.Range(1, 16).ToArray(), CType(oI2C.ReadBytePage(SLAVE, &H50, 16), Integer()))
+        End If
         Assert.Equal(New Byte() {4, 0}, CType(oI2C.WritePage_16Bit(SLAVE, &H1230, 4, New Integer() {9, 8, 7, 6}), Byte()))
         Assert.Equal(New Byte() {9, 8, 7, 6}, CType(oI2C.ReadPage_16Bit(SLAVE, &H1230, 4), Byte()))
         Assert.False(oI2C.I2CError)

@@ -190,7 +190,8 @@ Public Class GeneralPurposeTests
     Public Sub PbsLoadsChecksumsBurnsReadsAndSaves()
         Dim strPbs As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString & ".csv")
         Dim strSaved As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString & ".csv")
-        File.WriteAllText(strPbs, "Reg_Write_ExtL4,0x7000,0x12345678" & vbLf & "Reg_Write_ExtL4,0x7004,0xCAFE0102" & vbLf)
+        ' The second value field ends in spaces.
+        File.WriteAllText(strPbs, "Reg_Write_ExtL4,0x7000,0x12345678" & vbLf & "Reg_Write_ExtL4,0x7004,0xCAFE0102  " & vbLf)
         ' MEM_INTF_RD_DATA0..3 of the PBS peripheral (0x70) on SPMI slave 2.
         WithGP("spmi 2 704C 04 03 02 01", Sub(f)
                                               ' LoadUI takes the PBS tab off the window; its bound grid shows rows only on a shown page.

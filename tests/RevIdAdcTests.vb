@@ -77,6 +77,10 @@ Public Class RevIdAdcTests
                  Assert.True(f.Visible)
                  Assert.Equal("SMB1380 - ADC Module", f.lblTitle.Text)
                  Assert.Equal(&H3653, f.cboHWSettleDelay.Register)
+                 ' Each channel's HW-conversion box sits in that channel's place.
+                 Assert.Equal("TableLayoutPanel10", f.chkHWConvNeededCH7.Parent?.Name)
+                 Assert.Equal(6, f.TableLayoutPanel10.GetRow(f.chkHWConvNeededCH7))
+                 Assert.Equal("grpChannel8", f.chkHWConvNeededCH8.Parent?.Name)
                  Dim lstRows As List(Of String) = f.grdRegisters.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList()
                  Assert.Contains("03653", lstRows)
                  Assert.DoesNotContain("036F1", lstRows)
