@@ -1,7 +1,7 @@
 Imports SMB1380GUI.clsTestsModes
 
 ''' <summary>
-''' Charger-window jobs that talk to the part (J14-J19) through the dongle stand-in, each test with
+''' Charger-window jobs that talk to the part through the dongle stand-in, each test with
 ''' its own register file, through frmCharger's own handlers and the bus object oI2C.
 ''' </summary>
 Public Class ChargerPartTests

@@ -1,7 +1,7 @@
 Imports SMB1380GUI.BadgerControls
 
 ''' <summary>
-''' Charger-window jobs that need no part (J11-J13, J20-J25): the window frmMain's cmdCharger opens,
+''' Charger-window jobs that need no part: the window frmMain's cmdCharger opens,
 ''' driven through its own handlers and the Controller calls they make.
 ''' </summary>
 Public Class ChargerTests

@@ -1,6 +1,6 @@
 ''' <summary>
-''' CSIR tools (J33-J37: frmCreateVerifyCSIR, clsCSIR, clsPrint.PrintFile, frmDiff) and register data
-''' files (J38: frmLoadDataFile, clsLoadDataFile), in engineering mode, against the dongle stand-in.
+''' CSIR tools (frmCreateVerifyCSIR, clsCSIR, clsPrint.PrintFile, frmDiff) and register data
+''' files (frmLoadDataFile, clsLoadDataFile), in engineering mode, against the dongle stand-in.
 ''' Where the compare test needs CSIRs, it calls the code that Create CSIR runs once a path is chosen.
 ''' </summary>
 Public Class CsirDataFileTests
@@ -57,9 +57,9 @@ Public Class CsirDataFileTests
     <Fact>
     Public Sub CreateVerifyCsirLoadsSettingsFilesAndCreatesTheCsir()
         OnUi(Sub()
-                 CsirFile("CSIR_J33.txt", CSIR_TEXT)
+                 CsirFile("CSIR_Listed.txt", CSIR_TEXT)
                  Dim c As frmCreateVerifyCSIR = OpenCsirForm("")
-                 Assert.Contains("CSIR_J33.txt", c.cboCSIRs.Items.Cast(Of String))
+                 Assert.Contains("CSIR_Listed.txt", c.cboCSIRs.Items.Cast(Of String))
                  Assert.Contains("Read Part", c.cboCompare1.Items.Cast(Of String))
                  LoadSettings(c, CHARGER_XML)
                  Assert.Equal({&H5A, &H21}, {Reg(&H1050), Reg(&H3752)})
@@ -88,10 +88,10 @@ Public Class CsirDataFileTests
                  Dim c As frmCreateVerifyCSIR = OpenCsirForm("")
                  c.txtCSIRNum.Value = 1234
                  LoadSettings(c, CHARGER_XML)
-                 Dim strA As String = CsirFile("CSIR_J35A.txt", "")
+                 Dim strA As String = CsirFile("CSIR_CompareA.txt", "")
                  Assert.Equal(0, CreateCsir(c, strA))
                  LoadSettings(c, CHARGER_XML.Replace("5A", "3C"))
-                 Dim strB As String = CsirFile("CSIR_J35B.txt", "")
+                 Dim strB As String = CsirFile("CSIR_CompareB.txt", "")
                  Assert.Equal(0, CreateCsir(c, strB))
                  ' Loaded back, the first CSIR gives its settings again.
                  Assert.Equal(0, New clsSecondaryController().LoadCSIR(strA))
@@ -108,8 +108,8 @@ Public Class CsirDataFileTests
                  ' Compare on the Create/Verify form: each CSIR is loaded and printed, then the two reports compared.
                  c = OpenCsirForm("")
                  c.TabControl1.SelectedTab = c.TabPage2
-                 c.cboCompare1.SelectedItem = "CSIR_J35A.txt"
-                 c.cboCompare2.SelectedItem = "CSIR_J35B.txt"
+                 c.cboCompare1.SelectedItem = "CSIR_CompareA.txt"
+                 c.cboCompare2.SelectedItem = "CSIR_CompareB.txt"
                  Assert.Empty(AnswerDialogs(DialogResult.OK, Sub() c.cmdVerifyCSIR.PerformClick()))
                  d = Application.OpenForms.OfType(Of frmDiff).Single()
                  Dim lstAll = d.lvwAll.Items.Cast(Of ListViewItem).ToList()
@@ -125,11 +125,11 @@ Public Class CsirDataFileTests
     <Fact>
     Public Sub LoadExistingCsirThenReadOtpFromPartNamesTheCsir()
         OnUi(Sub()
-                 CsirFile("CSIR_J36.txt", CSIR_TEXT)
+                 CsirFile("CSIR_LoadExisting.txt", CSIR_TEXT)
                  Dim c As frmCreateVerifyCSIR = OpenCsirForm("i2c 10 09F1 78 56" & vbLf & "i2c 10 1050 3C" & vbLf)
                  c.TabControl1.SelectedTab = c.TabPage2
                  ' What Load Existing CSIR does with the listed file it is given.
-                 Call New clsSecondaryController().LoadCSIR(CsirFile("CSIR_J36.txt", CSIR_TEXT))
+                 Call New clsSecondaryController().LoadCSIR(CsirFile("CSIR_LoadExisting.txt", CSIR_TEXT))
                  Assert.Equal({&H5A, &H21, &H34, &H12}, {Reg(&H1050), Reg(&H3752), CInt(c.lblR9F1.Tag), CInt(c.lblR9F2.Tag)})
                  Assert.Equal("CSIR_1234", c.lblCSIRFileName.Text)
 
@@ -146,7 +146,7 @@ Public Class CsirDataFileTests
                  UseRegisters(SMB1380_PART)
                  f.cmdResetDongle.PerformClick()
                  ' cmdWriteCSIR > clsSecondaryController.WriteCSIR > LoadCSIRFile mode 1, with the file chosen.
-                 Assert.Equal(0, New clsCSIR().LoadCSIRFile(1, CsirFile("CSIR_J37.txt", CSIR_TEXT)))
+                 Assert.Equal(0, New clsCSIR().LoadCSIRFile(1, CsirFile("CSIR_Write.txt", CSIR_TEXT)))
                  Assert.Equal(New Byte() {&H34, &H12}, Controller.ReadCSIRFromPart())
                  Assert.Equal(CByte(&H5A), oI2C.ReadI2C(&H1050L, 1)(0))
                  Assert.Equal(CByte(&H21), oI2C.ReadI2C(&H3752L, 1)(0))

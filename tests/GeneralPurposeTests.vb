@@ -1,5 +1,5 @@
 ''' <summary>
-''' General-purpose register window (J39-J44): frmGP opened from frmMain's cmdGP in engineering
+''' General-purpose register window: frmGP opened from frmMain's cmdGP in engineering
 ''' mode, driven through its own buttons and grids against the dongle stand-in.
 ''' </summary>
 Public Class GeneralPurposeTests

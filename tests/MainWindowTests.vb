@@ -1,7 +1,7 @@
 Imports System.Diagnostics
 
 ''' <summary>
-''' Main-window jobs (J1-J10) through frmMain's own handlers and the clsController calls they make.
+''' Main-window jobs through frmMain's own handlers and the clsController calls they make.
 ''' </summary>
 Public Class MainWindowTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' REVID and ADC window jobs (J26-J32) through frmMain's cmdRevID / cmdADC, the windows' own
+''' REVID and ADC window jobs through frmMain's cmdRevID / cmdADC, the windows' own
 ''' handlers and the Controller calls they make, against the dongle stand-in.
 ''' </summary>
 Public Class RevIdAdcTests
