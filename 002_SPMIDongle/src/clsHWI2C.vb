@@ -81,15 +81,14 @@ Public Class clsHWI2C
 
         ' Indices 0 to 64 give 65 bytes. The loop below fills the buffer with &HFF, so any byte
         ' not set afterwards goes out as &HFF.
-        bytCommandBytes = New Byte(0 To 64) {}
-        bytInputBytes = New Byte(0 To 64) {}
+        bytCommandBytes = New Byte(0 To USBIOBUFFERSIZE) {}
 
-        For X = 0 To 64
+        For X = 0 To USBIOBUFFERSIZE
             bytCommandBytes(X) = &HFF
         Next X
 
         bytCommandBytes(0) = &H0                    'high byte length
-        bytCommandBytes(1) = &H91                   'read one byte from I2C
+        bytCommandBytes(1) = HWI2C_READ_ONE_BYTE                   'read one byte from I2C
         ' Storing an Integer in a Byte element is a checked narrowing conversion. intSlaveId and
         ' intAddress must be 0 to 255, or an OverflowException is thrown before anything is sent.
         bytCommandBytes(2) = intSlaveId             'Slave ID
@@ -158,15 +157,14 @@ Public Class clsHWI2C
         Dim strLogMsg As String
         Dim strLogCall As String
 
-        bytCommandBytes = New Byte(0 To 64) {}
-        bytInputBytes = New Byte(0 To 64) {}
+        bytCommandBytes = New Byte(0 To USBIOBUFFERSIZE) {}
 
-        For X = 0 To 64
+        For X = 0 To USBIOBUFFERSIZE
             bytCommandBytes(X) = &HFF
         Next X
 
         bytCommandBytes(0) = &H0                    'high byte length
-        bytCommandBytes(1) = &H91                   'read one byte from I2C
+        bytCommandBytes(1) = HWI2C_READ_ONE_BYTE                   'read one byte from I2C
         bytCommandBytes(2) = intSlaveId             'Slave ID
         bytCommandBytes(3) = intAddress             'Adress we want to read from
 
@@ -266,8 +264,7 @@ Public Class clsHWI2C
         Dim X As Integer, strLogMsg As String, strLogCall As String
 
         'Initialize command and response arrays
-        bytCommandBytes = New Byte(0 To 64) {}
-        bytInputBytes = New Byte(0 To 64) {}
+        bytCommandBytes = New Byte(0 To USBIOBUFFERSIZE) {}
 
         ' The data starts at reply index 5, after the echoed header.
         intIndexOffset = 5
@@ -277,13 +274,13 @@ Public Class clsHWI2C
         If intCount > 16 Then intCount = 16
 
         'Initialize the command buffer with read signatures for lethargic builders
-        For X = 0 To 64
+        For X = 0 To USBIOBUFFERSIZE
             bytCommandBytes(X) = &HFF
         Next X
 
         'Construct command buffer (this usually comes in from USB as one long stringed call)
         bytCommandBytes(0) = &H0                            'high byte length
-        bytCommandBytes(1) = &H92                           'read a page from I2C
+        bytCommandBytes(1) = HWI2C_READ_PAGE                           'read a page from I2C
         bytCommandBytes(2) = intSlaveId                     'Slave ID
         ' Only one address byte is sent here, so intAddress must fit in 0 to 255 (see the overflow
         ' rule in Read_Byte).
@@ -356,15 +353,14 @@ Public Class clsHWI2C
         'Log local variables
         Dim strLogMsg As String
 
-        bytCommandBytes = New Byte(0 To 64) {}
-        bytInputBytes = New Byte(0 To 64) {}
+        bytCommandBytes = New Byte(0 To USBIOBUFFERSIZE) {}
 
-        For X = 0 To 64
+        For X = 0 To USBIOBUFFERSIZE
             bytCommandBytes(X) = &HFF
         Next X
 
         bytCommandBytes(0) = &H0                        'high byte length
-        bytCommandBytes(1) = &H98                       'write one byte to I2C
+        bytCommandBytes(1) = HWI2C_WRITE_ONE_BYTE                       'write one byte to I2C
         bytCommandBytes(2) = intSlaveId                 'Slave ID
         bytCommandBytes(3) = intAddress                 'Address we want to write to
         ' intData is not masked, so it must be 0 to 255 to fit the Byte element.
@@ -424,7 +420,7 @@ Public Class clsHWI2C
         Dim bytCommandBytes As Byte(), bytInputBytes() As Byte
 
         'Command
-        Const BaseCommand As Byte = &H99
+        Const BaseCommand As Byte = HWI2C_WRITE_PAGE
         Dim X As Integer
 
         'Log local variables
@@ -432,11 +428,10 @@ Public Class clsHWI2C
         Dim bytReturn() As Byte
 
         'Initialize command and response arrays
-        bytCommandBytes = New Byte(0 To 64) {}
-        bytInputBytes = New Byte(0 To 64) {}
+        bytCommandBytes = New Byte(0 To USBIOBUFFERSIZE) {}
 
         'Initialize the command buffer with write signatures for the lazy
-        For X = 0 To 64
+        For X = 0 To USBIOBUFFERSIZE
             bytCommandBytes(X) = &HFF
         Next X
 
@@ -519,18 +514,17 @@ Public Class clsHWI2C
         Dim strLogMsg As String
 
         'prepare buffers
-        bytCommandBytes = New Byte(0 To 64) {}
-        bytInputBytes = New Byte(0 To 64) {}
+        bytCommandBytes = New Byte(0 To USBIOBUFFERSIZE) {}
 
         'Initialize the command buffer for the lazy
-        For X = 0 To 64
+        For X = 0 To USBIOBUFFERSIZE
             bytCommandBytes(X) = &HFF
         Next X
 
         'build the command buffer
         bytCommandBytes(0) = 0                      'high byte length 
         ' Only the slave ID follows the command code. The rest of the buffer stays &HFF.
-        bytCommandBytes(1) = &H9F                   'check for ack on I2C<<command type (register on the dongle chip)
+        bytCommandBytes(1) = HWI2C_CHECK_FOR_ACK                   'check for ack on I2C<<command type (register on the dongle chip)
         bytCommandBytes(2) = intSlaveId             'Slave ID<<address byte (managed by the I2C HW block, but important when handling the message)
 
         'send the message by calling the call/response function
@@ -685,8 +679,7 @@ Public Class clsHWI2C
         Dim strLogMsg As String
         Dim strLogCall As String
 
-        bytCommandBytes = New Byte(0 To 64) {}
-        bytInputBytes = New Byte(0 To 64) {}
+        bytCommandBytes = New Byte(0 To USBIOBUFFERSIZE) {}
 
         'clean and clear the original address bus (coming in off of the stack
         lngAddress = lngAddress And &HFFFF
@@ -697,12 +690,12 @@ Public Class clsHWI2C
         ' high &H23 and low &H45.
         intAddressLow = lngAddress And &HFF
 
-        For X = 0 To 64
+        For X = 0 To USBIOBUFFERSIZE
             bytCommandBytes(X) = &HFF
         Next X
 
         bytCommandBytes(0) = &H0                            'high byte length
-        bytCommandBytes(1) = &H93                           'read one byte from I2C
+        bytCommandBytes(1) = HWI2C_READ_ONE_BYTE_16BIT                           'read one byte from I2C
         ' intSlaveId must be 0 to 255 here, the same as in Read_Byte, or the conversion throws.
         bytCommandBytes(2) = intSlaveId                     'Slave ID minus the low (r/w) byte
         bytCommandBytes(3) = intAddressHigh                 'Address we want to read (high byte)
@@ -778,8 +771,7 @@ Public Class clsHWI2C
         Dim X As Integer, strLogMsg As String, strLogCall As String
 
         'Initialize command and response arrays
-        bytCommandBytes = New Byte(0 To 64) {}
-        bytInputBytes = New Byte(0 To 64) {}
+        bytCommandBytes = New Byte(0 To USBIOBUFFERSIZE) {}
 
         ' The data starts at reply index 6 because two address bytes are echoed.
         intIndexOffset = 6
@@ -796,13 +788,13 @@ Public Class clsHWI2C
         intAddressLow = lngAddress And &HFF
 
         'Initialize the command buffer with read signatures for lethargic builders 
-        For X = 0 To 64
+        For X = 0 To USBIOBUFFERSIZE
             bytCommandBytes(X) = &HFF
         Next X
 
         'Construct command buffer (this usually comes in from USB as one long stringed call) 
         bytCommandBytes(0) = &H0                            'high byte length 
-        bytCommandBytes(1) = &H94                           'read a page from I2C
+        bytCommandBytes(1) = HWI2C_READ_PAGE_16BIT                           'read a page from I2C
         bytCommandBytes(2) = intSlaveId                     'Slave ID
         bytCommandBytes(3) = intAddressHigh                 'Address we want to read from (high byte)
         bytCommandBytes(4) = intAddressLow
@@ -878,8 +870,7 @@ Public Class clsHWI2C
         'Log local variables
         Dim strLogMsg As String
 
-        bytCommandBytes = New Byte(0 To 64) {}
-        bytInputBytes = New Byte(0 To 64) {}
+        bytCommandBytes = New Byte(0 To USBIOBUFFERSIZE) {}
 
         'clean and clear the original address bus (coming in off of the stack
         lngAddress = lngAddress And &HFFFF
@@ -889,12 +880,12 @@ Public Class clsHWI2C
         ' Example: &H01A0 is sent as high &H01 and low &HA0.
         intAddressLow = lngAddress And &HFF
 
-        For X = 0 To 64
+        For X = 0 To USBIOBUFFERSIZE
             bytCommandBytes(X) = &HFF
         Next X
 
         bytCommandBytes(0) = &H0                        'high byte length
-        bytCommandBytes(1) = &H9A                       'write one byte to I2C
+        bytCommandBytes(1) = HWI2C_WRITE_ONE_BYTE_16BIT                       'write one byte to I2C
         bytCommandBytes(2) = intSlaveId                 'Slave ID
         bytCommandBytes(3) = intAddressHigh             'Address we want to write to
         bytCommandBytes(4) = intAddressLow
@@ -953,7 +944,7 @@ Public Class clsHWI2C
         Dim intAddressHigh As Integer, intAddressLow As Integer
 
         'Command
-        Const BaseCommand As Byte = &H9B
+        Const BaseCommand As Byte = HWI2C_WRITE_PAGE_16BIT
         Dim X As Integer
 
         'Log local variables
@@ -961,8 +952,7 @@ Public Class clsHWI2C
         Dim bytReturn() As Byte
 
         'Initialize command and response arrays
-        bytCommandBytes = New Byte(0 To 64) {}
-        bytInputBytes = New Byte(0 To 64) {}
+        bytCommandBytes = New Byte(0 To USBIOBUFFERSIZE) {}
 
         'clean and clear the original address bus (coming in off of the stack
         lngAddress = lngAddress And &HFFFF
@@ -973,7 +963,7 @@ Public Class clsHWI2C
         intAddressLow = lngAddress And &HFF
 
         'Initialize the command buffer with write signatures for the lazy
-        For X = 0 To 64
+        For X = 0 To USBIOBUFFERSIZE
             bytCommandBytes(X) = &HFF
         Next X
 

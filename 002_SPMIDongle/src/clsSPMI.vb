@@ -34,10 +34,10 @@ Public Class clsSPMI
 		' 1 = No Dongle , 2 = No Dongle Errors , 3 = No Dongle Function
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
+		Dim bytRetn() As Byte
 		' Packet bytes are Byte, so every value stored below must be 0 to 255 or the conversion
 		' throws an OverflowException. Only the slave id is masked to fit.
-		Dim bytTemp(64) As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 
 		'----------------------------
 		Dim oTalk As clsTalk
@@ -47,12 +47,12 @@ Public Class clsSPMI
 		' setup output packet
 		'---------------------
 
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			' Prefill with &HFF so bytes past the parameters go out as &HFF rather than 0.
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &HA1
+		bytTemp(1) = SPMI_READ
 		' Only the low four bits of the slave id are sent, so 16 and 0 address the same slave.
 		bytTemp(2) = intSlaveId And &HF
 		bytTemp(3) = intAddressUpper
@@ -115,8 +115,8 @@ Public Class clsSPMI
 		' Retn: Optional (no follow)
 		' 1 = No Dongle , 2 = No Dongle Errors , 3 = No Dongle Function
 		'------------------------------------------------------------------------------------
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim strHex As String
 		Dim strCommand As String
 
@@ -128,11 +128,11 @@ Public Class clsSPMI
 		' setup output packet
 		'---------------------
 
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &HA8
+		bytTemp(1) = SPMI_WRITE
 		bytTemp(2) = intSlaveId And &HF
 		bytTemp(3) = intAddressUpper
 		bytTemp(4) = intAddressLower
@@ -189,19 +189,19 @@ Public Class clsSPMI
 		' 1 = No Dongle , 2 = No Dongle Errors , 3 = No Dongle Function
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim oTalk As clsTalk
 		Dim i As Integer
 
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H10
+		bytTemp(1) = SPMI_BUS_PARK
 
 		'-----------------
 		' Send and Recv
@@ -257,19 +257,19 @@ Public Class clsSPMI
 		'	optional (no follow)
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim oTalk As clsTalk
 		Dim i As Integer
 
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H23
+		bytTemp(1) = TOGGLEPIN2
 		bytTemp(2) = intPin
 		bytTemp(3) = intDelayHigh
 		bytTemp(4) = intDelayLow

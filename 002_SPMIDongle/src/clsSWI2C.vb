@@ -62,19 +62,19 @@ Public Class clsSWI2C
 		' Retn:	byte read		
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim oTalk As clsTalk
 		Dim i As Integer
 
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H71
+		bytTemp(1) = SWI2C_READ_ONE_BYTE
 		' Slave id and address are not masked here, so each must be 0 to 255 or the Byte
 		' assignment throws an OverflowException.
 		bytTemp(2) = intSlaveId
@@ -134,8 +134,8 @@ Public Class clsSWI2C
 		' Retn:	byte read		
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim oTalk As clsTalk
 		Dim i As Integer
 		Dim intAddressLower As Integer
@@ -149,11 +149,11 @@ Public Class clsSWI2C
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H73
+		bytTemp(1) = SWI2C_READ_ONE_BYTE_16BIT
 		bytTemp(2) = intSlaveId
 		bytTemp(3) = intAddressUpper
 		bytTemp(4) = intAddressLower
@@ -236,8 +236,8 @@ Public Class clsSWI2C
 		' Retn:	byte read		
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim strHex As String
 		Dim intReadStart As Integer
 		Dim oTalk As clsTalk
@@ -252,11 +252,11 @@ Public Class clsSWI2C
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H72
+		bytTemp(1) = SWI2C_READ_PAGE
 		bytTemp(2) = intSlaveId
 		bytTemp(3) = intAddress
 		bytTemp(4) = intCount
@@ -316,8 +316,8 @@ Public Class clsSWI2C
 		' Retn:	byte read		
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim strHex As String
 		Dim i As Integer
 		Dim intReadStart As Integer
@@ -335,11 +335,11 @@ Public Class clsSWI2C
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H74
+		bytTemp(1) = SWI2C_READ_PAGE_16BIT
 		bytTemp(2) = intSlaveId
 		bytTemp(3) = intAddressUpper
 		bytTemp(4) = intAddressLower
@@ -411,19 +411,19 @@ Public Class clsSWI2C
 		' Retn: Optional
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim oTalk As clsTalk
 		Dim i As Integer
 
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H78
+		bytTemp(1) = SWI2C_WRITE_ONE_BYTE
 		bytTemp(2) = intSlaveId
 		bytTemp(3) = intAddress
 		bytTemp(4) = intData
@@ -483,8 +483,8 @@ Public Class clsSWI2C
 		' Retn: Optional
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim oTalk As clsTalk
 		Dim i As Integer
 
@@ -497,11 +497,11 @@ Public Class clsSWI2C
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H7A
+		bytTemp(1) = SWI2C_WRITE_ONE_BYTE_16BIT
 		bytTemp(2) = intSlaveId
 		bytTemp(3) = intAddressUpper
 		bytTemp(4) = intAddressLower
@@ -563,8 +563,8 @@ Public Class clsSWI2C
 		' Retn:	status bytes		
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim strHex As String
 		Dim oTalk As clsTalk
 		Dim i As Integer
@@ -572,11 +572,11 @@ Public Class clsSWI2C
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H79
+		bytTemp(1) = SWI2C_WRITE_PAGE
 		bytTemp(2) = intSlaveId And &HFF
 		bytTemp(3) = intAddress And &HFF
 		' Keep intByteCount at least 1. The count is clamped to 16 and the loop below copies that
@@ -647,8 +647,8 @@ Public Class clsSWI2C
 		' Retn:	status bytes		
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim strHex As String
 		Dim intAddressLower As Integer
 		Dim intAddressUpper As Integer
@@ -660,11 +660,11 @@ Public Class clsSWI2C
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H7B
+		bytTemp(1) = SWI2C_WRITE_PAGE_16BIT
 		bytTemp(2) = intSlaveId And &HFF
 		bytTemp(3) = intAddressUpper And &HFF
 		bytTemp(4) = intAddressLower And &HFF
@@ -733,19 +733,19 @@ Public Class clsSWI2C
 		'	0=ack found, 1=ack not found
 		'	 -1 no dongle	
 		'-------------------------------------------------------------------------------
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim oTalk As clsTalk
 		Dim i As Integer
 
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H7F
+		bytTemp(1) = SWI2C_CHECK_FOR_ACK
 		bytTemp(2) = intSlaveId
 
 		'-----------------
@@ -888,19 +888,19 @@ Public Class clsSWI2C
 		'	optional (no follow)
 		'-------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim oTalk As clsTalk
 		Dim i As Integer
 
 		'----------------
 		' Setup packets
 		'----------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H20
+		bytTemp(1) = SWNVPULSE
 		bytTemp(2) = intWidth
 		bytTemp(3) = intHiLow	' high
 
@@ -929,19 +929,19 @@ Public Class clsSWI2C
 		'	optional (no follow)
 		'-------------------------------------------------------------------------------
 
-		Dim bytRetn(64) As Byte
-		Dim bytTemp(64) As Byte
+		Dim bytRetn() As Byte
+		Dim bytTemp(USBIOBUFFERSIZE) As Byte
 		Dim oTalk As clsTalk
 		Dim i As Integer
 
 		'----------------
 		' Setup packets
 		'---------------
-		For i = 0 To 64
+		For i = 0 To USBIOBUFFERSIZE
 			bytTemp(i) = &HFF
 		Next
 		bytTemp(0) = 0
-		bytTemp(1) = &H22
+		bytTemp(1) = TOGGLEPIN
 		bytTemp(2) = intPin
 		bytTemp(3) = intDelay
 		bytTemp(4) = intHiLow

@@ -17,7 +17,7 @@ Class clsTalk
     ''' <summary>
     ''' New Byte(64) gives 65 elements (indexes 0 to 64), one more than USBIOBUFFERSIZE.
     ''' </summary>
-    Private _InputPacketBuffer As Byte() = New Byte(64) {}
+    Private _InputPacketBuffer As Byte() = New Byte(USBIOBUFFERSIZE) {}
     Private _blnDataPending As Boolean
     Private Sub New()
 

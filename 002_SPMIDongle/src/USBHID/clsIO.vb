@@ -114,7 +114,7 @@ Namespace USBHID
         Sub SendCommand(ByVal OutputPacketBuffer As Byte(), ByVal blnReadBack As Boolean)
 
             '64 bytes of data plus a command between 0x00 and 0xFF
-            Dim InputPacketBuffer As Byte() = New Byte(64) {}
+            Dim InputPacketBuffer As Byte() = New Byte(USBIOBUFFERSIZE) {}
             Dim blnreturn As Boolean
 
             Try

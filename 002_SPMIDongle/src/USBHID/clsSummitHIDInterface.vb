@@ -176,7 +176,7 @@ Namespace USBHID
             Dim deviceIndex As UInteger
             Dim VENDOR_ID As System.UInt16 = 1478 '= &H05C6
             Dim PRODUCT_ID As System.UInt16 = 37005 '= &H908D
-            Dim pac As Boolean = False
+            Dim blnGotAttributes As Boolean = False
 
             deviceIndex = CUInt(0)
 
@@ -223,9 +223,9 @@ Namespace USBHID
                             'now try to get the device's VendorID and ProductID
 
                             HidOperations.DeviceAttributes.Size = Marshal.SizeOf(HidOperations.DeviceAttributes)
-                            pac = clsHID.HidD_GetAttributes(hidHandle, HidOperations.DeviceAttributes)
+                            blnGotAttributes = clsHID.HidD_GetAttributes(hidHandle, HidOperations.DeviceAttributes)
 
-                            If (pac) Then
+                            If (blnGotAttributes) Then
 
                                 'Is it the desired device?
                                 useThisDevice = ((HidOperations.DeviceAttributes.VendorID = VENDOR_ID) And _
