@@ -46,12 +46,12 @@ Public Class BadgerList
     ''' </summary>
     Public Function CompareTo(ByVal obj As Object) As Integer _
                               Implements IComparable.CompareTo
-        Dim tmpspjs As BadgerList = CType(obj, BadgerList)
+        Dim other As BadgerList = CType(obj, BadgerList)
 
 
-        If Val(_ItemText) < Val(tmpspjs._ItemText) Then
+        If Val(_ItemText) < Val(other._ItemText) Then
             Return -1
-        ElseIf Val(_ItemText) > Val(tmpspjs._ItemText) Then
+        ElseIf Val(_ItemText) > Val(other._ItemText) Then
             Return 1
         Else
             Return 0

@@ -429,8 +429,8 @@ Public Class clsADCEncoding
             Dim dblGamma As Double = CalculateGamma(dblValue, _Beta, _RT0, _R1)
             ' The ratio is scaled back to 0–100 to match the decode. At 25 °C with R1 = RT0, γ
             ' is 0.5 and the index is 512 (511.5 rounded to even).
-            Dim lngAdgerIndex As Long = ADCEncoding.GetIndexValueADC(dblGamma * 100, _bitCount, _MaxValue)
-            Return lngAdgerIndex
+            Dim lngIndex As Long = ADCEncoding.GetIndexValueADC(dblGamma * 100, _bitCount, _MaxValue)
+            Return lngIndex
         End Function
 
         ''' <summary>
@@ -622,8 +622,8 @@ Public Class clsADCEncoding
 
         Public Function GetIndexValue(ByVal dblValue As Double) As Long Implements clsBadgerIF.IEncodingDataType.GetIndexValue
             Dim dblGamma As Double = CalculateGamma(dblValue, _Beta, _RT0, _R1)
-            Dim lngAdgerIndex As Long = ADCEncoding.GetIndexValueADC(dblGamma * 100, _bitCount, _MaxValue)
-            Return lngAdgerIndex
+            Dim lngIndex As Long = ADCEncoding.GetIndexValueADC(dblGamma * 100, _bitCount, _MaxValue)
+            Return lngIndex
         End Function
 
         ''' <summary>

@@ -332,8 +332,8 @@ Public Class clsBadgerMain
         ' give "40". Bit 4 is logged in the loop and bit 0 by the final loop. An empty list
         ' returns "76543210".
         Dim intBit As Integer = 7 'the interger used to count from high bit
-        For Each baby As BadgerSettings In lst
-            tmpBit = baby.StartingBit
+        For Each oSetting As BadgerSettings In lst
+            tmpBit = oSetting.StartingBit
             'we start with the first bit 7. if it is not, missing bit then add missing bit
             While intBit >= 0
                 If tmpBit <> intBit Then
@@ -343,7 +343,7 @@ Public Class clsBadgerMain
                     ' After a match, the next expected bit sits just below the field. A field
                     ' starting at 7 with 3 bits covers 7..5, so the next expected start is 4. A
                     ' gap between fields is logged one bit per pass, as digits with no separator.
-                    intBit = tmpBit - baby.NumOfBits
+                    intBit = tmpBit - oSetting.NumOfBits
                     Exit While
                 End If
             End While
@@ -413,11 +413,11 @@ Public Class clsBadgerMain
 
     Private Function GetBadgerSettingsFromParent(ByVal ctlParent As Control) As List(Of BadgerSettings)
         Dim lstBadgerSettings As New List(Of BadgerSettings)
-        Dim bs As New BadgerSettings
+        Dim bs As BadgerSettings
         Dim blnControlAdded As Boolean = False
         Select Case ctlParent.GetType.Name.ToUpper
             Case "BADGERPANEL"
-                Dim oBadgerP As New BadgerSettings
+                Dim oBadgerP As BadgerSettings
                 ' The panel's own settings reach the list only through its child controls, so a
                 ' panel without any of the listed children adds nothing.
                 oBadgerP = UpdateControlList(ctlParent, "Panel")
@@ -561,7 +561,7 @@ Public Class clsBadgerMain
         'be sure to add default to Tag property for these
         Dim lstBadgerSettings As New List(Of BadgerSettings)
         Dim lstTmpBS As List(Of BadgerSettings)
-        Dim lstStatusBS As New List(Of BadgerSettings)
+        Dim lstStatusBS As List(Of BadgerSettings)
         For Each oControl As Control In _frm.Controls
             Select Case oControl.GetType.Name.ToUpper
                 Case "TabControl".ToUpper() 'parent tab
@@ -677,7 +677,7 @@ Public Class clsBadgerMain
                         oBadge.PartFamily = oStatusShape.PartFamilyList
                         oBadge.Register = oStatusShape.Register
                         oBadge.StartingBit = oStatusShape.StartingBit
-                        oBadge.RegType = 0
+                        oBadge.RegType = BadgerRegisterType.BadgerRegisterTypes.STATUS
                         lstBadgerSettings.Add(oBadge) 'add back
                     End If
                     oStatusShape = Nothing
@@ -689,7 +689,7 @@ Public Class clsBadgerMain
                         oBadge.PartFamily = oStatusLbl.PartFamilyList
                         oBadge.Register = oStatusLbl.Register
                         oBadge.StartingBit = oStatusLbl.StartingBit
-                        oBadge.RegType = 0
+                        oBadge.RegType = BadgerRegisterType.BadgerRegisterTypes.STATUS
                         lstBadgerSettings.Add(oBadge) 'add back
                     End If
                     oStatusLbl = Nothing
@@ -701,7 +701,7 @@ Public Class clsBadgerMain
                         oBadge.PartFamily = oStatusDud.PartFamilyList
                         oBadge.Register = oStatusDud.Register
                         oBadge.StartingBit = oStatusDud.StartingBit
-                        oBadge.RegType = 0
+                        oBadge.RegType = BadgerRegisterType.BadgerRegisterTypes.STATUS
                         lstBadgerSettings.Add(oBadge) 'add back
                     End If
                     oStatusDud = Nothing
@@ -712,7 +712,7 @@ Public Class clsBadgerMain
             ' Children are scanned even after the control itself matched, so status controls
             ' nested inside a Badger container are found too.
             If ctlBadger.HasChildren Then
-                lstBadgerSettings.AddRange(GetBadgerStatusControls(CType(ctlBadger, Control)))
+                lstBadgerSettings.AddRange(GetBadgerStatusControls(ctlBadger))
             End If
         Next
         Return lstBadgerSettings

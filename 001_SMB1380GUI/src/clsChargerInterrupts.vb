@@ -71,8 +71,8 @@ Public Class clsChargerInterrupts
         Dim C1 As Control
         Dim i As Integer
 
-        Dim lSoftEntered As Integer = 0
-        Dim lSoftLiquid As Integer = 0
+        Dim lChgr As Integer = 0
+        Dim lOtg As Integer = 0
         Dim lPMIC_V3_2_14 As Integer = 0
         Dim lPMIC_V3_2_15 As Integer = 0
         Dim lPMIC_V3_2_16 As Integer = 0
@@ -94,9 +94,9 @@ Public Class clsChargerInterrupts
             ' that value as it is.
             Select Case lRegister
                 Case &H1000
-                    If CType(C1, CheckBox).Checked = True Then lSoftEntered = BM.SetValue(lSoftEntered, lBit, 1, 1)
+                    If CType(C1, CheckBox).Checked = True Then lChgr = BM.SetValue(lChgr, lBit, 1, 1)
                 Case &H1100
-                    If CType(C1, CheckBox).Checked = True Then lSoftLiquid = BM.SetValue(lSoftLiquid, lBit, 1, 1)
+                    If CType(C1, CheckBox).Checked = True Then lOtg = BM.SetValue(lOtg, lBit, 1, 1)
                 Case &H1200
                     If CType(C1, CheckBox).Checked = True Then lPMIC_V3_2_14 = BM.SetValue(lPMIC_V3_2_14, lBit, 1, 1)
                 Case &H1300
@@ -110,12 +110,12 @@ Public Class clsChargerInterrupts
 
         Next
         'Pass 1 Clear Latches
-        Dim SoftEnterRegister As New BadgerRegister
-        With SoftEnterRegister
+        Dim CHGR_Register As New BadgerRegister
+        With CHGR_Register
             .FullAddress = &H1014
-            .RegisterValue = lSoftEntered
+            .RegisterValue = lChgr
         End With
-        oI2C.WriteI2C(SoftEnterRegister)
+        oI2C.WriteI2C(CHGR_Register)
 
         Dim PMIC_V3_2_14_Register As New BadgerRegister
         With PMIC_V3_2_14_Register
@@ -142,17 +142,17 @@ Public Class clsChargerInterrupts
         End With
         oI2C.WriteI2C(PMIC_V3_2_17_Register)
 
-        Dim SoftLiquidRegister As New BadgerRegister
-        With SoftLiquidRegister
+        Dim OTG_Register As New BadgerRegister
+        With OTG_Register
             .FullAddress = &H1114
-            .RegisterValue = lSoftLiquid
+            .RegisterValue = lOtg
         End With
-        oI2C.WriteI2C(SoftLiquidRegister)
+        oI2C.WriteI2C(OTG_Register)
 
         'Pass 2 Clear Latches
-        SoftEnterRegister.FullAddress = &H1015
-        SoftEnterRegister.RegisterValue = &H0
-        oI2C.WriteI2C(SoftEnterRegister)
+        CHGR_Register.FullAddress = &H1015
+        CHGR_Register.RegisterValue = &H0
+        oI2C.WriteI2C(CHGR_Register)
 
         PMIC_V3_2_14_Register.FullAddress = &H1215
         PMIC_V3_2_14_Register.RegisterValue = &H0
@@ -170,14 +170,14 @@ Public Class clsChargerInterrupts
         PMIC_V3_2_17_Register.RegisterValue = &H0
         oI2C.WriteI2C(PMIC_V3_2_17_Register)
 
-        SoftLiquidRegister.FullAddress = &H1115
-        SoftLiquidRegister.RegisterValue = &H0
-        oI2C.WriteI2C(SoftLiquidRegister)
+        OTG_Register.FullAddress = &H1115
+        OTG_Register.RegisterValue = &H0
+        oI2C.WriteI2C(OTG_Register)
 
         '2nd pass restore values
-        SoftEnterRegister.FullAddress = &H1016
-        SoftEnterRegister.RegisterValue = lSoftEntered
-        oI2C.WriteI2C(SoftEnterRegister)
+        CHGR_Register.FullAddress = &H1016
+        CHGR_Register.RegisterValue = lChgr
+        oI2C.WriteI2C(CHGR_Register)
 
         PMIC_V3_2_14_Register.FullAddress = &H1216
         PMIC_V3_2_14_Register.RegisterValue = lPMIC_V3_2_14
@@ -195,9 +195,9 @@ Public Class clsChargerInterrupts
         PMIC_V3_2_17_Register.RegisterValue = lPMIC_V3_2_17
         oI2C.WriteI2C(PMIC_V3_2_17_Register)
 
-        SoftLiquidRegister.FullAddress = &H1116
-        SoftLiquidRegister.RegisterValue = lSoftLiquid
-        oI2C.WriteI2C(SoftLiquidRegister)
+        OTG_Register.FullAddress = &H1116
+        OTG_Register.RegisterValue = lOtg
+        oI2C.WriteI2C(OTG_Register)
 
     End Sub
 
@@ -205,8 +205,8 @@ Public Class clsChargerInterrupts
         Dim C1 As Control
         Dim i As Integer
 
-        Dim lSoftEntered As Integer = 0
-        Dim lSoftLiquid As Integer = 0
+        Dim lChgr As Integer = 0
+        Dim lOtg As Integer = 0
         Dim lPMIC_V3_2_14 As Integer = 0
         Dim lPMIC_V3_2_15 As Integer = 0
         Dim lPMIC_V3_2_16 As Integer = 0
@@ -223,9 +223,9 @@ Public Class clsChargerInterrupts
 
             Select Case lRegister
                 Case &H1000
-                    If CType(C1, CheckBox).Checked = True Then lSoftEntered = BM.SetValue(lSoftEntered, lBit, 1, 1)
+                    If CType(C1, CheckBox).Checked = True Then lChgr = BM.SetValue(lChgr, lBit, 1, 1)
                 Case &H1100
-                    If CType(C1, CheckBox).Checked = True Then lSoftLiquid = BM.SetValue(lSoftLiquid, lBit, 1, 1)
+                    If CType(C1, CheckBox).Checked = True Then lOtg = BM.SetValue(lOtg, lBit, 1, 1)
                 Case &H1200
                     If CType(C1, CheckBox).Checked = True Then lPMIC_V3_2_14 = BM.SetValue(lPMIC_V3_2_14, lBit, 1, 1)
                 Case &H1300
@@ -248,8 +248,8 @@ Public Class clsChargerInterrupts
         For i = 0 To 5
             ' Each pass starts from a fresh copy of the ticked masks, so zeroing a copy in one
             ' pass never carries into later passes.
-            Dim SoftEnteredValue As Integer = lSoftEntered
-            Dim SoftLiquidValue As Integer = lSoftLiquid
+            Dim CHGRValue As Integer = lChgr
+            Dim OTGValue As Integer = lOtg
             Dim PMIC_V3_2_14Value As Integer = lPMIC_V3_2_14
             Dim PMIC_V3_2_15Value As Integer = lPMIC_V3_2_15
             Dim PMIC_V3_2_16Value As Integer = lPMIC_V3_2_16
@@ -260,8 +260,8 @@ Public Class clsChargerInterrupts
                     StartingAddress = CLEAR_LATCH_OFFSET
                 Case 0
                     StartingAddress = SET_TYPE_OFFSET
-                    SoftEnteredValue = 0
-                    SoftLiquidValue = 0
+                    CHGRValue = 0
+                    OTGValue = 0
                     PMIC_V3_2_14Value = 0
                     PMIC_V3_2_15Value = 0
                     PMIC_V3_2_16Value = 0
@@ -271,8 +271,8 @@ Public Class clsChargerInterrupts
                 Case 1
                     StartingAddress = POLARITY_HIGH
                     If blnPolarity = False Then
-                        SoftEnteredValue = 0
-                        SoftLiquidValue = 0
+                        CHGRValue = 0
+                        OTGValue = 0
                         PMIC_V3_2_14Value = 0
                         PMIC_V3_2_15Value = 0
                         PMIC_V3_2_16Value = 0
@@ -281,8 +281,8 @@ Public Class clsChargerInterrupts
                 Case 2
                     StartingAddress = POLARITY_LOW
                     If blnPolarity = True Then
-                        SoftEnteredValue = 0
-                        SoftLiquidValue = 0
+                        CHGRValue = 0
+                        OTGValue = 0
                         PMIC_V3_2_14Value = 0
                         PMIC_V3_2_15Value = 0
                         PMIC_V3_2_16Value = 0
@@ -292,8 +292,8 @@ Public Class clsChargerInterrupts
                     StartingAddress = ENABLE_SET
                 Case 5
                     StartingAddress = ENABLE_CLEAR
-                    SoftEnteredValue = 0
-                    SoftLiquidValue = 0
+                    CHGRValue = 0
+                    OTGValue = 0
                     PMIC_V3_2_14Value = 0
                     PMIC_V3_2_15Value = 0
                     PMIC_V3_2_16Value = 0
@@ -303,12 +303,12 @@ Public Class clsChargerInterrupts
 
             ' Pages are written in the order 1000, 1200, 1300, 1400, 1600, 1100. The log below
             ' lists 1100 second, so the log order is not the bus order.
-            Dim SoftEnterRegister As New BadgerRegister
-            With SoftEnterRegister
+            Dim CHGR_Register As New BadgerRegister
+            With CHGR_Register
                 .FullAddress = &H1000 Or StartingAddress
-                .RegisterValue = SoftEnteredValue
+                .RegisterValue = CHGRValue
             End With
-            oI2C.WriteI2C(SoftEnterRegister)
+            oI2C.WriteI2C(CHGR_Register)
 
             Dim PMIC_V3_2_14_Register As New BadgerRegister
             With PMIC_V3_2_14_Register
@@ -338,18 +338,18 @@ Public Class clsChargerInterrupts
             End With
             oI2C.WriteI2C(PMIC_V3_2_17_Register)
 
-            Dim SoftLiquidRegister As New BadgerRegister
-            With SoftLiquidRegister
+            Dim OTG_Register As New BadgerRegister
+            With OTG_Register
                 .FullAddress = &H1100 Or StartingAddress
-                .RegisterValue = SoftLiquidValue
+                .RegisterValue = OTGValue
             End With
-            oI2C.WriteI2C(SoftLiquidRegister)
+            oI2C.WriteI2C(OTG_Register)
 
             ' Each line shows the address padded to five hex digits, then the value padded to two.
             ' For example, "01212= 05". A value above &HFF prints with more digits, because
             ' PadLeft does not truncate.
-            sReturn &= Hex(SoftEnterRegister.FullAddress).PadLeft(5, "0") & "= " & Hex(SoftEnteredValue).PadLeft(2, "0") & vbCrLf
-            sReturn &= Hex(SoftLiquidRegister.FullAddress).PadLeft(5, "0") & "= " & Hex(SoftLiquidValue).PadLeft(2, "0") & vbCrLf
+            sReturn &= Hex(CHGR_Register.FullAddress).PadLeft(5, "0") & "= " & Hex(CHGRValue).PadLeft(2, "0") & vbCrLf
+            sReturn &= Hex(OTG_Register.FullAddress).PadLeft(5, "0") & "= " & Hex(OTGValue).PadLeft(2, "0") & vbCrLf
             sReturn &= Hex(PMIC_V3_2_14_Register.FullAddress).PadLeft(5, "0") & "= " & Hex(PMIC_V3_2_14Value).PadLeft(2, "0") & vbCrLf
             sReturn &= Hex(PMIC_V3_2_15_Register.FullAddress).PadLeft(5, "0") & "= " & Hex(PMIC_V3_2_15Value).PadLeft(2, "0") & vbCrLf
             sReturn &= Hex(PMIC_V3_2_16_Register.FullAddress).PadLeft(5, "0") & "= " & Hex(PMIC_V3_2_16Value).PadLeft(2, "0") & vbCrLf

@@ -28,19 +28,19 @@ Public Class clsDongleInterface
 
     Private Sub New()
 
-        Dim b5PV As Boolean
+        Dim bln5V As Boolean
         ' The 5 V flag is true only for the 5.0 I2C level.
         If clsProjectGlobals.gintI2CLevel = clsProjectGlobals.I2CLevel._5P0 Then
-            b5PV = True
+            bln5V = True
         Else
-            b5PV = False
+            bln5V = False
         End If
 
         ' Hardware I2C uses the HW speed setting. Otherwise SPMI is used with gintI2CSpeed.
         If clsProjectGlobals.gblnI2CHW Then
-            _blnDongleConnected = objDongleInit.InitModule(clsGlobals.ProtocolType.I2CHW, clsProjectGlobals.gintI2CSpeedHW, b5PV)
+            _blnDongleConnected = objDongleInit.InitModule(clsGlobals.ProtocolType.I2CHW, clsProjectGlobals.gintI2CSpeedHW, bln5V)
         Else
-            _blnDongleConnected = objDongleInit.InitModule(clsGlobals.ProtocolType.SPMI, clsProjectGlobals.gintI2CSpeed, b5PV)
+            _blnDongleConnected = objDongleInit.InitModule(clsGlobals.ProtocolType.SPMI, clsProjectGlobals.gintI2CSpeed, bln5V)
         End If
 
         _USBDongle = clsSummitHIDInterface.GetHIDInterface

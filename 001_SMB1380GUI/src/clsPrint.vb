@@ -116,7 +116,6 @@ Public Class clsPrint
     Private Function PrintTextFile(ByVal strFormName As String, ByVal blnEnggMode As Boolean) As ArrayList
         Dim lstBadgerRegister As New List(Of BadgerRegister)
         Dim lstBadgerSettingsAL As List(Of clsBadgerMain.BadgerSettings)
-        Dim lstBadgerSettings As List(Of clsBadgerMain.BadgerSettings)
         Dim bm As clsBadgerMain = clsBadgerMain.GetBadgerMain(strFormName)
         Dim AL1 As ArrayList
         Dim sLine1 As New PrintLine
@@ -209,7 +208,7 @@ Public Class clsPrint
     ''' is searched one level deep; a standalone control is checked directly. Golden settings get
     ''' "*" appended to the register-bit text.
     ''' </summary>
-    Private Shared Sub GetPrintInfo(ByVal AL1 As ArrayList, ByVal sLine1 As PrintLine, ByVal mainCtrl1 As Control, ByVal intReg1 As Integer, ByVal s1 As clsBadgerMain.BadgerSettings, ByVal O1 As clsBadgerMain, ByVal blnGetDUDTextFromControl As Boolean)
+    Private Shared Sub GetPrintInfo(ByVal AL1 As ArrayList, ByVal sLine1 As PrintLine, ByVal mainCtrl1 As Control, ByVal intReg1 As Integer, ByVal s1 As clsBadgerMain.BadgerSettings, ByVal bm As clsBadgerMain, ByVal blnGetDUDTextFromControl As Boolean)
         Dim sType1 As String = mainCtrl1.GetType.Name.ToUpper
         ' Type names are compared in upper case, so "BadgerCheckbox" below still matches the
         ' BadgerCheckBox type.
@@ -221,7 +220,7 @@ Public Class clsPrint
                         Case "BadgerRadioButton".ToUpper
                             Dim ctrl1 As Control = T1
                             Dim ctrl As SMB1380GUI.BadgerControls.BadgerRadioButton = CType(ctrl1, SMB1380GUI.BadgerControls.BadgerRadioButton)
-                            If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And O1.SearchPartFamily(ctrl.PartFamilyList) Then
+                            If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And bm.SearchPartFamily(ctrl.PartFamilyList) Then
                                 ' Only the checked button of a radio group produces a line. Its
                                 ' text is the value, and the panel Tag is the description.
                                 If ctrl.Checked Then
@@ -237,7 +236,7 @@ Public Class clsPrint
                         Case "BadgerCheckBox".ToUpper
                             Dim ctrl1 As Control = T1
                             Dim ctrl As SMB1380GUI.BadgerControls.BadgerCheckBox = CType(ctrl1, SMB1380GUI.BadgerControls.BadgerCheckBox)
-                            If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And O1.SearchPartFamily(ctrl.PartFamilyList) Then
+                            If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And bm.SearchPartFamily(ctrl.PartFamilyList) Then
                                 sLine1.Description = ctrl1.Text
                                 If ctrl.Checked Then
                                     sLine1.Value = "Yes"
@@ -253,7 +252,7 @@ Public Class clsPrint
                         Case "BadgerTrackBar".ToUpper
                             Dim ctrl1 As Control = T1
                             Dim ctrl As SMB1380GUI.BadgerControls.BadgerTrackBar = CType(ctrl1, SMB1380GUI.BadgerControls.BadgerTrackBar)
-                            If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And O1.SearchPartFamily(ctrl.PartFamilyList) Then
+                            If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And bm.SearchPartFamily(ctrl.PartFamilyList) Then
                                 ' These two track bars print the track bar Value like the
                                 ' others.
                                 Select Case ctrl1.Name
@@ -279,7 +278,7 @@ Public Class clsPrint
                         Case "BadgerComboBox".ToUpper
                             Dim ctrl1 As Control = T1
                             Dim ctrl As SMB1380GUI.BadgerControls.BadgerComboBox = CType(ctrl1, SMB1380GUI.BadgerControls.BadgerComboBox)
-                            If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And O1.SearchPartFamily(ctrl.PartFamilyList) Then
+                            If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And bm.SearchPartFamily(ctrl.PartFamilyList) Then
                                 sLine1.Description = CType(mainCtrl1.Tag, String)
                                 sLine1.Value = ctrl.Text.ToString
                                 sLine1.RegisterBit = ctrl.RegisterBitDescNoType()
@@ -291,7 +290,7 @@ Public Class clsPrint
                         Case "BadgerDomainUpDown".ToUpper
                             Dim ctrl1 As Control = T1
                             Dim ctrl As SMB1380GUI.BadgerControls.BadgerDomainUpDown = CType(ctrl1, SMB1380GUI.BadgerControls.BadgerDomainUpDown)
-                            If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And O1.SearchPartFamily(ctrl.PartFamilyList) Then
+                            If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And bm.SearchPartFamily(ctrl.PartFamilyList) Then
                                 ' With blnGetDUDTextFromControl set, the description is the panel
                                 ' name with every "dud" removed, so "dudVin" gives "Vin".
                                 If Not blnGetDUDTextFromControl Then
@@ -312,7 +311,7 @@ Public Class clsPrint
                 Next
             Case "BadgerCheckbox".ToUpper
                 Dim chk1 As SMB1380GUI.BadgerControls.BadgerCheckBox = CType(mainCtrl1, SMB1380GUI.BadgerControls.BadgerCheckBox)
-                If chk1.Register = intReg1 And chk1.StartingBit = s1.StartingBit And chk1.NumOfBits = s1.NumOfBits And Not (chk1.HiddenInGUI) And O1.SearchPartFamily(chk1.PartFamilyList) Then
+                If chk1.Register = intReg1 And chk1.StartingBit = s1.StartingBit And chk1.NumOfBits = s1.NumOfBits And Not (chk1.HiddenInGUI) And bm.SearchPartFamily(chk1.PartFamilyList) Then
                     sLine1.Description = chk1.Text
                     If chk1.Checked Then
                         sLine1.Value = "Yes"
@@ -327,7 +326,7 @@ Public Class clsPrint
                 End If
             Case "BadgerComboBox".ToUpper
                 Dim cM1 As SMB1380GUI.BadgerControls.BadgerComboBox = CType(mainCtrl1, SMB1380GUI.BadgerControls.BadgerComboBox)
-                If cM1.Register = intReg1 And cM1.StartingBit = s1.StartingBit And cM1.NumOfBits = s1.NumOfBits And Not (cM1.HiddenInGUI) And O1.SearchPartFamily(cM1.PartFamilyList) Then
+                If cM1.Register = intReg1 And cM1.StartingBit = s1.StartingBit And cM1.NumOfBits = s1.NumOfBits And Not (cM1.HiddenInGUI) And bm.SearchPartFamily(cM1.PartFamilyList) Then
                     sLine1.Description = CType(mainCtrl1.Tag, String)
                     sLine1.Value = cM1.SelectedItem.ToString
                     sLine1.RegisterBit = cM1.RegisterBitDescNoType()
@@ -338,7 +337,7 @@ Public Class clsPrint
                 End If
             Case "BadgerDomainUpDown".ToUpper
                 Dim ctrl As SMB1380GUI.BadgerControls.BadgerDomainUpDown = CType(mainCtrl1, SMB1380GUI.BadgerControls.BadgerDomainUpDown)
-                If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And O1.SearchPartFamily(ctrl.PartFamilyList) Then
+                If ctrl.Register = intReg1 And ctrl.StartingBit = s1.StartingBit And ctrl.NumOfBits = s1.NumOfBits And Not (ctrl.HiddenInGUI) And bm.SearchPartFamily(ctrl.PartFamilyList) Then
                     If Not blnGetDUDTextFromControl Then
                         sLine1.Description = CType(mainCtrl1.Tag, String)
                     Else

@@ -20,7 +20,6 @@ Public Class clsREVIDUI
     Public Sub New(ByVal frm As Object)
         'Transfer of form to class variable
         _frmREVID = CType(frm, frmREVID)
-        Dim _mysettings As New clsREVIDSettings()
     End Sub
 #End Region
 
@@ -64,7 +63,6 @@ Public Class clsREVIDUI
         clsProjectGlobals.gblnRead = True
 
         Dim blnIsLittleEndian As Boolean = True
-        Dim _updateFlagIsLittleEndian As Boolean = True
 
 
         Dim SecControl As New clsSecondaryController() '// this contains function to invoke update event
@@ -72,9 +70,7 @@ Public Class clsREVIDUI
         Dim _clsBadgerMain = clsBadgerMain.GetBadgerMain(_frmREVID.Name)
 
         'get intindex value
-        Dim intInd As Integer = 0
         Dim intRegister As Int64
-        Dim dictWriteIniFile As Dictionary(Of Int64, String) = New Dictionary(Of Int64, String)
 
         Dim _clsRegs As clsRegisterUpdatesREVID = clsRegisterUpdatesREVID.GetRegUpdates()
         Dim lstReg As List(Of BadgerRegister) = _clsRegs.Registers
@@ -318,9 +314,9 @@ Public Class clsREVIDUI
 
         ElseIf strControlType = "BadgerStatusLabel".ToUpper Then
 
-            Dim liste As clsBadgerIF.StatusTextItems = CType(mainCtrl, BadgerStatusLabel).StatusTextItems
+            Dim lstItems As clsBadgerIF.StatusTextItems = CType(mainCtrl, BadgerStatusLabel).StatusTextItems
             ' StatusTextItems needs an entry for every value the field can produce.
-            mainCtrl.Text = liste(lngValue).Text '// Get item text based on its getItem value
+            mainCtrl.Text = lstItems(lngValue).Text '// Get item text based on its getItem value
 
         End If
     End Sub

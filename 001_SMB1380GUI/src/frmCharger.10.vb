@@ -9,16 +9,15 @@ Partial Public Class frmCharger
     End Sub
 
     Private Sub llblIpCat_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblIpCat.LinkClicked
-        Dim dogIPValueItem As BadgerList
-        dogIPValueItem = New BadgerList
+        Dim objItem As BadgerList
         ' A register must be selected. With none, SelectedItem is Nothing and no link is
         ' opened.
-        dogIPValueItem = CType(cboRegisters.SelectedItem, BadgerList)
-        If dogIPValueItem Is Nothing Then Exit Sub
+        objItem = CType(cboRegisters.SelectedItem, BadgerList)
+        If objItem Is Nothing Then Exit Sub
         Dim ipAddress As Long
         ' Keeps bits 8 to 15 of the item data and drops the low byte, so every register in the
         ' same 256-address block gives the same address. For example, &H1642 becomes &H1600.
-        ipAddress = dogIPValueItem.ItemData And &HFF00
+        ipAddress = objItem.ItemData And &HFF00
         Dim ipCat As New clsIPCAT
         ipCat.OpenLink(ipAddress, cboRegisters.Text)
     End Sub

@@ -226,8 +226,8 @@ Public Class frmCreateVerifyCSIR
         End Select
         Dim strDestFN As String
         If strSelectionName.Contains("Browse...") Then
-            Dim cscs As New clsSecondaryController
-            _intSuccess = cscs.LoadCSIR("")
+            Dim cs As New clsSecondaryController
+            _intSuccess = cs.LoadCSIR("")
         ElseIf strSelectionName.Contains("Read Part") Then
             ' Reading the part leaves _intSuccess unchanged, so the value it already holds decides
             ' whether a compare file is printed.
@@ -330,9 +330,9 @@ Public Class frmCreateVerifyCSIR
 
         RegF1 = 0
         RegF2 = 0
-        Dim ff As New clsCSIR
+        Dim objCSIR As New clsCSIR
         strFile = "00"
-        CSIRNumber = ff.GetCSIRNumberFromText(txtCSIRNum.Value.ToString)
+        CSIRNumber = objCSIR.GetCSIRNumberFromText(txtCSIRNum.Value.ToString)
 
         ' CSIRNumber(1) goes to register 1 and CSIRNumber(0) to register 2, which is the reverse
         ' of the array order.
@@ -362,8 +362,8 @@ Public Class frmCreateVerifyCSIR
             If Not IsNothing(Me.cboCSIRs.SelectedItem) Then
                 Dim fn As String
                 If Me.cboCSIRs.SelectedItem.ToString.Contains("Browse...") Then
-                    Dim cscs As New clsSecondaryController
-                    cscs.LoadCSIR("")
+                    Dim cs As New clsSecondaryController
+                    cs.LoadCSIR("")
                 Else
                     Dim strBaseFN As String = My.Application.Info.DirectoryPath
                     Select Case clsProjectGlobals.gI2CType

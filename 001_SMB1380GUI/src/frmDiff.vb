@@ -21,7 +21,7 @@ Public Class frmDiff
     ''' <summary>
     ''' Column headers come from the texts given to the constructor.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmDiff_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         lvwAll.View = View.Details
         lvwAll.Columns.Clear()
@@ -55,8 +55,8 @@ Public Class frmDiff
     ''' </summary>
     Private Sub PopulateListView(ByVal blnDiffOnly As Boolean)
         Dim File As New clsCompareFiles(_strFile1, _strFile2)
-        Dim lstAll As New List(Of clsCompareFiles.CompareLines)
-        Dim lstDiff As New List(Of clsCompareFiles.CompareLines)
+        Dim lstAll As List(Of clsCompareFiles.CompareLines)
+        Dim lstDiff As List(Of clsCompareFiles.CompareLines)
 
         lstAll = File.GetAll
         If lstAll.Count = 0 Then Exit Sub

@@ -1,21 +1,20 @@
 Partial Public Class frmGP
 
-    Const USBIOBUFFERSIZE As Integer = 64   'Not possible to exceed 64
     ''' <summary>
     ''' This is untyped, so every call on it is late bound and checked only at run time. Each
     ''' controller class must offer the same member names.
     ''' </summary>
     Dim GPController
-    Dim ischcekflag As Boolean  'suppress botton check event when fill in the slave id/periphral ID value object
+    Dim blnUpdatingBits As Boolean  'suppress botton check event when fill in the slave id/periphral ID value object
 
 
-    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmGP_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         GPController.UnloadUI(e)
 
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Open controller module depending on whether this is standalone application or if it is being accessed from a library by another UI
         Select Case My.Application.Info.Title.ToString.ToUpper
@@ -139,7 +138,6 @@ Partial Public Class frmGP
                 pbs = New clsPBS_GP(Convert.ToInt32(txtSlaveId.Value), PBSSize)
         End Select
 
-        retArrayList = New ArrayList
         retArrayList = pbs.LoadPBSFile()
         grdPBS.DataSource = retArrayList
         grdPBS.AutoResizeColumns()
@@ -263,7 +261,7 @@ Partial Public Class frmGP
                 temp = Val("&h" & gs.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
                 ' Setting each box raises this event again for columns 2 to 9. The flag stops
                 ' those calls from rebuilding column 1 from a half-updated row.
-                ischcekflag = True
+                blnUpdatingBits = True
                 ' Column 1 holds the byte as hex and columns 2 to 9 hold its bits, most
                 ' significant first, so bit i sits in column 9 - i. For "A5" the boxes read
                 ' 1,0,1,0,0,1,0,1. An empty cell reads as 0 and clears every box.
@@ -275,9 +273,9 @@ Partial Public Class frmGP
                     End If
                 Next
                 ' Until this reset, clicking a box leaves column 1 unchanged.
-                ischcekflag = False
+                blnUpdatingBits = False
             Case 2 To 9
-                If ischcekflag = False Then
+                If blnUpdatingBits = False Then
                     chkBox = gs.Rows(e.RowIndex).Cells(e.ColumnIndex)
                     bitValue = Val("&h" & gs.Rows(e.RowIndex).Cells(1).Value)
                     If chkBox.Value = True Then
