@@ -44,21 +44,18 @@ Public Class BadgerRegisterType
         Dim Trim As New clsBadgerGlobals.BadgerRegisterTypeStructure
         Dim objMapPeriph As New clsPeripheralMapping
 
-        Status = New clsBadgerGlobals.BadgerRegisterTypeStructure
         Status.Name = "Status"
         Status.Id = BadgerRegisterType.BadgerRegisterTypes.STATUS
         Status.StartAddress = objMapPeriph.StatusStart
         Status.EndAddress = objMapPeriph.StatusEnd
         _ListBadgerRegisterType.Add(Status)
 
-        Interrupt = New clsBadgerGlobals.BadgerRegisterTypeStructure
         Interrupt.Name = "Interrupt"
         Interrupt.Id = BadgerRegisterType.BadgerRegisterTypes.INTERRUPT
         Interrupt.StartAddress = objMapPeriph.InterruptStart
         Interrupt.EndAddress = objMapPeriph.InterruptEnd
         _ListBadgerRegisterType.Add(Interrupt)
 
-        Reserved = New clsBadgerGlobals.BadgerRegisterTypeStructure
         Reserved.Name = "Reserved"
         Reserved.Id = BadgerRegisterType.BadgerRegisterTypes.RESERVED
         Reserved.StartAddress = objMapPeriph.ReservedStart
@@ -100,14 +97,12 @@ Public Class BadgerRegisterType
 
         End If
 
-        Test = New clsBadgerGlobals.BadgerRegisterTypeStructure
         Test.Name = "Test"
         Test.Id = BadgerRegisterType.BadgerRegisterTypes.TEST
         Test.StartAddress = objMapPeriph.TestStart
         Test.EndAddress = objMapPeriph.TestEnd
         _ListBadgerRegisterType.Add(Test)
 
-        Trim = New clsBadgerGlobals.BadgerRegisterTypeStructure
         Trim.Name = "Trim"
         Trim.Id = BadgerRegisterType.BadgerRegisterTypes.TRIM
         Trim.StartAddress = objMapPeriph.TrimStart

@@ -357,7 +357,6 @@ Public Class SearchDescriptions
 
             'Remember TextChanged event filters when searchs are invoked
 
-            Dim highlight As String = lstSearch.Text
             ' The list is hidden before the search runs, so the selected page is not covered by
             ' stale suggestions.
             lstSearch.Visible = False

@@ -56,7 +56,6 @@ Public Class clsADCStartup
 
         cboReg.Items.Clear()
 
-        Dim objSettings As New clsADCSettings
         Dim objRegUpdates As clsRegisterUpdatesADC = clsRegisterUpdatesADC.GetRegUpdates()
         Dim lstRegisters As List(Of BadgerRegister) = objRegUpdates.Registers
         If Not gblnSambaMode Then

@@ -11,7 +11,6 @@ Public Class clsADCUI
         _frmADC = CType(frm, frmADC)
         'Loads the settings
         '==================
-        Dim objADCSettings As New clsADCSettings
 
     End Sub
 
@@ -51,7 +50,6 @@ Public Class clsADCUI
         '=====================
         gblnRead = True
         Dim updateFactorySettings As Boolean = True
-        Dim blnIndexControls As Boolean = True
         ' The controller instance is looked up by the form's Name.
         Dim objController As clsBadgerMain = clsBadgerMain.GetBadgerMain(_frmADC.Name)
 
@@ -373,7 +371,6 @@ Public Class clsADCUI
         _frmADC.optFormatHex.Checked = True
 
         If grd Is Nothing Then Exit Sub
-        Dim lngReadBack As Long = 0
 
         Dim intValue As Integer = 0
         With grd
@@ -426,9 +423,9 @@ Public Class clsADCUI
             'Pads zeros as needed
             '====================
             Select Case intBase
-                Case Is = 2
+                Case Is = BadgerControls.BaseIndex.BINARY
                     strValue = strValue.PadLeft(8, "0"c)
-                Case Is = 16
+                Case Is = BadgerControls.BaseIndex.HEXADECIMAL
                     strValue = strValue.PadLeft(2, "0"c)
                 Case Is = 8
                     strValue = strValue.PadLeft(3, "0"c)

@@ -121,13 +121,13 @@ Public Class clsCSIR
         If Not IsNothing(fCharger) Then
             Controller.UpdateControlsFromRegs(fCharger.Name)
             Dim iChargerUI As New clsChargerUI(fCharger)
-            iChargerUI.ShowRegValues(objRegUpdatesCharger.Registers, 16)
+            iChargerUI.ShowRegValues(objRegUpdatesCharger.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
         End If
         Dim fADC As frmADC = CType(Controller.GetFormInstance("frmADC", False), frmADC)
         If Not IsNothing(fADC) Then
             Controller.UpdateControlsFromRegs(fADC.Name)
             Dim iADCUI As New clsADCUI(fADC)
-            iADCUI.ShowRegValues(objRegUpdatesADC.Registers, 16)
+            iADCUI.ShowRegValues(objRegUpdatesADC.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
         End If
 
         With frmCreateVerifyCSIR

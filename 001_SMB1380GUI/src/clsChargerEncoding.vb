@@ -221,8 +221,8 @@ Public Class clsChargerEncoding
             intComp = CInt(TwosComplement(Index, CByte(6)) And 63)
             dblCurrent = -(intComp * 0.1)
         Else
-            intComp = CInt(Index)
-            dblCurrent = CDbl(intComp * 0.1)
+            intComp = Index
+            dblCurrent = intComp * 0.1
         End If
         ' The +0.1 offset applies to both signs. Index 31 gives 3.2A.
         dblCurrent += 0.1

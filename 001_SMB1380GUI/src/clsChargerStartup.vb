@@ -68,7 +68,6 @@ Public Class clsChargerStartup
 
         cboReg.Items.Clear()
 
-        Dim Settings As New clsChargerSettings
         With clsRegisterUpdatesCharger.GetRegUpdates
             Dim Reglist As List(Of BadgerRegister) = .Registers
             If Not gblnSambaMode Then

@@ -18,7 +18,6 @@ Public Class clsChargerUI
 
         _frmCharger = frm
 
-        Dim oSettings As New clsChargerSettings
 
 
     End Sub
@@ -51,13 +50,11 @@ Public Class clsChargerUI
         gblnRead = True
 
         Dim blnUpdateFactorySettings As Boolean = True
-        Dim blnIsRegisterSettingProper As Boolean = True
 
 
         Dim curBadgerMain As clsBadgerMain = clsBadgerMain.GetBadgerMain(_frmCharger.Name)
 
 
-        Dim controlCount As Integer = 0
 
 
         Dim oReg As BadgerRegister
@@ -404,14 +401,14 @@ Public Class clsChargerUI
                 Dim oCircle As BadgerOvalShape = CType(CType(mainCtrl, ShapeContainer).Shapes.Item(0), BadgerOvalShape)
                 ' normally you would use FillColor, but for UI elements we use a different set of color functions
                 If lngValue = 0 Then
-                    CType(oCircle, SimpleShape).FillColor = oCircle.FalseColor
+                    oCircle.FillColor = oCircle.FalseColor
                 ElseIf lngValue = 1 Then
-                    CType(oCircle, SimpleShape).FillColor = oCircle.TrueColor
+                    oCircle.FillColor = oCircle.TrueColor
                 End If
 
                 ' A value other than 0 or 1 leaves the fill color unchanged. The shape is still
                 ' invalidated so it repaints.
-                CType(oCircle, Shape).Invalidate()
+                oCircle.Invalidate()
 
             Case "BadgerStatusLabel".ToUpper
 
@@ -1069,11 +1066,11 @@ Public Class clsChargerUI
             ' A register byte is padded to the width of 255 in each base. So 5 shows as "00000101"
             ' in binary, "05" in hex and "005" in decimal. Other bases are not padded.
             Select Case intBase
-                Case 2
+                Case BadgerControls.BaseIndex.BINARY
                     strValue = strValue.PadLeft(8, "0"c)
-                Case 16
+                Case BadgerControls.BaseIndex.HEXADECIMAL
                     strValue = strValue.PadLeft(2, "0"c)
-                Case 10
+                Case BadgerControls.BaseIndex.DECIMAL
                     strValue = strValue.PadLeft(3, "0"c)
             End Select
 

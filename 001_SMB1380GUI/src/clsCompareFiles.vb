@@ -33,8 +33,8 @@ Public Class clsCompareFiles
     ''' On an invalid path or a read error this returns early and the comparison list stays empty.
     ''' </summary>
     Sub New(ByVal strFilePath1 As String, ByVal strFilePath2 As String)
-        Dim lst1 As New List(Of String)
-        Dim lst2 As New List(Of String)
+        Dim lst1 As List(Of String)
+        Dim lst2 As List(Of String)
         Dim blnDiff As Boolean
 
         If strFilePath1.Length <> 0 And (IO.File.Exists(strFilePath1) = True) Then
@@ -57,8 +57,8 @@ Public Class clsCompareFiles
             Return
         End If
 
-        Dim lstBig As New List(Of String)
-        Dim lstSmall As New List(Of String)
+        Dim lstBig As List(Of String)
+        Dim lstSmall As List(Of String)
 
         ' The longer file always goes into strLine1. When file 2 has more lines, the columns
         ' follow length rather than argument order.

@@ -11,7 +11,6 @@ Public Class clsController
     Private objRegUpdatesADC As clsRegisterUpdatesADC = clsRegisterUpdatesADC.GetRegUpdates
     ReadOnly Property GUIVersion() As String
         Get
-            Dim ai As Microsoft.VisualBasic.ApplicationServices.AssemblyInfo = My.Application.Info
             ' The result reads as assembly name, " - ", then the four-part assembly version.
             Return GetApplicationProductName() & " - " & System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString()
         End Get
@@ -372,7 +371,7 @@ Public Class clsController
                         Dim iChargerUI As New clsChargerUI(_frmCharger)
                         iChargerUI.UpdateRegValuesFromGrid()
                         UpdateControlsFromRegs(strName)
-                        iChargerUI.ShowRegValues(lstRegs, 16)   'Byte 16 for Hex
+                        iChargerUI.ShowRegValues(lstRegs, BadgerControls.BaseIndex.HEXADECIMAL)   'Byte 16 for Hex
                     Case Else
                         ' Do nothing
                         Exit Sub
@@ -388,7 +387,7 @@ Public Class clsController
                         Dim iRevIDUI As New clsREVIDUI(_frmRevID)
                         iRevIDUI.UpdateRegValuesFromGrid()
                         UpdateControlsFromRegs(strName)
-                        iRevIDUI.ShowRegValues(lstRegs, 16)     'Byte 16 for Hex
+                        iRevIDUI.ShowRegValues(lstRegs, BadgerControls.BaseIndex.HEXADECIMAL)     'Byte 16 for Hex
                     Case Else
                         ' Do nothing
                         Exit Sub
@@ -404,7 +403,7 @@ Public Class clsController
                         Dim iADCUI As New clsADCUI(_frmADC)
                         iADCUI.UpdateRegValuesFromGrid()
                         UpdateControlsFromRegs(strName)
-                        iADCUI.ShowRegValues(lstRegs, 16)   'Byte 16 for Hex
+                        iADCUI.ShowRegValues(lstRegs, BadgerControls.BaseIndex.HEXADECIMAL)   'Byte 16 for Hex
                     Case Else
                         ' Do nothing
                         Exit Sub
@@ -442,7 +441,7 @@ Public Class clsController
                 Dim iChargerUI As New clsChargerUI(_frmCharger)
                 iChargerUI.UpdateRegValuesFromGrid()
                 UpdateControlsFromRegs(strFormName)
-                iChargerUI.ShowRegValues(lstBadgerRegisters, 16)  'Byte 16 for Hex
+                iChargerUI.ShowRegValues(lstBadgerRegisters, BadgerControls.BaseIndex.HEXADECIMAL)  'Byte 16 for Hex
                 iChargerUI.PlotChart()
 
             Case "frmRevId".ToUpper()
@@ -451,7 +450,7 @@ Public Class clsController
                 Dim iRevIDUI As New clsREVIDUI(_frmRevID)
                 iRevIDUI.UpdateRegValuesFromGrid()
                 UpdateControlsFromRegs(strFormName)
-                iRevIDUI.ShowRegValues(lstBadgerRegisters, 16)     'Byte 16 for Hex
+                iRevIDUI.ShowRegValues(lstBadgerRegisters, BadgerControls.BaseIndex.HEXADECIMAL)     'Byte 16 for Hex
 
             Case "frmADC".ToUpper()
                 'Update register values from grid
@@ -459,7 +458,7 @@ Public Class clsController
                 Dim iADCUI As New clsADCUI(_frmADC)
                 iADCUI.UpdateRegValuesFromGrid()
                 UpdateControlsFromRegs(strFormName)
-                iADCUI.ShowRegValues(lstBadgerRegisters, 16)   'Byte 16 for Hex
+                iADCUI.ShowRegValues(lstBadgerRegisters, BadgerControls.BaseIndex.HEXADECIMAL)   'Byte 16 for Hex
 
         End Select
     End Sub
@@ -503,7 +502,7 @@ Public Class clsController
         Dim blnGuiFormLoaded As Boolean = False
         Dim ObjBadgerRegisters
         If Not IsNothing(grd.FindForm) Then
-            Select Case CType(grd.FindForm.Name, String).ToUpper()
+            Select Case grd.FindForm.Name.ToUpper()
                 Case "frmCharger".ToUpper()
                     blnGuiFormLoaded = clsChargerGlobals.gblnIsModuleFormLoaded
                     ObjBadgerRegisters = clsRegisterUpdatesCharger.GetRegUpdates
@@ -521,9 +520,9 @@ Public Class clsController
                 If intFormat = 0 Then   'Byte 0 here to signify the first four radio buttons - Hex, Bin, Dec, Default in grid
                     ' If more than one option is checked, the later test wins: Hex over Dec over
                     ' Bin.
-                    If optBin.Checked Then intFormat = 2
-                    If optDec.Checked Then intFormat = 10
-                    If optHex.Checked Then intFormat = 16
+                    If optBin.Checked Then intFormat = BadgerControls.BaseIndex.BINARY
+                    If optDec.Checked Then intFormat = BadgerControls.BaseIndex.DECIMAL
+                    If optHex.Checked Then intFormat = BadgerControls.BaseIndex.HEXADECIMAL
                 End If
                 With grd
                     Dim lngRegisterAddress As Long
@@ -534,11 +533,11 @@ Public Class clsController
                         lngRegisterAddress = "&h" + CStr(.Rows(i).Cells(0).Value)
                         objBR = ObjBadgerRegisters.GetBadgerRegisterFromAddress(lngRegisterAddress)
                         Select Case intFormat
-                            Case 16 'Show hex
+                            Case BadgerControls.BaseIndex.HEXADECIMAL 'Show hex
                                 .Rows(i).Cells(1).Value = Hex(objBR.RegisterValue).PadLeft(2, "0")
-                            Case 10 'Show Dec
+                            Case BadgerControls.BaseIndex.DECIMAL 'Show Dec
                                 .Rows(i).Cells(1).Value = objBR.RegisterValue.ToString.PadLeft(3, "0")
-                            Case 2 'Show Binary
+                            Case BadgerControls.BaseIndex.BINARY 'Show Binary
                                 .Rows(i).Cells(1).Value = iCommonFunc.ConvertDecToBaseN(objBR.RegisterValue, 2).PadLeft(8, "0")
                         End Select
                     Next
@@ -570,7 +569,7 @@ Public Class clsController
                 iChargerSetup.EnableDisableControls(True)
                 objRegUpdatesCharger.LoadDefaults()
                 UpdateControlsFromRegs(strForm)
-                iChargerSetup.ShowRegValues(objRegUpdatesCharger.Registers, 16)     'Byte value = 16 for Hex
+                iChargerSetup.ShowRegValues(objRegUpdatesCharger.Registers, BadgerControls.BaseIndex.HEXADECIMAL)     'Byte value = 16 for Hex
                 ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
                 iChargerSetup.PlotChart()
 
@@ -579,7 +578,7 @@ Public Class clsController
                 iRevIDSetup.EnableDisableControls(True)
                 objRegUpdatesRevId.LoadDefaults()
                 UpdateControlsFromRegs(strForm)
-                iRevIDSetup.ShowRegValues(objRegUpdatesRevId.Registers, 16)   'Byte value = 16 for Hex
+                iRevIDSetup.ShowRegValues(objRegUpdatesRevId.Registers, BadgerControls.BaseIndex.HEXADECIMAL)   'Byte value = 16 for Hex
                 ScrollConfigGridByRegister(_frmRevID.grdRegisters, 0)
 
             Case "frmADC".ToUpper()
@@ -587,7 +586,7 @@ Public Class clsController
                 iADCSetup.EnableDisableControls(True)
                 objRegUpdatesADC.LoadDefaults()
                 UpdateControlsFromRegs(strForm)
-                iADCSetup.ShowRegValues(objRegUpdatesADC.Registers, 16)   'Byte value = 16 for Hex
+                iADCSetup.ShowRegValues(objRegUpdatesADC.Registers, BadgerControls.BaseIndex.HEXADECIMAL)   'Byte value = 16 for Hex
                 ScrollConfigGridByRegister(_frmADC.grdRegisters, 0)
 
         End Select
@@ -640,7 +639,7 @@ Public Class clsController
                 Else
                     UpdateControlsFromRegs(_frmCharger.Name)
                     Dim iChargerSetup As New clsChargerUI(_frmCharger)
-                    iChargerSetup.ShowRegValues(objRegUpdatesCharger.Registers, 16) 'Byte 16 for Hex
+                    iChargerSetup.ShowRegValues(objRegUpdatesCharger.Registers, BadgerControls.BaseIndex.HEXADECIMAL) 'Byte 16 for Hex
                     iChargerSetup.PlotChart()
                     ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
                 End If
@@ -711,7 +710,7 @@ Public Class clsController
                     objEncoding.Skin_Temp_Beta = .ThermParams(5)
                     UpdateControlsFromRegs(_frmADC.Name)
                     Dim iADCSetup As New clsADCUI(_frmADC)
-                    iADCSetup.ShowRegValues(objRegUpdatesADC.Registers, 16) 'Byte 16 for Hex
+                    iADCSetup.ShowRegValues(objRegUpdatesADC.Registers, BadgerControls.BaseIndex.HEXADECIMAL) 'Byte 16 for Hex
                     ScrollConfigGridByRegister(_frmADC.grdRegisters, 0)
                 End If
             End With
@@ -869,7 +868,6 @@ Public Class clsController
     End Sub
     Sub SambaMode(ByVal f As frmMain)
 
-        Dim strName As String = f.Name
         LoginForm1.ShowDialog()
         With f
             If LoginForm1.CheckPassword Then
@@ -951,7 +949,7 @@ Public Class clsController
         Dim fSiRev As New frmSelectSiRev()
         ' A form already disposed after construction is not shown.
         If fSiRev.IsDisposed Then
-            'Do nothing - Bug# 1183
+            'Do nothing
         Else
             fSiRev.ShowDialog(_frmMain)
         End If
@@ -964,10 +962,10 @@ Public Class clsController
             iChargerUI.UpdateControlsPerSiliconRev()
         End If
     End Sub
-    Sub GetSiliconRevFromRevId(ByVal bytTemp3 As Byte, ByVal bytTemp2 As Byte)
+    Sub GetSiliconRevFromRevId(ByVal bytMajorRev As Byte, ByVal bytMinorRev As Byte)
         ' Each byte becomes two hex digits, REVID byte 3 first, e.g. (1, 1) gives "0101", which is
         ' revision "1.1". Unknown codes are treated as "2.0".
-        Dim strRev As String = (Hex(bytTemp3)).PadLeft(2, "0") & (Hex(bytTemp2)).PadLeft(2, "0")
+        Dim strRev As String = (Hex(bytMajorRev)).PadLeft(2, "0") & (Hex(bytMinorRev)).PadLeft(2, "0")
 
         Select Case strRev
             Case "0100"

@@ -297,7 +297,6 @@ Public Class clsGPController
 
     Public Sub LoadMultipleGrid()
         Dim intRows As Integer
-        Dim lngAddress As Long
         Dim intType As clsGlobals.ProtocolType
 
         intRows = CInt(_frm.txtBytes.Value)
@@ -349,18 +348,14 @@ Public Class clsGPController
 
     Public Sub Write(ByVal intType As clsGlobals.ProtocolType)
 
-        Dim lngAddress As Long
         Dim oSPMI As clsSPMI
-        Dim intSlaveId As Integer
         Dim intByteCount As Integer
         Dim intDataVal() As Integer
         Dim bytResult() As Byte
-        Dim intAck As Integer
         Dim intByteCount16 As Integer
         Dim intDataVal16() As Integer
         Dim lngI2CAddress As Long
 
-        Dim intAddress16 As Integer
 
         With _frm
             Select Case intType
@@ -553,7 +548,6 @@ Public Class clsGPController
     Private Sub ReadGridHelper(ByVal intByteCount As Integer)
         Dim bytResult() As Byte
         Dim oSPMI As clsSPMI
-        Dim intSlaveAddress As Integer
         Dim intLowerAddress As Integer
         Dim intUpperAddress As Integer
 
@@ -566,7 +560,7 @@ Public Class clsGPController
                     intUpperAddress = CInt(_frm.txtUpperAddress.Value)
                     ' A grid of 256 rows or more is read as a whole page from offset 0, and the
                     ' lower-address box is ignored.
-                    If .RowCount >= 256 Then
+                    If .RowCount >= gintPeripheralSize Then
                         intLowerAddress = 0
                     End If
 
@@ -574,7 +568,7 @@ Public Class clsGPController
 
                         ' The offset is a single byte, so stopping at 256 keeps every read inside
                         ' the page.
-                        If CInt(intLowerAddress + intRow) >= 256 Then
+                        If intLowerAddress + intRow >= gintPeripheralSize Then
                             Exit For
                         End If
                         bytResult = oSPMI.ReadExtendedLong(CInt(_frm.txtSlaveId.Value), intUpperAddress, intLowerAddress + intRow, intByteCount)
@@ -597,18 +591,18 @@ Public Class clsGPController
                     oI2C.SlaveAddress = _frm.txtSlaveId16.Value
                     intLowerAddress = (CInt(_frm.txtLowerAddress16.Value))
                     intUpperAddress = (CInt(_frm.txtUpperAddress16.Value))
-                    If .RowCount >= 256 Then
+                    If .RowCount >= gintPeripheralSize Then
                         intLowerAddress = 0
                     End If
                     For intRow = 0 To .RowCount - 1 Step intByteCount
-                        If CInt(intLowerAddress + intRow) >= 256 Then
+                        If intLowerAddress + intRow >= gintPeripheralSize Then
                             Exit For
                         End If
                         'Update grid
                         Dim lngAddress As Long
                         ' Upper address shifted left 8, Or'd with the offset. Example: upper 12
                         ' and offset 34 give 1234.
-                        lngAddress = ((CInt(intUpperAddress)) << 8 Or CInt(intLowerAddress + intRow)) And &HFFFF
+                        lngAddress = (intUpperAddress << 8 Or (intLowerAddress + intRow)) And &HFFFF
                         bytResult = oI2C.ReadI2C(lngAddress, 1)
                         If bytResult(0) <> &HFF Then
                             .Rows(intRow).Cells(1).Value = Hex(bytResult(0)).PadLeft(2, "0"c)
@@ -862,32 +856,32 @@ Public Class clsGPController
     End Sub
 
     Public Sub TextBoxLostFocus(ByVal sender As Object, ByVal blnTrim As Boolean)
-        Dim gryParent As DataGridView
+        Dim grdParent As DataGridView
 
         ' The editing TextBox names the DataGridView it edits, wherever the grid places it (in an
         ' editing panel, or under Mono in the grid itself).
-        gryParent = sender.EditingControlDataGridView
-        If (gryParent.Name = "grdData" And gryParent.CurrentCell.ColumnIndex = 1) Or _
-                (gryParent.Name = "grdPBS" And gryParent.CurrentCell.ColumnIndex = 0 Or gryParent.CurrentCell.ColumnIndex = 1 Or gryParent.CurrentCell.ColumnIndex = 2 Or gryParent.CurrentCell.ColumnIndex = 3) Then
+        grdParent = sender.EditingControlDataGridView
+        If (grdParent.Name = "grdData" And grdParent.CurrentCell.ColumnIndex = 1) Or _
+                (grdParent.Name = "grdPBS" And grdParent.CurrentCell.ColumnIndex = 0 Or grdParent.CurrentCell.ColumnIndex = 1 Or grdParent.CurrentCell.ColumnIndex = 2 Or grdParent.CurrentCell.ColumnIndex = 3) Then
             Dim strText As String
             strText = CType(sender, TextBox).Text.Trim
             ' A single digit gets a leading zero, so "A" becomes "0A"; longer text is left as
             ' typed.
             strText = strText.PadLeft(2, "0"c)
-            gryParent.CurrentRow.Cells(gryParent.CurrentCell.ColumnIndex).Value = strText
+            grdParent.CurrentRow.Cells(grdParent.CurrentCell.ColumnIndex).Value = strText
         Else
 
         End If
     End Sub
 
     Public Sub TextBoxKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        Dim gryParent As DataGridView
-        gryParent = sender.EditingControlDataGridView
+        Dim grdParent As DataGridView
+        grdParent = sender.EditingControlDataGridView
         e.KeyChar = Char.ToUpper(e.KeyChar)
 
 
-        If (gryParent.Name = "grdData" And gryParent.CurrentCell.ColumnIndex = 1) Or _
-                (gryParent.Name = "grdPBS" And gryParent.CurrentCell.ColumnIndex = 0 Or gryParent.CurrentCell.ColumnIndex = 1 Or gryParent.CurrentCell.ColumnIndex = 2 Or gryParent.CurrentCell.ColumnIndex = 3) Then
+        If (grdParent.Name = "grdData" And grdParent.CurrentCell.ColumnIndex = 1) Or _
+                (grdParent.Name = "grdPBS" And grdParent.CurrentCell.ColumnIndex = 0 Or grdParent.CurrentCell.ColumnIndex = 1 Or grdParent.CurrentCell.ColumnIndex = 2 Or grdParent.CurrentCell.ColumnIndex = 3) Then
             ' Codes up to 26 are control keys such as Backspace (8) and Ctrl+letter, and they pass
             ' through unchanged.
             If Asc(e.KeyChar) <= 26 Then
@@ -995,7 +989,7 @@ Public Class clsGPController
     Public Function FindPBSChecksum(ByVal grd As DataGridView, ByVal intPBSSize As Integer) As String
 
         Dim intRow As Integer
-        Dim lst As New ArrayList
+        Dim lst As ArrayList
 
         ' The rows come from the ArrayList bound to frmGP.grdPBS as its DataSource. Each item must
         ' be a clsPBS_GP.PBSDATA.
@@ -1073,8 +1067,6 @@ Public Class clsGPController
         Dim intMidAddress As Integer
         Dim intLowerAddress As Integer
 
-        Dim lngUpperAddress16 As Integer
-        Dim lngLowerAddress16 As Integer
 
         Try
             With _frm
@@ -1183,14 +1175,11 @@ Public Class clsGPController
     ''' </summary>
     Public Sub WriteByteGrid(ByVal intType As clsGlobals.ProtocolType, ByVal lngAddress As Long, ByVal intDataValue As Integer)
 
-        Dim intByteCount As Integer = 1
 
         Dim intDataVal() As Integer = {intDataValue}
         Dim bytResult() As Byte
-        Dim blnAck() As Boolean
 
         Dim intSlaveAddress As Integer
-        Dim lngLowerAddress As Integer
         Dim intLowerAddress As Integer
 
         Dim oSPMI As clsSPMI

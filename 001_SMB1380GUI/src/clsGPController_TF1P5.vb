@@ -472,12 +472,12 @@ Public Class clsGPController_TF1P5
 
                     ' When the grid covers 256 or more rows, the read starts at offset 0 so the
                     ' whole peripheral page is read.
-                    If .RowCount >= 256 Then intLowerAddr = 0
+                    If .RowCount >= gintPeripheralSize Then intLowerAddr = 0
 
                     For i = 0 To .RowCount - 1 Step intByteCount
                         ' The lower address is one byte, so reading stops at offset FF. With lower
                         ' &HF0 and 32 rows, rows 16 to 31 keep their old values.
-                        If intLowerAddr + i >= 256 Then Exit For
+                        If intLowerAddr + i >= gintPeripheralSize Then Exit For
 
                         data = ReadExtendedLong(_frm.txtSlaveId.Value, intUpperAddr, intLowerAddr + i, intByteCount)
                         ' A -1 read ends the pass. Later rows are left as they were.
@@ -739,7 +739,6 @@ Public Class clsGPController_TF1P5
                     Select Case _ProtocolType
                         Case ProtocolType.TF_SPMI
 
-                            Dim SIDPID As Long = GetSIDPID(slaveID, address)
                             Dim strbytes As String = "0x" & Hex(datavalue(0))
 
                             WriteExtendedLong(slaveID, address, data, 1, datavalue)
@@ -893,7 +892,7 @@ Public Class clsGPController_TF1P5
     Public Function FindPBSChecksum(ByVal grd As DataGridView, _
                                ByVal intPBSSize As Integer) As String
 
-        Dim arrAll As New ArrayList
+        Dim arrAll As ArrayList
         Dim intdatabytes As Integer = 3
         Dim i As Integer
 

@@ -421,14 +421,13 @@ Public Class clsGPController_TF3P0
                 Case ProtocolType.TF_SPMI
                     Dim intAddressLower As Integer = Convert.ToInt32(_frm.txtLowerAddress.Value)    'Lower 8 bits
                     Dim intAddressUpper As Integer = Convert.ToInt32(_frm.txtUpperAddress.Value)    'Upper 8 bits
-                    Dim lngSIDPID As Long = Me.GetSIDPID(Convert.ToInt32(_frm.txtSlaveId.Value), intAddressUpper) 'SID and 8 bit register address
                     ' With 256 or more rows the whole page is read from offset 0, whatever offset
                     ' the form holds.
-                    If .RowCount >= 256 Then intAddressLower = 0 'Assuming all offsets read
+                    If .RowCount >= gintPeripheralSize Then intAddressLower = 0 'Assuming all offsets read
                     For i As Integer = 0 To .RowCount - 1 Step intByteCount   'Checks
                         ' Stops at offset 256 so a read never crosses into the next upper address
                         ' byte. Extra rows stay blank.
-                        If ((intAddressLower + i) >= 256) Then Exit For 'Completed 256 reads
+                        If ((intAddressLower + i) >= gintPeripheralSize) Then Exit For 'Completed 256 reads
 
                         Dim intData() As Integer = ReadExtendedLong(Convert.ToInt32(_frm.txtSlaveId.Value), intAddressUpper, intAddressLower + i, intByteCount) 'SID and 8 bit register address, uses Address Demux HW
                         ' -1 in the first element marks a missing acknowledge. Reading stops there
@@ -446,9 +445,9 @@ Public Class clsGPController_TF3P0
                     Dim intAddressLower As Integer = Convert.ToInt32(_frm.txtLowerAddress16.Value)    'Lower 8 bits
                     Dim intAddressUpper As Integer = Convert.ToInt32(_frm.txtUpperAddress16.Value)    'Upper 8 bits
 
-                    If .RowCount >= 256 Then intAddressLower = 0 'Assuming all offsets read
+                    If .RowCount >= gintPeripheralSize Then intAddressLower = 0 'Assuming all offsets read
                     For i As Integer = 0 To .RowCount - 1 Step intByteCount   'Checks
-                        If ((intAddressLower + i) >= 256) Then Exit For 'Completed 256 reads
+                        If ((intAddressLower + i) >= gintPeripheralSize) Then Exit For 'Completed 256 reads
 
                         ' Recomputes the 16-bit register address for each row from the fixed upper
                         ' byte and the moving offset.
@@ -467,9 +466,9 @@ Public Class clsGPController_TF3P0
 
                     Dim intAddressLower As Integer = Convert.ToInt32(_frm.txtLowerAddress.Value)    'Lower 8 bits
                     Dim intAddressUpper As Integer = Convert.ToInt32(_frm.txtUpperAddress.Value)    'Upper 8 bits
-                    If .RowCount >= 256 Then intAddressLower = 0 'Only for assuming every address is scanned
+                    If .RowCount >= gintPeripheralSize Then intAddressLower = 0 'Only for assuming every address is scanned
                     For i As Integer = 0 To .RowCount - 1 Step intByteCount
-                        If ((intAddressLower + i) >= 256) Then Exit For 'Completed 256 reads
+                        If ((intAddressLower + i) >= gintPeripheralSize) Then Exit For 'Completed 256 reads
                         lngLowAddress = ((intAddressUpper << 8) Or (intAddressLower + i)) And &HFFFF  '2 byte address
                         Dim intData() As Integer = clsProjectGlobals.oI2C.ReadI2C(lngLowAddress, intByteCount)
                         If intData(0) <> -1 Then
@@ -482,7 +481,6 @@ Public Class clsGPController_TF3P0
         End With
     End Sub
     Public Sub InitModule()
-        Dim intType As Integer = SelectedType
         Dim intClockMultiplier As Integer = Convert.ToInt32(_frm.txtClockMultiplier.Value)
         With _frm
             Select Case _ProtocolType
@@ -563,7 +561,6 @@ Public Class clsGPController_TF3P0
             If Len(Trim(strFileName)) <> 0 Then
                 If File.Exists(strFileName) Then
                     'Data read back
-                    Dim fbs As New ArrayList
 
                     '<MessageBox:Msg>
                     '//<Comments> 
@@ -646,9 +643,6 @@ Public Class clsGPController_TF3P0
                         ' Bits 16 and up of the address are the slave ID, bits 8 to 15 the
                         ' peripheral, and bits 0 to 7 the offset. Example: 1A5D0 gives SID 1,
                         ' upper A5, lower D0.
-                        Dim intSlaveId As Integer = lngAddress >> 16
-                        Dim intUpperByte As Integer = (lngAddress >> 8) And &HFF    'Get upper byte of 16 address
-                        Dim intLowerByte As Integer = lngAddress And &HFF      'Get lower 8 bits
                     End If
                 Next
             End With
@@ -697,7 +691,6 @@ Public Class clsGPController_TF3P0
                         ' Only SPMI sends writes here; in the other modes rows are parsed but
                         ' nothing goes out on the bus.
                         If _ProtocolType = ProtocolType.TF_SPMI Then
-                            Dim lngSIDPID As Long = Me.GetSIDPID(intSlaveId, intUpperByte)
                             strAddress = "0x" & Hex(intData(0))
                             WriteExtendedLong(intSlaveId, intUpperByte, intLowerByte, 1, intData) 'Slave;Address (8 bit),Address,ByteCount
                         End If
@@ -828,8 +821,7 @@ Public Class clsGPController_TF3P0
     End Sub
 
     Public Function FindPBSChecksum(ByVal grd As DataGridView, ByVal intPBSSize As Integer) As String
-        Dim alPBS As New ArrayList
-        alPBS = CType(frmGP.grdPBS.DataSource, ArrayList)
+        Dim alPBS As ArrayList = CType(frmGP.grdPBS.DataSource, ArrayList)
 
         'Update intAddress and intSid values from alPBS
         Dim intCRCList(intPBSSize * 4 - 1) As Integer
@@ -905,7 +897,6 @@ Public Class clsGPController_TF3P0
 
     'Special function only
     Public Sub WriteByteGrid(ByVal intType As SPMIDongle.clsGlobals.ProtocolType, ByVal lngAddress As Long, ByVal intDataValue As Integer)
-        Dim intByteCount As Integer = 1
         Dim intData() As Integer = {intDataValue}
 
         Dim lngLowAddress16 As Integer

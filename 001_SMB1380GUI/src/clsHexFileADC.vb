@@ -178,7 +178,7 @@ Public Class clsHexFileADC
             '<Register>
             For Each objReg In lstRegs
                 ' Only type 6 registers that are not summit trim registers are written here.
-                If Not objReg.IsSummitTrimRegister And objReg.Type = 6 Then
+                If Not objReg.IsSummitTrimRegister And objReg.Type = BadgerRegisterType.BadgerRegisterTypes.ADC Then
                     .WriteStartElement("Register")
 
                     '<Address></Address>
@@ -248,7 +248,7 @@ Public Class clsHexFileADC
                 Return intErrCode
             End If
 
-            intErrCode = GetThermValues(dom) 'CR-2062-changes
+            intErrCode = GetThermValues(dom)
             If intErrCode < 0 Then
                 Select Case intErrCode
                     ' A file with no battery_thermistor_values section still loads, and the
@@ -315,7 +315,6 @@ Public Class clsHexFileADC
             ' Only the presence of GUI_Version is required; its content is not compared.
             If Not IsNothing(nodDate) Then
                 strDate = nodDate.InnerText
-                Dim tokens() As String = strDate.Split(".")
             Else
                 intRet = -4
             End If
@@ -389,7 +388,6 @@ Public Class clsHexFileADC
         Return intRet
     End Function
 
-    'CR-2062-changes-Start
     Private Function GetThermValues(ByVal doc As XmlDocument) As Integer
         Dim nodDoc, R1, RT, Beta, skinR1, skinRT, skinBeta As XmlNode
         Dim intRet As Integer
@@ -453,7 +451,6 @@ Public Class clsHexFileADC
 
         Return intRet
     End Function
-    'CR-2062-changes-End
 
     Public Sub WriteConfigCSV(ByVal strFileName As String)
 

@@ -54,8 +54,7 @@ Public Class clsHexFileCharger
             .WriteString(strTempTrackingCode)
             .WriteEndElement()
             .WriteStartElement("Charger_Checksum")
-            Dim strTempCSCharger As String = _strCSCharger
-            .WriteString(strTempCSCharger)
+            .WriteString(_strCSCharger)
             .WriteEndElement()
             .WriteStartElement("TimeStamp")
             ' The Date is turned into text by VB's implicit conversion, so its format follows the
@@ -220,8 +219,6 @@ Public Class clsHexFileCharger
 
             Dim xNRevision As Xml.XmlNode = doc.SelectSingleNode("/TalvavanPMIC/Header/GUI_Version")
             If Not IsNothing(xNRevision) Then
-                Dim strRevision As String = xNRevision.InnerText
-                Dim xxx As String() = strRevision.Split(CChar("."))
             Else
                 GetHeaderInfo = -4
             End If

@@ -63,7 +63,7 @@ Public Class clsI2CWrapper
 
         ' Bit 16 of the full address moves into bit 1 of the slave address, and bit 0 stays clear.
         ' Example: slave &H10 with SID 1 gives &H12.
-        arrSlaveAddress(0) = _SlaveAddress Or CType(intSID * 2, Integer) 'Bit0 is WRITE (0) or READ (1)
+        arrSlaveAddress(0) = _SlaveAddress Or intSID * 2 'Bit0 is WRITE (0) or READ (1)
         arrSlaveAddress(1) = intRegisterAddress
 
         GetSlaveAddressFromFullAddress = arrSlaveAddress
@@ -125,7 +125,6 @@ Public Class clsI2CWrapper
         Try
             Dim lngFullAddress As Long
             Dim arrSlaveAddress() As Integer 'Element 0 is SID in Slave Address and element 1 is register address
-            Dim arrRegValues(0) As Integer
 
             'Converted from SPMI to I2C
             lngFullAddress = br.FullAddress
@@ -167,7 +166,6 @@ Public Class clsI2CWrapper
             Dim arrDataByte() As Byte
             Dim lngFullAddress As Long
             Dim arrSlaveAddress() As Integer 'Element 0 is SID in Slave Address and element 1 is register address
-            Dim arrRegValues(0) As Integer
 
             Const intCount As Integer = 2
             Dim intDataArray(1) As Integer
@@ -373,9 +371,7 @@ Public Class clsI2CWrapper_TF_3P0
     ''' Call after SeqDone, so the sequence has finished before its data buffer is read.
     ''' </summary>
     Public Function GetDataBuffer() As System.Collections.Generic.List(Of UInteger)
-        Dim arrDatas As New Generic.List(Of UInteger)
-        arrDatas = _seq.hi_ReadDataBuf(ViLib.ViFpga.eAhbSize.wordWidth)
-        Return arrDatas
+        Return _seq.hi_ReadDataBuf(ViLib.ViFpga.eAhbSize.wordWidth)
     End Function
 
     Public Shared Function GetI2CWrapper() As clsI2CWrapper_TF_3P0
@@ -410,7 +406,7 @@ Public Class clsI2CWrapper_TF_3P0
         intSID = CInt(lngFullAddress >> 16)
         intRegisterAddress = CInt(lngFullAddress And &HFFFF)
 
-        arrSlaveAddress(0) = _SlaveAddress Or CType(intSID * 2, Integer) 'Bit0 is WRITE (0) or READ (1)
+        arrSlaveAddress(0) = _SlaveAddress Or intSID * 2 'Bit0 is WRITE (0) or READ (1)
         arrSlaveAddress(1) = intRegisterAddress
 
         GetSlaveAddressFromFullAddress = arrSlaveAddress
@@ -478,7 +474,6 @@ Public Class clsI2CWrapper_TF_3P0
             Dim intRegisterAddress As Integer
             Dim lngFullAddress As Long
             Dim arrSlaveAddress() As Integer 'Element 0 is SID in Slave Address and element 1 is register address
-            Dim arrRegValues(0) As Integer
 
             'Converted from SPMI to I2C
             lngFullAddress = br.FullAddress
@@ -521,7 +516,6 @@ Public Class clsI2CWrapper_TF_3P0
             Dim intRegisterAddress As Integer
             Dim lngFullAddress As Long
             Dim arrSlaveAddress() As Integer 'Element 0 is SID in Slave Address and element 1 is register address
-            Dim arrRegValues(0) As Integer
 
             Dim intDataArray(1) As Integer
             'Converted from SPMI to I2C

@@ -124,7 +124,6 @@ Public Class clsI2CWrapperHW
 
     Public Function WriteByte(ByVal br As BadgerRegister) As BadgerRegister Implements clsCommunicationProtocol_IF.CommunicationProtocol.WriteByte
         Try
-            Dim ret_val(0) As Integer
             Dim intSA() As Integer = Me.GetSlaveAddressFromFullAddress(br.FullAddress)
             ' The unlock must come right before the write to a locked register.
             If br.Sec_Lock_Access = 1 Then
@@ -158,7 +157,6 @@ Public Class clsI2CWrapperHW
 
     Public Sub Write2Bytes(ByVal br As BadgerRegister, ByVal br1 As BadgerRegister) Implements clsCommunicationProtocol_IF.CommunicationProtocol.Write2Bytes
         Try
-            Dim ret_val(0) As Integer
             Dim intDataArray(1) As Integer
             Dim bytData() As Byte
 

@@ -94,7 +94,7 @@ Public Class clsLoadDataFile
     ''' </summary>
     Public Function GetDataFromFile(ByVal strFileName As String) As ArrayList
 
-        Dim strCommand, strCommand2, strData, strAddress, strRegister, strPeripheral As String
+        Dim strCommand, strCommand2, strData, strAddress, strRegister As String
         Dim lonPeripheralAddress As Long
         Dim intRegister As Int32
         Dim strArray() As String
@@ -225,7 +225,6 @@ Public Class clsLoadDataFile
 
         Dim currentNode As Xml.XmlNode
         Dim strCommand, strCommand2 As String
-        Dim intCommand, intCommand2 As Int32
         Dim strArray() As String
 
         Try
@@ -330,7 +329,6 @@ Public Class clsLoadDataFile
 
                 objFileReader.Close()
 
-                Dim fFlgError As Boolean = False
 
                 For Each objByte In strLine
 
@@ -466,7 +464,6 @@ Public Class clsLoadDataFile
         Dim alDat As ArrayList
 
         Try
-            alDat = New ArrayList
 
             Select Case intType
                 Case FileType.XML
@@ -516,15 +513,15 @@ Public Class clsLoadDataFile
             For Each val As Object In al
                 ReDim arrResult(1)
 
-                If CType(val, Object)(0).ToString.ToUpper.StartsWith("Delay".ToUpper) Then
-                    arrResult(0) = CType(val, Object)(0).ToString.Trim
+                If val(0).ToString.ToUpper.StartsWith("Delay".ToUpper) Then
+                    arrResult(0) = val(0).ToString.Trim
                 Else
                     ' Hex turns the "&h"-prefixed text back into plain hex digits; for example,
                     ' "&h94A" gives "94A".
-                    arrResult(0) = Hex(CType(val, Object)(0).ToString.Trim.PadLeft(5, "0"))
+                    arrResult(0) = Hex(val(0).ToString.Trim.PadLeft(5, "0"))
                 End If
 
-                arrResult(1) = Hex(CType(val, Object)(1).ToString.Trim.PadLeft(2, "0"))
+                arrResult(1) = Hex(val(1).ToString.Trim.PadLeft(2, "0"))
                 ' Grid columns are row number, enabled check box, address or command, and data.
                 .Rows.Add(intRowNum, True, arrResult(0), arrResult(1))
                 intRowNum += 1
@@ -555,9 +552,9 @@ Public Class clsLoadDataFile
                     Dim astr(2) As String
                     Dim intBCount As Integer = 1 'Byte count
 
-                    astr(0) = CType(val, Object)(0).ToString.Trim
+                    astr(0) = val(0).ToString.Trim
                     ' The address is shown as 5 hex digits, for example "94A" becomes "0094A".
-                    astr(1) = Hex("&h" & CType(val, Object)(1).ToString)
+                    astr(1) = Hex("&h" & val(1).ToString)
                     astr(1) = astr(1).Trim.PadLeft(5, "0")
 
                     ' The digit after ExtL is the byte count. Matching here is case-sensitive, and
@@ -582,14 +579,14 @@ Public Class clsLoadDataFile
 
                     If astr(0).StartsWith("Reg_Write_ExtL1") Then
                         intBCount = 1
-                        astr(2) = Hex("&h" & CType(val, Object)(2).ToString)
+                        astr(2) = Hex("&h" & val(2).ToString)
                         ' Data is padded to two hex digits per byte; for example, ExtL2 with data
                         ' 5 gives "0005".
                         astr(2) = astr(2).Trim.PadLeft(2 * intBCount, "0")
                         .Rows.Add(intRowNum, True, astr(0), astr(1), astr(2))
                         intRowNum += 1
                     Else
-                        astr(2) = Hex("&h" & CType(val, Object)(2).ToString)
+                        astr(2) = Hex("&h" & val(2).ToString)
                         astr(2) = astr(2).Trim.PadLeft(2 * intBCount, "0")
                         ' Multi-byte writes go through the helper, which may split them according
                         ' to intSplitMultiByte.

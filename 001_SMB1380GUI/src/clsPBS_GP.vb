@@ -107,8 +107,7 @@ Public Class clsPBS_GP
     ''' it has none.
     ''' </summary>
     Public Function BurnPBS(ByVal aMode As ACCESSMODE) As Integer
-        Dim alData As New ArrayList
-        alData = frmGP.grdPBS.DataSource
+        Dim alData As ArrayList = frmGP.grdPBS.DataSource
         If Not IsNothing(alData) Then
             MsgBox(alData.Count)
             WritePBS(alData, aMode)
@@ -276,7 +275,6 @@ Public Class clsPBS_GP
     ''' </summary>
     Friend Function InitializeIndirectAddressing_Read_PBS(ByVal aMode As ACCESSMODE, ByVal intE2 As Integer) As Boolean
         Dim outRWData(0) As Integer
-        Dim ioregister As Integer = &H0
         Dim outregenable As Integer = &H80
         Dim outregdisable As Integer = &H0
 
@@ -341,7 +339,6 @@ Public Class clsPBS_GP
     End Sub
 
     Private Sub Disable_Mem_Access_PBS()
-        Dim ioregister As Integer = &H0
         Dim outregenable As Integer = &H0
         Dim outRWData(0) As Integer
 
@@ -387,7 +384,7 @@ Public Class clsPBS_GP
 
         'enable indirect write
         outRWData(0) = &H80
-        oSPMI.WriteExtendedLong(_intSlaveId, _PBS_PERIPHERAL_ID, &H40, 1, outRWData) 'MEM_INTF_CFG
+        oSPMI.WriteExtendedLong(_intSlaveId, _PBS_PERIPHERAL_ID, _MEM_INTF_CFG, 1, outRWData) 'MEM_INTF_CFG
 
         ' The &H80 bit selects burst, the same bit used for burst on the read path, and &H40
         ' starts the write sequence.
@@ -396,7 +393,7 @@ Public Class clsPBS_GP
         Else
             outRWData(0) = &HC0
         End If
-        oSPMI.WriteExtendedLong(_intSlaveId, _PBS_PERIPHERAL_ID, &H41, 1, outRWData) 'MEM_INTF_CTL, start write sequence
+        oSPMI.WriteExtendedLong(_intSlaveId, _PBS_PERIPHERAL_ID, _MEM_INTF_CTL, 1, outRWData) 'MEM_INTF_CTL, start write sequence
     End Sub
 
     ''' <summary>
@@ -407,11 +404,11 @@ Public Class clsPBS_GP
         Dim outRWData(0) As Integer
 
         outRWData(0) = &H0
-        oSPMI.WriteExtendedLong(_intSlaveId, _PBS_PERIPHERAL_ID, &H40, 1, outRWData) 'PS_BIST_MEMIF_CFG := $0 ; MEM_INTF_CFG
+        oSPMI.WriteExtendedLong(_intSlaveId, _PBS_PERIPHERAL_ID, _MEM_INTF_CFG, 1, outRWData) 'PS_BIST_MEMIF_CFG := $0 ; MEM_INTF_CFG
 
 
         outRWData(0) = &H0
-        oSPMI.WriteExtendedLong(_intSlaveId, _PBS_PERIPHERAL_ID, &H41, 1, outRWData) ':= $00 , MEM_INTF_CTL
+        oSPMI.WriteExtendedLong(_intSlaveId, _PBS_PERIPHERAL_ID, _MEM_INTF_CTL, 1, outRWData) ':= $00 , MEM_INTF_CTL
 
         outRWData(0) = &H0
         oSPMI.WriteExtendedLong(_intSlaveId, _PBS_PERIPHERAL_ID, _MEM_INTF_ADDR_LSB, 1, outRWData)  'MEM_INTF_ADDR_LSB

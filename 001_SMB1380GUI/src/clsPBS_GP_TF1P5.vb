@@ -114,7 +114,7 @@ Public Class clsPBS_GP_TF1P5
     End Function
 
     Public Function BurnPBS(ByVal aMode As ACCESSMODE) As Integer
-        Dim arrPBS As New ArrayList
+        Dim arrPBS As ArrayList
 
         arrPBS = frmGP.grdPBS.DataSource
         ' Returns -1 when the grid has no data source, without prompting the operator. Otherwise
@@ -285,7 +285,6 @@ Public Class clsPBS_GP_TF1P5
     End Sub
 
     Private Function InitializeIndirectAddressing_Read_PBS(ByVal aMode As ACCESSMODE, ByVal intE2 As Integer) As Boolean
-        Dim BYT_MSB As Integer = 0
         Dim CFG_DATA As Integer = &H80
         Dim CTL_DATA As Integer = &H0
         Dim lngSIDPID As Long
@@ -331,7 +330,6 @@ Public Class clsPBS_GP_TF1P5
     ''' </summary>
     Private Function Read_Indirect_Single_PBS() As Byte()
         Dim bytReadData() As Byte = {}
-        Dim bytDatReg(3) As Byte
         Dim lngSIDPID As Long
         Dim intData() As Integer
 
@@ -375,7 +373,6 @@ Public Class clsPBS_GP_TF1P5
     End Sub
 
     Private Sub Disable_Mem_Access_PBS()
-        Dim MEM_INTF_CFG As Integer = &H0
         Dim lngSIDPID As Long
         Dim intMemIfData(0) As Integer
 

@@ -156,7 +156,7 @@ Public Class clsPBS_GP_TF3P0
     Public Function BurnPBS(ByVal aMode As ACCESSMODE) As Integer
         '**********************WRITE PBS*************************
         '**********************WRITE PBS*************************
-        Dim alData As New ArrayList
+        Dim alData As ArrayList
 
         ' Returns -1 only when the grid has no bound list. After a burn it returns 0 whatever the
         ' device did, and the MsgBox shows the row count about to be burned.
@@ -344,7 +344,6 @@ Public Class clsPBS_GP_TF3P0
     ''' for burst or 0 for single. It always returns True.
     ''' </summary>
     Private Function InitializeIndirectAddressing_Read_PBS(ByVal aMode As ACCESSMODE, ByVal intE2 As Integer) As Boolean
-        Dim intEnable As Integer = 0
         Dim intCanc As Integer = &H80
         Dim intMode As Integer = 0
 
@@ -397,8 +396,7 @@ Public Class clsPBS_GP_TF3P0
     ''' </summary>
     Private Function Read_Indirect_Single_PBS() As Byte()
         Dim lngSIDPID As Long
-        Dim intDataRet() As Byte = New Byte() {}
-        Dim intData(3) As Byte
+        Dim intDataRet() As Byte
         lngSIDPID = GetSIDPID(_intSlaveId, _PBS_PERIPHERAL_ID)
 
         Dim intDataResult() As Integer

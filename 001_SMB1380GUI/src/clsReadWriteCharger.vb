@@ -51,7 +51,6 @@ Public Class clsReadWriteCharger
 
     Public Sub ReadRegistersCharger()
         Dim i As Integer
-        Dim intProgress As Integer = 8
         Cursor.Current = Cursors.WaitCursor
 
         objUICharger.EnableDisableOnI2CTx(False)
@@ -94,7 +93,7 @@ Public Class clsReadWriteCharger
 
             clsProjectGlobals.Controller.UpdateControlsFromRegs(_frmCharger.Name)
             obj = New clsChargerUI(_frmCharger)
-            obj.ShowRegValues(objRegUpdatesCharger.Registers, 16)
+            obj.ShowRegValues(objRegUpdatesCharger.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
             obj.PlotChart()
             clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
         Catch ex As Exception
@@ -112,7 +111,6 @@ Public Class clsReadWriteCharger
 
     Public Sub ReadRegistersChargerSeq()
         Dim i As Integer
-        Dim intProgress As Integer = 8
         Cursor.Current = Cursors.WaitCursor
 
         objUICharger.EnableDisableOnI2CTx(False)
@@ -158,7 +156,7 @@ Public Class clsReadWriteCharger
 
             clsProjectGlobals.Controller.UpdateControlsFromRegs(_frmCharger.Name)
             obj = New clsChargerUI(_frmCharger)
-            obj.ShowRegValues(objRegUpdatesCharger.Registers, 16)
+            obj.ShowRegValues(objRegUpdatesCharger.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
             obj.PlotChart()
             clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
         Catch ex As Exception
@@ -174,7 +172,6 @@ Public Class clsReadWriteCharger
 
     Public Sub ReadStatusCharger()
         Dim i As Integer
-        Dim intProgress As Integer = 8
         Cursor.Current = Cursors.WaitCursor
 
         objUICharger.EnableDisableOnI2CTx(False)
@@ -212,7 +209,7 @@ Public Class clsReadWriteCharger
 
             clsProjectGlobals.Controller.UpdateControlsFromRegs(_frmCharger.Name)
             obj = New clsChargerUI(_frmCharger)
-            obj.ShowRegValues(objRegUpdatesCharger.Registers, 16)
+            obj.ShowRegValues(objRegUpdatesCharger.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
             clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -229,7 +226,6 @@ Public Class clsReadWriteCharger
 
     Public Sub ReadStatusChargerSeq()
         Dim i As Integer
-        Dim intProgress As Integer = 8
         Cursor.Current = Cursors.WaitCursor
 
         objUICharger.EnableDisableOnI2CTx(False)
@@ -267,7 +263,7 @@ Public Class clsReadWriteCharger
 
             clsProjectGlobals.Controller.UpdateControlsFromRegs(_frmCharger.Name)
             obj = New clsChargerUI(_frmCharger)
-            obj.ShowRegValues(objRegUpdatesCharger.Registers, 16)
+            obj.ShowRegValues(objRegUpdatesCharger.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
             clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -544,7 +540,7 @@ Public Class clsReadWriteCharger
                     Dim intCheckCMD1160 As Integer
                     Dim RegStatus As BadgerRegister
 
-                    RegStatus = CType(objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.pnlPartSelect.Register), BadgerRegister)
+                    RegStatus = objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.pnlPartSelect.Register)
                     Dim datStatusChk() As Byte = CType(clsProjectGlobals.oI2C.ReadI2C(RegStatus), Byte())
                     intCheckCMD1160 = datStatusChk(0)
                     ' If bit 0 of the part-select register is set, the part is SMB1381 and the
@@ -555,7 +551,7 @@ Public Class clsReadWriteCharger
                     Else
                         If MsgBox("Are you sure you want to enable dual phase", vbYesNo + vbQuestion) = vbYes Then
                             iCmd = CLng(Val(strCommand.ToUpper.Replace("CMD", "&H")))
-                            objWrReg = CType(objRegUpdatesCharger.GetBadgerRegisterFromAddress(iCmd), BadgerRegister)
+                            objWrReg = objRegUpdatesCharger.GetBadgerRegisterFromAddress(iCmd)
                             objWrReg = CType(clsProjectGlobals.oI2C.WriteI2C(objWrReg), BadgerRegister)
                             _frmCharger.ToolTip1.SetToolTip(_frmCharger.cmd1646, "Last command sent: " & Hex(objWrReg.RegisterValue).PadLeft(2, "0"c))
                         End If
@@ -566,7 +562,7 @@ Public Class clsReadWriteCharger
                     ' Replacing "CMD" with "&H" makes Val parse the rest as hex, so "CMD1640"
                     ' gives &H1640 (5696). The stored value of that register is what gets written.
                     iCmd = CLng(Val(strCommand.ToUpper.Replace("CMD", "&H")))
-                    objWrReg = CType(objRegUpdatesCharger.GetBadgerRegisterFromAddress(iCmd), BadgerRegister)
+                    objWrReg = objRegUpdatesCharger.GetBadgerRegisterFromAddress(iCmd)
                     objWrReg = CType(clsProjectGlobals.oI2C.WriteI2C(objWrReg), BadgerRegister)
                     Dim ctlCmd() As Control = _frmCharger.Controls.Find(strCommand, True)
                     If ctlCmd.Length > 0 Then _frmCharger.ToolTip1.SetToolTip(ctlCmd(0), "Last command sent: " & Hex(objWrReg.RegisterValue).PadLeft(2, "0"c))
@@ -575,11 +571,11 @@ Public Class clsReadWriteCharger
                     Dim RegStatus As BadgerRegister
                     Dim tempreg As BadgerRegister
 
-                    RegStatus = CType(objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.pnlChargeEnablePolarity.Register), BadgerRegister)
+                    RegStatus = objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.pnlChargeEnablePolarity.Register)
                     Dim datStatusChk() As Byte = CType(clsProjectGlobals.oI2C.ReadI2C(RegStatus), Byte())
                     Dim intCheckStatus As Integer = datStatusChk(0)
 
-                    tempreg = CType(objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.chkCHARGING_ENABLE_CMD.Register), BadgerRegister)
+                    tempreg = objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.chkCHARGING_ENABLE_CMD.Register)
                     intValue = tempreg.RegisterValue
 
                     With _frmCharger
@@ -616,7 +612,7 @@ Public Class clsReadWriteCharger
                     Dim tempreg As BadgerRegister
                     Dim tempreg2 As BadgerRegister
                     Dim tempreg3 As BadgerRegister
-                    tempreg = CType(objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.chkEnableHVDCPAuthAlgo.Register), BadgerRegister)
+                    tempreg = objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.chkEnableHVDCPAuthAlgo.Register)
                     ' These three steps only OR bits into the stored values and never clear any,
                     ' so repeating the command writes the same values. The bases are the in-memory
                     ' values, not a fresh chip read.
@@ -624,12 +620,12 @@ Public Class clsReadWriteCharger
 
                     tempreg = CType(clsProjectGlobals.oI2C.WriteI2C(tempreg), BadgerRegister)
 
-                    tempreg2 = CType(objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.chkAllowAutoAICL.Register), BadgerRegister)
+                    tempreg2 = objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.chkAllowAutoAICL.Register)
                     tempreg2.RegisterValue = tempreg2.RegisterValue Or &H80 'b10000000
 
                     tempreg2 = CType(clsProjectGlobals.oI2C.WriteI2C(tempreg2), BadgerRegister)
 
-                    tempreg3 = CType(objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.chkThermRegDieTempEnable.Register), BadgerRegister)
+                    tempreg3 = objRegUpdatesCharger.GetBadgerRegisterFromAddress(_frmCharger.chkThermRegDieTempEnable.Register)
                     tempreg3.RegisterValue = tempreg3.RegisterValue Or &H2 'b00000010
 
                     tempreg3 = CType(clsProjectGlobals.oI2C.WriteI2C(tempreg3), BadgerRegister)
@@ -667,7 +663,6 @@ Public Class clsReadWriteCharger
             Dim dblV_0p625 As Double = GetADCVoltageFromHexCode(Hexcode)
             Dim dblV_0p625_Caliberated As Double = GetCaliberatedValue(dblV_0p625)
 
-            Dim dblDieTemper_NonCalibrated As Double = (((dblV_0p625) * 2 * -137.67) + 382.04)
             ' This is a linear conversion of the calibrated reading, where each 1 V lowers the
             ' result by 275.34 C. A reading of 1.25 V gives 382.04 - 344.175, about 37.87 C.
             Dim dblDieTemper As Double = (((dblV_0p625_Caliberated) * 2 * -137.67) + 382.04)
@@ -892,7 +887,7 @@ Public Class clsReadWriteCharger
 
                     clsProjectGlobals.Controller.UpdateControlsFromRegs(_frmCharger.Name)
                     obj = New clsChargerUI(_frmCharger)
-                    obj.ShowRegValues(objRegUpdatesCharger.Registers, 16)
+                    obj.ShowRegValues(objRegUpdatesCharger.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
                     obj.PlotChart()
                     clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
 
@@ -931,7 +926,6 @@ Public Class clsReadWriteCharger
                     'Read HEX file
                     Dim objReader As System.IO.StreamReader
                     objReader = System.IO.File.OpenText(strFilename)
-                    Dim ArrLst As New ArrayList
                     Dim strLine As String = ""
                     Dim arr As ArrayList = New ArrayList
                     Dim intContinuesLine As Integer = 0
@@ -947,7 +941,6 @@ Public Class clsReadWriteCharger
                     objReader.Close()
 
 
-                    Dim IsAddressEntityFound As Boolean = False
 
                     Dim i As Integer
 
@@ -987,7 +980,7 @@ Public Class clsReadWriteCharger
 
                     clsProjectGlobals.Controller.UpdateControlsFromRegs(_frmCharger.Name)
                     obj = New clsChargerUI(_frmCharger)
-                    obj.ShowRegValues(objRegUpdatesCharger.Registers, 16)
+                    obj.ShowRegValues(objRegUpdatesCharger.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
                     obj.PlotChart()
                     clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
 
@@ -1054,7 +1047,7 @@ Public Class clsReadWriteCharger
             ' Any result other than the four failures listed here is treated as a successful load.
             Case Else
                 clsProjectGlobals.Controller.UpdateControlsFromRegs(_frmCharger.Name)
-                objUICharger.ShowRegValues(objRegUpdatesCharger.Registers, 16)
+                objUICharger.ShowRegValues(objRegUpdatesCharger.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
                 clsProjectGlobals.Controller.ScrollConfigGridByRegister(_frmCharger.grdRegisters, 0)
                 objUICharger.PlotChart()
                 MsgBox("Dump file loaded")

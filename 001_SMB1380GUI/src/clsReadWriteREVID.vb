@@ -19,7 +19,6 @@ Public Class clsReadWriteREVID
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub ReadRegistersRevId()
-        Dim intI2CRegister As Integer = &H8 'must readall since clrs the bits on a read
         Dim intAnalogCount As Integer = 0
         Cursor.Current = Cursors.WaitCursor
         ' Any exception ends the read and is reported to the user. The Finally block still
@@ -58,7 +57,7 @@ Public Class clsReadWriteREVID
             ' display final values in the UI
             Controller.UpdateControlsFromRegs(_frmREVID.Name)
             Dim clsUpdateRevIdReg As New clsREVIDUI(_frmREVID)
-            clsUpdateRevIdReg.ShowRegValues(objRegUpdatesREVID.Registers, &H10)
+            clsUpdateRevIdReg.ShowRegValues(objRegUpdatesREVID.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
             Controller.ScrollConfigGridByRegister(_frmREVID.grdRegisters, &H0)
         Catch ex As Exception
             MessageBox.Show("Register read failed: " & ex.Message, "Read Registers", MessageBoxButtons.OK, MessageBoxIcon.Error)

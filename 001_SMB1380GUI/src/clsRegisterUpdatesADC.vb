@@ -48,7 +48,6 @@ Public Class clsRegisterUpdatesADC
                                     ByVal bytIndex As Byte)
 
         If clsADCGlobals.gblnIsModuleFormLoaded And Not gblnRead Then
-            Dim oReg As BadgerRegister = _lstModuleRegisters.Find(Function(breg As BadgerRegister) breg.FullAddress = intRegister)
 
         End If
 
@@ -101,7 +100,7 @@ Public Class clsRegisterUpdatesADC
     Public Function FindChecksum(ByVal brt As BadgerRegisterType.BadgerRegisterTypes) As String
 
         Dim lstAdcSettings As New clsADCSettings()
-        Dim lstBadgerRegisters As New List(Of BadgerRegister)
+        Dim lstBadgerRegisters As List(Of BadgerRegister)
         lstBadgerRegisters = _lstModuleRegisters.FindAll(Function(br As BadgerRegister) CType(br.Type, BadgerRegisterType.BadgerRegisterTypes) = brt And br.IsSummitTrimRegister = False)
 
         Dim intSumArray(lstBadgerRegisters.Count - 1) As Integer
@@ -141,8 +140,7 @@ Public Class clsRegisterUpdatesADC
     ''' = 1 count as zero. Each value is then cut to the bits that address holds.
     ''' </summary>
     Public Function FindGUIChecksum() As String
-        Dim lstChargerSettings As New clsChargerSettings()
-        Dim lstBadgerRegisters As New List(Of BadgerRegister)
+        Dim lstBadgerRegisters As List(Of BadgerRegister)
         lstBadgerRegisters = _lstModuleRegisters.FindAll(Function(br As BadgerRegister) br.FTrim = 1)
 
         Dim intSumArray(lstBadgerRegisters.Count - 1) As Integer
@@ -227,7 +225,6 @@ Public Class clsRegisterUpdatesADC
     ''' </summary>
     Public Sub DefaultUnusedBitsToZero()
 
-        Dim lstADCSettings As New clsADCSettings
 
         For Each oReg As BadgerRegister In _lstModuleRegisters
 

@@ -101,7 +101,6 @@ Public Class clsRegisterUpdatesCharger
         Dim clsCSettings As clsChargerSettings
 
         clsCSettings = New clsChargerSettings
-        lstRegsIn = New List(Of BadgerRegister)
 
         ' Only registers with FTrim = 1 are included, in the order they sit in the shared list,
         ' and the array below follows that order. Reordering the list built by clsChargerRegisters

@@ -85,8 +85,7 @@ Public Class clsRegisterUpdatesREVID
     ''' </summary>
     Public Function FindChecksum(ByVal brt As BadgerRegisterType.BadgerRegisterTypes) As String
         Dim intChecks As Integer()
-        Dim lstRegs As New List(Of BadgerRegister)
-        Dim clsRUSummitSett As New clsREVIDSettings
+        Dim lstRegs As List(Of BadgerRegister)
         Dim res As String
         lstRegs = _lstModuleRegisters.FindAll(Function(br As BadgerRegister) br.Type = brt And Not br.IsSummitTrimRegister)
         ReDim intChecks(lstRegs.Count - 1)

@@ -72,7 +72,6 @@ Public Class clsRevIDStartup
         'Clear combo
         cboReg.Items.Clear()
 
-        Dim _mySettings As New clsREVIDSettings
         Dim regUpdates As clsRegisterUpdatesREVID = clsRegisterUpdatesREVID.GetRegUpdates()
         Dim lstReg As List(Of BadgerRegister) = regUpdates.Registers
 

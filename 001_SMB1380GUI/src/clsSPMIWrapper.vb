@@ -223,7 +223,6 @@ Public Class clsSPMIWrapper
     Public Function InitializeIndirectAddressing_Read_PBS() As Boolean
         With New IndirectAddressing
             Dim iData() As Integer
-            Dim intRdwr As Integer = &H0
             Dim mem_src_sel As Integer = &H80 '0x80: MEM_SRC_OTP 0x00 MEM_SRC_SRAM
             Dim mem_access_read_mode As Integer = &H0
 
@@ -318,7 +317,6 @@ Public Class clsSPMIWrapper
     Public Sub Disable_Mem_Access_PBS()
         'Disable Mem access
         Dim mem_src_sel As Integer = &H0
-        Dim intRdwr As Integer = &H0
         Dim iData(0) As Integer
         With New IndirectAddressing
             iData(0) = mem_src_sel

@@ -363,7 +363,6 @@ Public Class clsSPMIWrapper_TF_3P0
         ' &H80 to MEM_INTF_CFG, then 0 to MEM_INTF_CTL. TerminateOTPReads_PBS writes 0 back to
         ' &HE2, and Disable_Mem_Access_PBS writes 0 back to MEM_INTF_CFG.
         Dim objIndirect As New IndirectAddressing
-        Dim rv As Integer = 0
 
         With objIndirect
             Dim intVal As Integer = &H80
@@ -418,7 +417,6 @@ Public Class clsSPMIWrapper_TF_3P0
         Dim objIndirect As New IndirectAddressing
         Dim intRawData() As Integer
         Dim bytDataArray() As Byte = {}
-        Dim bytReturnValue(3) As Byte
 
         'setup addresses for reading
         SetupIndirectAddress_PBS(intAddress)
@@ -502,7 +500,6 @@ Public Class clsSPMIWrapper_TF_3P0
     ''' </summary>
     Public Sub Disable_Mem_Access_PBS()
         Dim objIndirect As New IndirectAddressing
-        Dim rv As Integer = 0
 
         With objIndirect
             Dim intVal As Integer = 0

@@ -99,15 +99,15 @@ Partial Public Class frmADC
     Private Sub optFormat_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optFormatBin.CheckedChanged, optFormatHex.CheckedChanged, optFormatDec.CheckedChanged
 
         If (optFormatBin.Checked) Then
-            Controller.ShowGridData(2, Me.optFormatBin, Me.optFormatDec, Me.optFormatHex, Me.grdRegisters)
+            Controller.ShowGridData(BadgerControls.BaseIndex.BINARY, Me.optFormatBin, Me.optFormatDec, Me.optFormatHex, Me.grdRegisters)
         End If
 
         If (optFormatHex.Checked) Then
-            Controller.ShowGridData(16, Me.optFormatBin, Me.optFormatDec, Me.optFormatHex, Me.grdRegisters)
+            Controller.ShowGridData(BadgerControls.BaseIndex.HEXADECIMAL, Me.optFormatBin, Me.optFormatDec, Me.optFormatHex, Me.grdRegisters)
         End If
 
         If (optFormatDec.Checked) Then
-            Controller.ShowGridData(10, Me.optFormatBin, Me.optFormatDec, Me.optFormatHex, Me.grdRegisters)
+            Controller.ShowGridData(BadgerControls.BaseIndex.DECIMAL, Me.optFormatBin, Me.optFormatDec, Me.optFormatHex, Me.grdRegisters)
         End If
 
     End Sub

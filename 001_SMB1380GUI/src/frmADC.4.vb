@@ -41,7 +41,7 @@ Partial Public Class frmADC
     End Sub
 
     Private Sub llblIpCat_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llblIpCat.LinkClicked
-        Dim objItem As New BadgerList
+        Dim objItem As BadgerList
         objItem = CType(cboRegisters.SelectedItem, BadgerList)
         If objItem Is Nothing Then Exit Sub
         ' Keeps the upper byte of the item address and clears the lower one, e.g. 0x3667 becomes
@@ -216,7 +216,7 @@ Public Class clsReadWriteADC
 
             ' Now update the register grid
             Dim objUI As New clsADCUI(_frmADC)
-            objUI.ShowRegValues(objRegUpdatesADC.Registers, 16)
+            objUI.ShowRegValues(objRegUpdatesADC.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
 
         Catch ex As Exception
             MsgBox("Error during ADC conversion", MsgBoxStyle.Critical)
@@ -232,7 +232,6 @@ Public Class clsReadWriteADC
         ' NO LONGER USED BY frmSPMI - See UpdateControlsFromRegs
         ' ********************************************************
 
-        Dim intColumn As Integer = 8
 
         ' Change the cursor to an hourglass
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
@@ -293,7 +292,7 @@ Public Class clsReadWriteADC
 
             ' Now update the register grid
             Dim objUI As New clsADCUI(_frmADC)
-            objUI.ShowRegValues(objRegUpdatesADC.Registers, 16)
+            objUI.ShowRegValues(objRegUpdatesADC.Registers, BadgerControls.BaseIndex.HEXADECIMAL)
 
             ' Scroll the grid back to the top
             Controller.ScrollConfigGridByRegister(_frmADC.grdRegisters, 0)
@@ -376,11 +375,11 @@ Public Class clsReadWriteADC
             FEC.RegisterValue = 0
 
             'Micro Early Warning
-            Dim test2 As BadgerRegister = objRegUpdatesADC.GetBadgerRegisterFromAddress(&H36E7)
-            test2.RegisterValue = 128
+            Dim objDirectTst As BadgerRegister = objRegUpdatesADC.GetBadgerRegisterFromAddress(&H36E7)
+            objDirectTst.RegisterValue = 128
 
             oI2C.WriteI2C(FEC)
-            oI2C.WriteI2C(test2)
+            oI2C.WriteI2C(objDirectTst)
             'End disable individual convreq
 
         End If

@@ -102,15 +102,15 @@ Public Class frmREVID
         ' The radix passed to ShowGridData is 2, 16 or 10. It is chosen by whichever button is now
         ' checked.
         If optFormatBin.Checked Then
-            Controller.ShowGridData(2, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
+            Controller.ShowGridData(BadgerControls.BaseIndex.BINARY, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
         End If
 
         If optFormatHex.Checked Then
-            Controller.ShowGridData(16, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
+            Controller.ShowGridData(BadgerControls.BaseIndex.HEXADECIMAL, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
         End If
 
         If optFormatDec.Checked Then
-            Controller.ShowGridData(10, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
+            Controller.ShowGridData(BadgerControls.BaseIndex.DECIMAL, optFormatBin, optFormatDec, optFormatHex, grdRegisters)
         End If
     End Sub
 
@@ -153,7 +153,7 @@ Public Class frmREVID
     End Sub
 
     Private Sub llblIpCat_LinkClicked_1(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblIpCat.LinkClicked
-        Dim bLst As New BadgerList
+        Dim bLst As BadgerList
         Dim lIpBase As Long
 
         bLst = CType(cboRegisters.SelectedItem, BadgerList)

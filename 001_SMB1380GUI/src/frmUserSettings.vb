@@ -87,11 +87,11 @@ Public Class frmUserSettings
 
         SaveSetting(Controller.GetApplicationProductName(), "UserSettings", "ShowCaptions", CStr(chkCaptions.Checked))
         Dim frm1 As frmCharger = DirectCast(Controller.GetFormInstance("frmCharger", False), frmCharger)
-        If Not IsNothing(frm1) Then frm1.ToolTip1.Active = CBool(chkCaptions.Checked)
+        If Not IsNothing(frm1) Then frm1.ToolTip1.Active = chkCaptions.Checked
         Dim frm2 As frmREVID = DirectCast(Controller.GetFormInstance("frmRevId", False), frmREVID)
-        If Not IsNothing(frm2) Then frm2.ToolTip1.Active = CBool(chkCaptions.Checked)
+        If Not IsNothing(frm2) Then frm2.ToolTip1.Active = chkCaptions.Checked
         Dim frm3 As frmADC = DirectCast(Controller.GetFormInstance("frmADC", False), frmADC)
-        If Not IsNothing(frm3) Then frm3.ToolTip1.Active = CBool(chkCaptions.Checked)
+        If Not IsNothing(frm3) Then frm3.ToolTip1.Active = chkCaptions.Checked
 
         SaveSetting(Controller.GetApplicationProductName(), "UserSettings", "TrimFileLocation", txtTrimTemplateLocation.Text)
         SaveSetting(Controller.GetApplicationProductName(), "UserSettings", "AppsFileLocation", txtAppsFilesLocation.Text)
