@@ -89,7 +89,6 @@ Public Class clsReadWriteCharger
                 _frmCharger.ToolStripProgressBar1.Value = i
                 i += 1
             Next
-            _frmCharger.ToolStripProgressBar1.Visible = False
 
             clsProjectGlobals.Controller.UpdateControlsFromRegs(_frmCharger.Name)
             obj = New clsChargerUI(_frmCharger)
@@ -205,7 +204,6 @@ Public Class clsReadWriteCharger
                 _frmCharger.ToolStripProgressBar1.Value = i
                 i += 1
             Next
-            _frmCharger.ToolStripProgressBar1.Visible = False
 
             clsProjectGlobals.Controller.UpdateControlsFromRegs(_frmCharger.Name)
             obj = New clsChargerUI(_frmCharger)
@@ -401,7 +399,6 @@ Public Class clsReadWriteCharger
                     End If
                 End If
             Next
-            _frmCharger.ToolStripProgressBar1.Visible = False
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -53,7 +53,6 @@ Public Class clsReadWriteREVID
                 _frmREVID.ToolStripProgressBar1.Value = intAnalogCount
                 intAnalogCount += 1
             Next
-            _frmREVID.ToolStripProgressBar1.Visible = False
             ' display final values in the UI
             Controller.UpdateControlsFromRegs(_frmREVID.Name)
             Dim clsUpdateRevIdReg As New clsREVIDUI(_frmREVID)

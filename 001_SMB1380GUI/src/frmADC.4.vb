@@ -284,9 +284,6 @@ Public Class clsReadWriteADC
                 intI += 1
             Next
 
-            ' Turn off the progress bar
-            _frmADC.ToolStripProgressBar1.Visible = False
-
             ' Update controls
             Controller.UpdateControlsFromRegs(_frmADC.Name)
 

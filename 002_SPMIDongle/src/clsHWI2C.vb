@@ -445,7 +445,7 @@ Public Class clsHWI2C
         ' The count is clamped to 16, and the loop below copies that many values starting at
         ' index 5.
         If intByteCount > 16 Then intByteCount = 16
-        bytCommandBytes(4) = IIf(intByteCount > 16, 16, intByteCount)       'Num bytes<<Reduced to 16 if larger than 16 to prevent bus lockup
+        bytCommandBytes(4) = intByteCount       'Num bytes<<Reduced to 16 if larger than 16 to prevent bus lockup
 
         'Variable portion of command block
         Dim strLogData As String = ""
@@ -976,7 +976,7 @@ Public Class clsHWI2C
         ' The count is clamped to 16, and the data loop copies that many values starting at
         ' index 6; each value must be 0 to 255.
         If intByteCount > 16 Then intByteCount = 16
-        bytCommandBytes(5) = IIf(intByteCount > 16, 16, intByteCount)       'Num bytes<<Reduced to 16 if larger than 16 to prevent bus lockup
+        bytCommandBytes(5) = intByteCount       'Num bytes<<Reduced to 16 if larger than 16 to prevent bus lockup
 
         'Variable portion of command block
         Dim strLogData As String = ""

@@ -582,7 +582,7 @@ Public Class clsSWI2C
 		' Keep intByteCount at least 1. The count is clamped to 16 and the loop below copies that
 		' many values. A count of 0 leaves the hex string empty, so the trim below throws.
 		If intByteCount > 16 Then intByteCount = 16
-		bytTemp(4) = IIf(intByteCount > 16, 16, intByteCount)
+		bytTemp(4) = intByteCount
 		strHex = ""
 		For i = 0 To intByteCount - 1
 			bytTemp(5 + i) = intData(i)
@@ -670,7 +670,7 @@ Public Class clsSWI2C
 		bytTemp(4) = intAddressLower And &HFF
 		' intByteCount is clamped to 16, as in WritePage.
 		If intByteCount > 16 Then intByteCount = 16
-		bytTemp(5) = IIf(intByteCount > 16, 16, intByteCount)
+		bytTemp(5) = intByteCount
 		strHex = ""
 		For i = 0 To intByteCount - 1
 			bytTemp(6 + i) = intData(i)
