@@ -57,7 +57,14 @@ Public Class CsirDataFileTests
     <Fact>
     Public Sub CreateVerifyCsirLoadsSettingsFilesAndCreatesTheCsir()
         OnUi(Sub()
-                 CsirFile("CSIR_Listed.txt", CSIR_TEXT)
+                 Dim strDir As String = Path.GetDirectoryName(CsirFile("CSIR_Listed.txt", CSIR_TEXT))
+                 ' Without the CSIR_Files folder the lists still offer Browse.
+                 Directory.Move(strDir, strDir & "_Away")
+                 Try
+                     Assert.Contains("Browse...", OpenCsirForm("").cboCSIRs.Items.Cast(Of String))
+                 Finally
+                     Directory.Move(strDir & "_Away", strDir)
+                 End Try
                  Dim c As frmCreateVerifyCSIR = OpenCsirForm("")
                  Assert.Contains("CSIR_Listed.txt", c.cboCSIRs.Items.Cast(Of String))
                  Assert.Contains("Read Part", c.cboCompare1.Items.Cast(Of String))
@@ -194,6 +201,10 @@ Public Class CsirDataFileTests
                  Dim lstMsgs = AnswerDialogs(DialogResult.OK, Sub() lo.GetData_LoadGrid(strFN, o.grdLoadFile, clsLoadDataFile.FileType.CSV))
                  Assert.Equal("Error in file", lstMsgs.Last())
                  Assert.Equal(2, Rows(o.grdLoadFile).Count)
+                 ' A script whose first line is a delay loads too.
+                 File.WriteAllText(strFN, "Delay_S, 0, 10, X" & vbLf & "Reg_Write, 0x50, 0x11, SMB2CHG_CHGR")
+                 Assert.Empty(AnswerDialogs(DialogResult.OK, Sub() lo.GetData_LoadGrid(strFN, o.grdLoadFile, clsLoadDataFile.FileType.CSV)))
+                 Assert.Equal({"DELAY_S,10,", "1050,11,"}, Rows(o.grdLoadFile))
 
                  ' CSV2 (PDM): a two-byte write, split into single-byte rows, and an eight-byte write kept whole, written and read back.
                  o.optFormatPDM.Checked = True

@@ -162,6 +162,14 @@ Public Class GeneralPurposeTests
                                                       f.txtSlaveId16.Value = &H10
                                                       Assert.Equal({"Found 40"}, AnswerDialogs(DialogResult.OK, Sub() Click(f.cmdFindNextSlaveAddress)))
                                                       Assert.Equal({"Found 6A"}, AnswerDialogs(DialogResult.OK, Sub() Click(f.cmdFindNextSlaveAddress)))
+
+                                                      Init(f, f.optI2CHW)
+                                                      f.txtSlaveId16.Value = &H10
+                                                      Assert.Equal({"Ack"}, AnswerDialogs(DialogResult.OK, Sub() Click(f.cmdCheckForAck)))
+                                                      f.txtSlaveId16.Value = &H20
+                                                      Assert.Equal({"No Ack"}, AnswerDialogs(DialogResult.OK, Sub() Click(f.cmdCheckForAck)))
+                                                      Assert.Equal({"Found 40"}, AnswerDialogs(DialogResult.OK, Sub() Click(f.cmdFindNextSlaveAddress)))
+                                                      Assert.Equal({"Found 6A"}, AnswerDialogs(DialogResult.OK, Sub() Click(f.cmdFindNextSlaveAddress)))
                                                   End Sub)
     End Sub
 

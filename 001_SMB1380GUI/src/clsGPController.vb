@@ -441,6 +441,8 @@ Public Class clsGPController
 
         If intType = clsGlobals.ProtocolType.I2CSW Then
             intRes = oI2C.CheckForAck(intAddress)
+        ElseIf intType = clsGlobals.ProtocolType.I2CHW Then
+            intRes = New clsHWI2C().CheckForAck(intAddress)
         End If
 
         ' A result of 1 is reported as no acknowledge; any other value is reported as acknowledge.
@@ -462,6 +464,9 @@ Public Class clsGPController
         intRes = -1
         If intType = clsGlobals.ProtocolType.I2CSW Then
             intRes = oI2C.FindNextSlaveAddress(intAddress)
+        ElseIf intType = clsGlobals.ProtocolType.I2CHW Then
+            ' The hardware scan probes even addresses only, so it starts two above the current id.
+            intRes = New clsHWI2C().FindNextSlaveAddress(intAddress + 1)
         End If
 
         If intRes <> -1 Then

@@ -502,7 +502,7 @@ Public Class clsLoadDataFile
         Dim arrData As Object = al(0)
 
         ' A negative first element is the error marker set by the parsers.
-        If arrData(0) < 0 Then
+        If Val(arrData(0)) < 0 Then
             MsgBox("Error in file")
             Exit Sub
         End If

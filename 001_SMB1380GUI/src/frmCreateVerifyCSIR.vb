@@ -262,8 +262,7 @@ Public Class frmCreateVerifyCSIR
         End Try
     End Sub
     ''' <summary>
-    ''' Lists the *.txt files in the CSIR_Files folder. Any exception, such as a missing folder, is
-    ''' swallowed before "Browse..." is added, which leaves all three lists empty.
+    ''' Lists the *.txt files in the CSIR_Files folder, if there is one, then "Browse...".
     ''' </summary>
     Private Sub LoadCombos()
         Try
@@ -284,7 +283,7 @@ Public Class frmCreateVerifyCSIR
             Dim rgFiles As FileInfo()
             Dim fi As FileInfo
             ddir = New DirectoryInfo(dir)
-            rgFiles = ddir.GetFiles("*.txt")
+            rgFiles = If(ddir.Exists, ddir.GetFiles("*.txt"), New FileInfo() {})
             For Each fi In rgFiles
                 cboCSIRs.Items.Add(fi.Name)
                 cboCompare1.Items.Add(fi.Name)
